@@ -16,6 +16,7 @@ Partial Public Class Form1
     Public m_GameTime As Integer = 0
     Public m_Score As Integer = 0       'スコア
     Public m_HiScore As Integer = 0     'ハイスコア
+    Public GameCnt As Integer = 0
 
     ''' <summary>
     ''' 1366 / 768 ≈ 1.78, close to 16:9. These are mutable Public fields, not constants, so other

@@ -44,4 +44,12 @@ Namespace My
             End Get
         End Property
     End Class
+
+    Friend Module MySettingsProperty
+        Friend ReadOnly Property Settings() As Global.ShooterVB001.My.MySettings
+            Get
+                Return Global.ShooterVB001.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
