@@ -4,6 +4,13 @@ Partial Public Class Form1
     Private Sub MoveTeki1_1(ByVal ti1_1 As Integer)
         '/¶|ÚIðÌÖÍ
         If ch_Teki1_1_Active(ti1_1) = 1 Then
+            ' A hit enemy (BonBon) counts its explosion: MoveItem1_1 drops the item at 18 and
+            ' MoveCoinItem1_1 the coins at 20. Past 20 it is moved out of the field, so the test at
+            ' the end parks it like an enemy that leaves.
+            If ch_Teki1_1_BonBon(ti1_1) = 1 Then
+                ch_Teki1_1_BonBon_Cnt(ti1_1) += 1
+                If ch_Teki1_1_BonBon_Cnt(ti1_1) > 20 Then ch_Teki1_1_Py(ti1_1) = -1050 - 1500
+            End If
             ' BkfCt runs 1 to 20 and then wraps to 0. BkfCnt rises for 10 frames and falls for 10,
             ' so it ends each cycle where it began. A negative BkfCt stays frozen.
             If (ch_Teki1_1_BkfCt1_1(ti1_1) >= 0) And (ch_Teki1_1_BkfCt1_1(ti1_1) <= 20) Then '//_Ät
@@ -46,6 +53,13 @@ Partial Public Class Form1
                 End If
             End If
             If (ti1_1 >= 0) And (ti1_1 <= 19) Then '//½_¶|ÌÐSWÆÚ®	
+                ' The cannon's Rt1_1 runs 1 to 60 and wraps: it turns over 1-15, fires over 16-30
+                ' (Timer1_Tick) and rests after. Rot1_1 is its frame: 1-5 turning, 6 firing, 0 at rest.
+                If (ch_Teki1_1_Rt1_1(ti1_1) >= 0) And (ch_Teki1_1_Rt1_1(ti1_1) <= 60) Then ch_Teki1_1_Rt1_1(ti1_1) += 1
+                If (ch_Teki1_1_Rt1_1(ti1_1) >= 1) And (ch_Teki1_1_Rt1_1(ti1_1) <= 15) Then ch_Teki1_1_Rot1_1(ti1_1) = (ch_Teki1_1_Rt1_1(ti1_1) + 2) \ 3
+                If (ch_Teki1_1_Rt1_1(ti1_1) >= 16) And (ch_Teki1_1_Rt1_1(ti1_1) <= 30) Then ch_Teki1_1_Rot1_1(ti1_1) = 6
+                If ch_Teki1_1_Rt1_1(ti1_1) >= 31 Then ch_Teki1_1_Rot1_1(ti1_1) = 0
+                If ch_Teki1_1_Rt1_1(ti1_1) >= 60 Then ch_Teki1_1_Rt1_1(ti1_1) = 0
                 ch_Teki1_1_Px(ti1_1) += ch_Teki1_1_Dx(ti1_1)
                 ch_Teki1_1_Py(ti1_1) += ch_Teki1_1_Dy(ti1_1)
                 ' Only stages 3 and 5 bounce. In other stages enemies 0 to 19 move straight by

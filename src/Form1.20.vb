@@ -147,6 +147,12 @@ Partial Public Class Form1
                     End If
                     ch_Teki1_1_M_Val1_1_0_x(i, j) = ch_Teki1_1_M_Val1_1_0_x(i, j) + CInt(ch_Teki1_1_M_Val1_1_0_dx(i, j) * System.Math.Cos(ch_Teki1_1_M_Val1_1_0_dr(i, j)))
                     ch_Teki1_1_M_Val1_1_0_y(i, j) = ch_Teki1_1_M_Val1_1_0_y(i, j) + CInt(ch_Teki1_1_M_Val1_1_0_dy(i, j) * System.Math.Sin(ch_Teki1_1_M_Val1_1_0_dr(i, j)))
+                    ' A unit hit by a shot (bonbon) explodes for ten ticks, then is moved below the
+                    ' field, so the test below clears it.
+                    If ch_Teki1_1_M_Val1_1_0_bonbon(i, j) = 1 Then
+                        ch_Teki1_1_M_Val1_1_0_bonbon_cnt(i, j) = ch_Teki1_1_M_Val1_1_0_bonbon_cnt(i, j) + 1
+                        If ch_Teki1_1_M_Val1_1_0_bonbon_cnt(i, j) > 10 Then ch_Teki1_1_M_Val1_1_0_y(i, j) = B480 + 2550
+                    End If
                 End If
                 ' A cleared shot gets a positive x, (B270 - 10) / 2, so it still passes the x > 0
                 ' gate below. What keeps it from hitting is y = B480 + 2550, far below the ship.
@@ -263,6 +269,12 @@ Partial Public Class Form1
                     End If
                     ch_Teki1_1_M_Val1_1_1_x(i, j) = ch_Teki1_1_M_Val1_1_1_x(i, j) + CInt(ch_Teki1_1_M_Val1_1_1_dx(i, j) * System.Math.Cos(ch_Teki1_1_M_Val1_1_1_dr(i, j)))
                     ch_Teki1_1_M_Val1_1_1_y(i, j) = ch_Teki1_1_M_Val1_1_1_y(i, j) + CInt(ch_Teki1_1_M_Val1_1_1_dy(i, j) * System.Math.Sin(ch_Teki1_1_M_Val1_1_1_dr(i, j)))
+                    ' A unit hit by a shot (bonbon) explodes for ten ticks, then is moved below the
+                    ' field, so the test below clears it.
+                    If ch_Teki1_1_M_Val1_1_1_bonbon(i, j) = 1 Then
+                        ch_Teki1_1_M_Val1_1_1_bonbon_cnt(i, j) = ch_Teki1_1_M_Val1_1_1_bonbon_cnt(i, j) + 1
+                        If ch_Teki1_1_M_Val1_1_1_bonbon_cnt(i, j) > 10 Then ch_Teki1_1_M_Val1_1_1_y(i, j) = B480 + 2550
+                    End If
                 End If
                 ' A cleared shot gets a positive x, so the hit gate below still passes. Only the
                 ' far-down y, B480 + 2550, keeps it from hitting the ship.
@@ -323,6 +335,7 @@ Partial Public Class Form1
             ' -49, +46, so it follows that enemy instead of moving by Dx and Dy.
             ch_Teki1_1_E51_B_Laser1_1_Px = ch_Teki1_1_Px(51) + -25 - 24
             ch_Teki1_1_E51_B_Laser1_1_Py = ch_Teki1_1_Py(51) + 15 + 31
+            ch_Teki1_1_E51_B_Laser1_1_acnt = Math.Min(ch_Teki1_1_E51_B_Laser1_1_acnt + 20, picB_Laser1_1.Image.Height)
         End If
 
         ' Once the beam passes 200 pixels beyond the play area, Init parks it at -5550 and clears
@@ -333,7 +346,8 @@ Partial Public Class Form1
 
         ' This test does not depend on Active or on the ship's state. The beam covers Px to Px +
         ' 128 horizontally. Vertically only the row Py + acnt is tested, against the ship's Py +
-        ' 10 to Py + 50. These methods only ever set acnt to 0.
+        ' 10 to Py + 50. acnt grows by 20 a tick while the beam is active, up to the beam
+        ' picture's height.
         If ch_Teki1_1_E51_B_Laser1_1_Px + 128 >= ch_Jiki1_1_Px And ch_Teki1_1_E51_B_Laser1_1_Px <= ch_Jiki1_1_Px + 50 And ch_Teki1_1_E51_B_Laser1_1_Py + ch_Teki1_1_E51_B_Laser1_1_acnt >= ch_Jiki1_1_Py + 10 And ch_Teki1_1_E51_B_Laser1_1_Py + ch_Teki1_1_E51_B_Laser1_1_acnt <= ch_Jiki1_1_Py + 50 Then
             ch_Jiki1_1_BonBon = 1
         End If
@@ -371,6 +385,7 @@ Partial Public Class Form1
         If ch_Teki1_1_E52_B_Laser1_1_Active = 1 Then
             ch_Teki1_1_E52_B_Laser1_1_Px = ch_Teki1_1_Px(52) + -25 - 24
             ch_Teki1_1_E52_B_Laser1_1_Py = ch_Teki1_1_Py(52) + 15 + 31
+            ch_Teki1_1_E52_B_Laser1_1_acnt = Math.Min(ch_Teki1_1_E52_B_Laser1_1_acnt + 20, picB_Laser1_1.Image.Height)
         End If
 
         If ch_Teki1_1_E52_B_Laser1_1_Px <= -200 Or ch_Teki1_1_E52_B_Laser1_1_Px >= B270 + 200 Or ch_Teki1_1_E52_B_Laser1_1_Py <= -200 Or ch_Teki1_1_E52_B_Laser1_1_Py >= B480 + 200 Then
@@ -414,6 +429,7 @@ Partial Public Class Form1
         If ch_Teki1_1_E53_B_Laser1_1_Active = 1 Then
             ch_Teki1_1_E53_B_Laser1_1_Px = ch_Teki1_1_Px(53) + -25 - 24
             ch_Teki1_1_E53_B_Laser1_1_Py = ch_Teki1_1_Py(53) + 15 + 31
+            ch_Teki1_1_E53_B_Laser1_1_acnt = Math.Min(ch_Teki1_1_E53_B_Laser1_1_acnt + 20, picB_Laser1_1.Image.Height)
         End If
 
         If ch_Teki1_1_E53_B_Laser1_1_Px <= -200 Or ch_Teki1_1_E53_B_Laser1_1_Px >= B270 + 200 Or ch_Teki1_1_E53_B_Laser1_1_Py <= -200 Or ch_Teki1_1_E53_B_Laser1_1_Py >= B480 + 200 Then

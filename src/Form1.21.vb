@@ -30,6 +30,7 @@ Partial Public Class Form1
             ' the left and 46 (15 + 31) below.
             ch_Teki1_1_E54_B_Laser1_1_Px = ch_Teki1_1_Px(54) + (-49)
             ch_Teki1_1_E54_B_Laser1_1_Py = ch_Teki1_1_Py(54) + 15 + 31
+            ch_Teki1_1_E54_B_Laser1_1_acnt = Math.Min(ch_Teki1_1_E54_B_Laser1_1_acnt + 20, picB_Laser1_1.Image.Height)
 
 
         End If
@@ -102,6 +103,7 @@ Partial Public Class Form1
             ' Same anchoring as E54, but to slot 55, so the laser moves with that ship every call.
             ch_Teki1_1_E55_B_Laser1_1_Px = ch_Teki1_1_Px(ch_Teki1_1_MAX) + (-49)
             ch_Teki1_1_E55_B_Laser1_1_Py = ch_Teki1_1_Py(ch_Teki1_1_MAX) + 15 + 31
+            ch_Teki1_1_E55_B_Laser1_1_acnt = Math.Min(ch_Teki1_1_E55_B_Laser1_1_acnt + 20, picB_Laser1_1.Image.Height)
 
         End If
 

@@ -17,6 +17,13 @@ Partial Public Class Form1
 
         If (ch_Jiki1_1_Active = 1) Then
 
+            ' A hit (BonBon) plays the explosion for 20 ticks, then the ship goes out until
+            ' InitData1_1 brings it back at the next stage.
+            If ch_Jiki1_1_BonBon = 1 Then
+                ch_Jiki1_1_BonBon_Cnt = ch_Jiki1_1_BonBon_Cnt + 1
+                If ch_Jiki1_1_BonBon_Cnt >= 20 Then ch_Jiki1_1_Active = 0
+            End If
+
             If m_GameTime = 200 Then
                 ' `/` yields a Double that is rounded into the Integer, centring the 50 px ship.
                 ' For example, B270 = 270 gives 110.

@@ -53,6 +53,7 @@ Partial Public Class Form1
                         ch_Item1_1_x(Ti1_1, Ti1_1_i) = -5550
                         ch_Item1_1_y(Ti1_1, Ti1_1_i) = 5550
                         ch_Item1_1_Active2(Ti1_1, Ti1_1_i) = 2
+                        m_Score = m_Score + 100
                     End If
                 End If
 
@@ -158,6 +159,7 @@ Partial Public Class Form1
                         ch_CoinItem1_1_x(Ti1_1, Ti1_1_i) = -5550
                         ch_CoinItem1_1_y(Ti1_1, Ti1_1_i) = 5550
                         ch_CoinItem1_1_Active2(Ti1_1, Ti1_1_i) = 2
+                        m_Score = m_Score + 10
                     End If
                 End If
 
