@@ -4,19 +4,7 @@
 ''' </summary>
 <TestFixture>
 Public Class CounterTests
-
-    Private f As Form1
-
-    <SetUp>
-    Public Sub StartGame()
-        f = Game.Start()
-    End Sub
-
-    <TearDown>
-    Public Sub CloseGame()
-        f.Close()
-        f.Dispose()
-    End Sub
+    Inherits GameFixture
 
     <Test>
     Public Sub ALaserHitEnemyExplodesDropsItsItemAndCoinsAndGoesOut()

@@ -4,19 +4,11 @@
 ''' </summary>
 <TestFixture>
 Public Class DisplayTests
-
-    Private f As Form1
+    Inherits GameFixture
 
     <SetUp>
-    Public Sub StartGame()
-        f = Game.Start()
+    Public Sub BringTheShipIn()
         Game.TickTo(f, 222)
-    End Sub
-
-    <TearDown>
-    Public Sub CloseGame()
-        f.Close()
-        f.Dispose()
     End Sub
 
     ''' <summary>Ship 1's placeholder is blue above red, ship 2's red above blue.</summary>

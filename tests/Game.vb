@@ -1,3 +1,5 @@
+<Assembly: Apartment(Threading.ApartmentState.STA)>
+
 ''' <summary>
 ''' Drives Form1 as the program does: New, then Show (which runs Form1_Load), then its own
 ''' handlers, raised by reflection where they are Private.
@@ -42,3 +44,21 @@ Friend Module Game
     End Sub
 
 End Module
+
+''' <summary>Each test starts the game afresh and closes it after.</summary>
+Public MustInherit Class GameFixture
+
+    Protected f As Form1
+
+    <SetUp>
+    Public Sub StartGame()
+        f = Game.Start()
+    End Sub
+
+    <TearDown>
+    Public Sub CloseGame()
+        f.Close()
+        f.Dispose()
+    End Sub
+
+End Class

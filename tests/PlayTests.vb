@@ -1,24 +1,10 @@
-<Assembly: Apartment(Threading.ApartmentState.STA)>
-
 ''' <summary>
 ''' The start and the jobs whose code the first commit already held: steering, firing, pause,
 ''' the enemies' pulse, the border styles and the stage timeline.
 ''' </summary>
 <TestFixture>
 Public Class PlayTests
-
-    Private f As Form1
-
-    <SetUp>
-    Public Sub StartGame()
-        f = Game.Start()
-    End Sub
-
-    <TearDown>
-    Public Sub CloseGame()
-        f.Close()
-        f.Dispose()
-    End Sub
+    Inherits GameFixture
 
     <Test>
     Public Sub TheWindowOpensWithEveryPictureAndTheTimerRunning()
