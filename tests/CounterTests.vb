@@ -50,6 +50,8 @@ Public Class CounterTests
         Assert.That(f.ch_Jiki1_1_BonBon, [Is].EqualTo(1))
         Game.Tick(f, 25)
         Assert.That(f.ch_Jiki1_1_Active, [Is].EqualTo(0))
+        ' Meanwhile the frame shows the game-over pictures across the field.
+        Assert.That(Game.Frame(f).GetPixel(f.B270 \ 2, 200), [Is].EqualTo(CType(f.picOver1_1.Image, Bitmap).GetPixel(0, 0)))
         Dim x As Integer = f.ch_Jiki1_1_Px
         Game.Press(f, Keys.Right)
         Game.Tick(f, 3)
@@ -104,6 +106,9 @@ Public Class CounterTests
         Dim tip As Integer = f.ch_Teki1_1_E51_B_Laser1_1_Py + f.ch_Teki1_1_E51_B_Laser1_1_acnt
         Assert.That(f.ch_Jiki1_1_BonBon, [Is].EqualTo(1))
         Assert.That(tip, [Is].InRange(f.ch_Jiki1_1_Py + 10, f.ch_Jiki1_1_Py + 50))
+        ' It stops growing at the beam picture's height.
+        Game.Tick(f, 20)
+        Assert.That(f.ch_Teki1_1_E51_B_Laser1_1_acnt, [Is].EqualTo(f.picB_Laser1_1.Image.Height))
     End Sub
 
 End Class
