@@ -54,7 +54,8 @@ Partial Public Class Form1
             End If
             If (ti1_1 >= 0) And (ti1_1 <= 19) Then '//½_¶|ÌÐSWÆÚ®	
                 ' The cannon's Rt1_1 runs 1 to 60 and wraps: it turns over 1-15, fires over 16-30
-                ' (Timer1_Tick) and rests after. Rot1_1 is its frame: 1-5 turning, 6 firing, 0 at rest.
+                ' (Timer1_Tick) and rests after. Rot1_1 is its frame for DisplayImage: 1-5 while it
+                ' turns, 6 while it fires, 0 at rest.
                 If (ch_Teki1_1_Rt1_1(ti1_1) >= 0) And (ch_Teki1_1_Rt1_1(ti1_1) <= 60) Then ch_Teki1_1_Rt1_1(ti1_1) += 1
                 If (ch_Teki1_1_Rt1_1(ti1_1) >= 1) And (ch_Teki1_1_Rt1_1(ti1_1) <= 15) Then ch_Teki1_1_Rot1_1(ti1_1) = (ch_Teki1_1_Rt1_1(ti1_1) + 2) \ 3
                 If (ch_Teki1_1_Rt1_1(ti1_1) >= 16) And (ch_Teki1_1_Rt1_1(ti1_1) <= 30) Then ch_Teki1_1_Rot1_1(ti1_1) = 6

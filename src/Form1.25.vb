@@ -165,8 +165,9 @@ Partial Public Class Form1
 
         '自機
         If ch_Jiki1_1_Active = 1 And ch_Jiki1_1_BonBon = 0 Then
-            If m_Jiki_No = 2 Then shot = picJiki1_2 Else shot = picJiki1_1
-            DrawPic(g, shot, ch_Jiki1_1_Px, ch_Jiki1_1_Py, ch_Jiki1_1_Sx1_1, ch_Jiki1_1_Sx1_2, ch_Jiki1_1_Sy1_1, ch_Jiki1_1_Sy1_2, ch_Jiki1_1_BkfCnt1_1)
+            Dim jiki As PictureBox = picJiki1_1
+            If m_Jiki_No = 2 Then jiki = picJiki1_2
+            DrawPic(g, jiki, ch_Jiki1_1_Px, ch_Jiki1_1_Py, ch_Jiki1_1_Sx1_1, ch_Jiki1_1_Sx1_2, ch_Jiki1_1_Sy1_1, ch_Jiki1_1_Sy1_2, ch_Jiki1_1_BkfCnt1_1)
         End If
         If ch_Jiki1_1_Active = 1 And ch_Jiki1_1_BonBon = 1 Then
             DrawPic(g, Pic("picZayBon" & 1 + Math.Min(ch_Jiki1_1_BonBon_Cnt \ 5, 3)), ch_Jiki1_1_Px, ch_Jiki1_1_Py)
