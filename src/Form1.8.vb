@@ -18,10 +18,16 @@ Partial Public Class Form1
         If (ch_Jiki1_1_Active = 1) Then
 
             ' A hit (BonBon) plays the explosion for 20 ticks, then the ship goes out until
-            ' InitData1_1 brings it back at the next stage.
+            ' InitData1_1 brings it back at the next stage. Out, it is parked above the field, as
+            ' MoveTeki1_1 parks an enemy, where no pickup meets it and a shot put there is freed
+            ' at once; the Return skips the clamp below, which would pull it back to y = 240.
             If ch_Jiki1_1_BonBon = 1 Then
                 ch_Jiki1_1_BonBon_Cnt = ch_Jiki1_1_BonBon_Cnt + 1
-                If ch_Jiki1_1_BonBon_Cnt >= 20 Then ch_Jiki1_1_Active = 0
+                If ch_Jiki1_1_BonBon_Cnt >= 20 Then
+                    ch_Jiki1_1_Active = 0
+                    ch_Jiki1_1_Py = -1050 - 1500
+                    Return
+                End If
             End If
 
             If m_GameTime = 200 Then

@@ -56,6 +56,15 @@ Public Class CounterTests
         Game.Press(f, Keys.Right)
         Game.Tick(f, 3)
         Assert.That(f.ch_Jiki1_1_Px, [Is].EqualTo(x))
+        ' Nothing is picked up in its column: a coin falls through it and the score stays.
+        Dim score As Integer = f.m_Score
+        f.ch_CoinItem1_1_x(0, 0) = x
+        f.ch_CoinItem1_1_y(0, 0) = 0
+        f.ch_CoinItem1_1_dx(0, 0) = 0
+        f.ch_CoinItem1_1_dy(0, 0) = 10
+        f.ch_CoinItem1_1_Active(0, 0) = 1
+        Game.Tick(f, 60)
+        Assert.That(f.m_Score, [Is].EqualTo(score))
         f.m_GameTime = 2000
         Game.Tick(f)
         Assert.That(f.ch_Jiki1_1_Active, [Is].EqualTo(1))
