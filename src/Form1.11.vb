@@ -109,9 +109,9 @@ Partial Public Class Form1
                     ch_Teki1_1_E_Val1_1_0_x(i, j) += ch_Teki1_1_E_Val1_1_0_dx(i, j) * Math.Cos(Math.PI + ch_Teki1_1_E_Val1_1_0_dr(i, j))
                     ch_Teki1_1_E_Val1_1_0_y(i, j) += ch_Teki1_1_E_Val1_1_0_dy(i, j) * Math.Sin(Math.PI + ch_Teki1_1_E_Val1_1_0_dr(i, j))
                 End If
-                ' Only the last slot, 6, is tested, so the whole burst is cleared together.
-                If ch_Teki1_1_E_Val1_1_0_x(i, 6) <= 0 - 30 Or ch_Teki1_1_E_Val1_1_0_x(i, 6) >= B270 + 30 _
-                Or ch_Teki1_1_E_Val1_1_0_y(i, 6) <= 0 - 60 Or ch_Teki1_1_E_Val1_1_0_y(i, 6) >= B480 + 60 Then
+                ' Each shot is tested on its own, so it is cleared as soon as it leaves.
+                If ch_Teki1_1_E_Val1_1_0_x(i, j) <= 0 - 30 Or ch_Teki1_1_E_Val1_1_0_x(i, j) >= B270 + 30 _
+                Or ch_Teki1_1_E_Val1_1_0_y(i, j) <= 0 - 60 Or ch_Teki1_1_E_Val1_1_0_y(i, j) >= B480 + 60 Then
                     ch_Teki1_1_E_Val1_1_0_x(i, j) = 0 - 5550
                     ch_Teki1_1_E_Val1_1_0_y(i, j) = 0 - 5550
                     ch_Teki1_1_E_Val1_1_0_dx(i, j) = 0

@@ -98,9 +98,8 @@ Partial Public Class Form1
     End Sub
 
     Public Sub SetTeki1_1_E_Val1_36_1_1_1_0(ByVal Kazu0 As Integer)
-        ' The counter steps by 2 before the tests, so a value of 2n selects slot n, up to slot 36
-        ' at 72. Each call can place at most one bullet.
-        ch_Teki1_1_E_Val1_36_1_1_1_0_cnt(Kazu0) += 2
+        ' The counter steps by 2 after the tests, so a value of 2n selects slot n, from slot 0 at 0
+        ' up to slot 36 at 72. Each call can place at most one bullet.
 
         If ch_Teki1_1_E_Val1_36_1_1_1_0_cnt(Kazu0) = 0 Then PutTeki1_1_E_Val1_36_1_1_1_0(Kazu0, 0)
         If ch_Teki1_1_E_Val1_36_1_1_1_0_cnt(Kazu0) = 2 Then PutTeki1_1_E_Val1_36_1_1_1_0(Kazu0, 1)
@@ -139,8 +138,9 @@ Partial Public Class Form1
         If ch_Teki1_1_E_Val1_36_1_1_1_0_cnt(Kazu0) = 68 Then PutTeki1_1_E_Val1_36_1_1_1_0(Kazu0, 34)
         If ch_Teki1_1_E_Val1_36_1_1_1_0_cnt(Kazu0) = 70 Then PutTeki1_1_E_Val1_36_1_1_1_0(Kazu0, 35)
         If ch_Teki1_1_E_Val1_36_1_1_1_0_cnt(Kazu0) = 72 Then PutTeki1_1_E_Val1_36_1_1_1_0(Kazu0, 36)
-        ' Values from 74 to 270 place nothing. The wrap test comes after the slot checks, so the
-        ' call that reaches 272 places no bullet before the counter returns to zero.
+        ' Values from 74 to 270 place nothing. The step and the wrap test come after the slot
+        ' checks, so a count that steps to 272 returns to zero and the next call places slot 0.
+        ch_Teki1_1_E_Val1_36_1_1_1_0_cnt(Kazu0) += 2
         If ch_Teki1_1_E_Val1_36_1_1_1_0_cnt(Kazu0) >= 272 Then ch_Teki1_1_E_Val1_36_1_1_1_0_cnt(Kazu0) = 0
     End Sub
 
@@ -229,7 +229,6 @@ Partial Public Class Form1
     ''' counter.
     ''' </summary>
     Public Sub SetTeki1_1_E_Val1_36_1_1_1_1(ByVal Kazu0 As Integer)
-        ch_Teki1_1_E_Val1_36_1_1_1_1_cnt(Kazu0) += 2
 
         If ch_Teki1_1_E_Val1_36_1_1_1_1_cnt(Kazu0) = 0 Then PutTeki1_1_E_Val1_36_1_1_1_1(Kazu0, 0)
         If ch_Teki1_1_E_Val1_36_1_1_1_1_cnt(Kazu0) = 2 Then PutTeki1_1_E_Val1_36_1_1_1_1(Kazu0, 1)
@@ -268,6 +267,7 @@ Partial Public Class Form1
         If ch_Teki1_1_E_Val1_36_1_1_1_1_cnt(Kazu0) = 68 Then PutTeki1_1_E_Val1_36_1_1_1_1(Kazu0, 34)
         If ch_Teki1_1_E_Val1_36_1_1_1_1_cnt(Kazu0) = 70 Then PutTeki1_1_E_Val1_36_1_1_1_1(Kazu0, 35)
         If ch_Teki1_1_E_Val1_36_1_1_1_1_cnt(Kazu0) = 72 Then PutTeki1_1_E_Val1_36_1_1_1_1(Kazu0, 36)
+        ch_Teki1_1_E_Val1_36_1_1_1_1_cnt(Kazu0) += 2
         If ch_Teki1_1_E_Val1_36_1_1_1_1_cnt(Kazu0) >= 272 Then ch_Teki1_1_E_Val1_36_1_1_1_1_cnt(Kazu0) = 0
     End Sub
 

@@ -129,10 +129,9 @@ Partial Public Class Form1
     '総計数1-1〜総計数1-nのうちの攻撃パターン１-１のうちの攻撃要素１－１－１－０のうちの攻撃方向１－０＝STAY36方向の方向弾のカウンタからの呼び出し
     Sub SetTeki1_1_E_Val1_S1_36_1_1_1_0(ByVal Kazu0 As Integer)
 
-        ' The counter steps by 2 before any test, so from 0 the first value tested is 2. Put may
+        ' The counter steps by 2 after the tests, so from 0 the first value tested is 0. Put may
         ' reset the counter to 0 during this call, but the test for 0 comes first, so at most one
         ' slot launches per call.
-        ch_Teki1_1_E_Val1_S1_36_1_1_1_0_cnt(Kazu0) = ch_Teki1_1_E_Val1_S1_36_1_1_1_0_cnt(Kazu0) + 2
         If ch_Teki1_1_E_Val1_S1_36_1_1_1_0_cnt(Kazu0) = 0 Then
             Call PutTeki1_1_E_Val1_S1_36_1_1_1_0(Kazu0, 0)
         End If
@@ -247,6 +246,7 @@ Partial Public Class Form1
 
         ' This is reached only when the counter climbs past 72 with no launch. With every slot in
         ' flight, a climb from 0 to 272 takes 136 calls, and then it starts over.
+        ch_Teki1_1_E_Val1_S1_36_1_1_1_0_cnt(Kazu0) = ch_Teki1_1_E_Val1_S1_36_1_1_1_0_cnt(Kazu0) + 2
         If ch_Teki1_1_E_Val1_S1_36_1_1_1_0_cnt(Kazu0) >= 272 Then
             ch_Teki1_1_E_Val1_S1_36_1_1_1_0_cnt(Kazu0) = 0
         End If
@@ -349,7 +349,6 @@ Partial Public Class Form1
 
         ' This uses the same counter scheme as the _0 routine: at most one launch per call, and
         ' each launch restarts the count from 0.
-        ch_Teki1_1_E_Val1_S1_36_1_1_1_1_cnt(Kazu0) = ch_Teki1_1_E_Val1_S1_36_1_1_1_1_cnt(Kazu0) + 2
         If ch_Teki1_1_E_Val1_S1_36_1_1_1_1_cnt(Kazu0) = 0 Then
             Call PutTeki1_1_E_Val1_S1_36_1_1_1_1(Kazu0, 0)
         End If
@@ -462,6 +461,7 @@ Partial Public Class Form1
             Call PutTeki1_1_E_Val1_S1_36_1_1_1_1(Kazu0, 36)
         End If
 
+        ch_Teki1_1_E_Val1_S1_36_1_1_1_1_cnt(Kazu0) = ch_Teki1_1_E_Val1_S1_36_1_1_1_1_cnt(Kazu0) + 2
         If ch_Teki1_1_E_Val1_S1_36_1_1_1_1_cnt(Kazu0) >= 272 Then
             ch_Teki1_1_E_Val1_S1_36_1_1_1_1_cnt(Kazu0) = 0
         End If

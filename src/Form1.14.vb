@@ -112,7 +112,6 @@ Partial Public Class Form1
     ''' requests slot k.
     ''' </summary>
     Public Sub SetTeki1_1_E_Val1_S1_36r_1_1_1_0(ByVal Kazu0 As Integer)
-        ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_cnt(Kazu0) = ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_cnt(Kazu0) + 2
         If (ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_cnt(Kazu0) = 0) Then
             PutTeki1_1_E_Val1_S1_36r_1_1_1_0(Kazu0, 0)
         End If
@@ -210,7 +209,7 @@ Partial Public Class Form1
             PutTeki1_1_E_Val1_S1_36r_1_1_1_0(Kazu0, 31)
         End If
         If (ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_cnt(Kazu0) = 64) Then
-            PutTeki1_1_E_Val1_S1_36r_1_1_1_0(Kazu0, 33)
+            PutTeki1_1_E_Val1_S1_36r_1_1_1_0(Kazu0, 32)
         End If
         If (ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_cnt(Kazu0) = 66) Then
             PutTeki1_1_E_Val1_S1_36r_1_1_1_0(Kazu0, 33)
@@ -226,6 +225,7 @@ Partial Public Class Form1
         End If
         ' When nothing is placed, cnt runs up to 272 and then returns to 0. From 0 that takes 136
         ' calls, after which the sequence of slot requests begins again.
+        ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_cnt(Kazu0) = ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_cnt(Kazu0) + 2
         If (ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_cnt(Kazu0) >= 272) Then
             ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_cnt(Kazu0) = 0
         End If
@@ -320,7 +320,6 @@ Partial Public Class Form1
     ''' the two volleys for one enemy are timed independently.
     ''' </summary>
     Public Sub SetTeki1_1_E_Val1_S1_36r_1_1_1_1(ByVal Kazu0 As Integer)
-        ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_cnt(Kazu0) = ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_cnt(Kazu0) + 2
         If (ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_cnt(Kazu0) = 0) Then
             PutTeki1_1_E_Val1_S1_36r_1_1_1_1(Kazu0, 0)
         End If
@@ -418,7 +417,7 @@ Partial Public Class Form1
             PutTeki1_1_E_Val1_S1_36r_1_1_1_1(Kazu0, 31)
         End If
         If (ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_cnt(Kazu0) = 64) Then
-            PutTeki1_1_E_Val1_S1_36r_1_1_1_1(Kazu0, 33)
+            PutTeki1_1_E_Val1_S1_36r_1_1_1_1(Kazu0, 32)
         End If
         If (ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_cnt(Kazu0) = 66) Then
             PutTeki1_1_E_Val1_S1_36r_1_1_1_1(Kazu0, 33)
@@ -433,6 +432,7 @@ Partial Public Class Form1
             PutTeki1_1_E_Val1_S1_36r_1_1_1_1(Kazu0, 36)
         End If
         ' With no placement in between, the counter wraps from 272 to 0 after 136 calls.
+        ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_cnt(Kazu0) = ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_cnt(Kazu0) + 2
         If (ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_cnt(Kazu0) >= 272) Then
             ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_cnt(Kazu0) = 0
         End If

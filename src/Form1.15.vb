@@ -124,10 +124,9 @@ Partial Public Class Form1
                     ch_Teki1_1_E_Val1_6_1_1_x(ih, ic) = ch_Teki1_1_E_Val1_6_1_1_x(ih, ic) + CInt(ch_Teki1_1_E_Val1_6_1_1_dx(ih, ic) * Math.Cos(0 + ch_Teki1_1_E_Val1_6_1_1_dr(ih, ic)))
                     ch_Teki1_1_E_Val1_6_1_1_y(ih, ic) = ch_Teki1_1_E_Val1_6_1_1_y(ih, ic) + CInt(ch_Teki1_1_E_Val1_6_1_1_dy(ih, ic) * Math.Sin(0 + ch_Teki1_1_E_Val1_6_1_1_dr(ih, ic)))
                 End If
-                ' The limits are read from slot 6, not slot ic, so once slot 6 is past a limit
-                ' every slot of that enemy is reset in the same pass, active or not. The parked
-                ' value -5550 itself meets x <= -100.
-                If (ch_Teki1_1_E_Val1_6_1_1_x(ih, 6) <= -100 Or ch_Teki1_1_E_Val1_6_1_1_x(ih, 6) >= B270 + 40 Or ch_Teki1_1_E_Val1_6_1_1_y(ih, 6) <= -60 Or ch_Teki1_1_E_Val1_6_1_1_y(ih, 6) >= B480 + 60) Then
+                ' Each slot is tested on its own limits. A parked slot at -5550 meets x <= -100
+                ' and is simply parked again.
+                If (ch_Teki1_1_E_Val1_6_1_1_x(ih, ic) <= -100 Or ch_Teki1_1_E_Val1_6_1_1_x(ih, ic) >= B270 + 40 Or ch_Teki1_1_E_Val1_6_1_1_y(ih, ic) <= -60 Or ch_Teki1_1_E_Val1_6_1_1_y(ih, ic) >= B480 + 60) Then
                     'アクティブ初期化
                     ch_Teki1_1_E_Val1_6_1_1_x(ih, ic) = -5550
                     ch_Teki1_1_E_Val1_6_1_1_y(ih, ic) = -5550
@@ -205,8 +204,8 @@ Partial Public Class Form1
                     ch_Teki1_1_E_Val1_6_1_2_x(ih, ic) = ch_Teki1_1_E_Val1_6_1_2_x(ih, ic) + CInt(ch_Teki1_1_E_Val1_6_1_2_dx(ih, ic) * Math.Cos(0 + ch_Teki1_1_E_Val1_6_1_2_dr(ih, ic)))
                     ch_Teki1_1_E_Val1_6_1_2_y(ih, ic) = ch_Teki1_1_E_Val1_6_1_2_y(ih, ic) + CInt(ch_Teki1_1_E_Val1_6_1_2_dy(ih, ic) * Math.Sin(0 + ch_Teki1_1_E_Val1_6_1_2_dr(ih, ic)))
                 End If
-                ' As in 6_1_1, slot 6 decides the reset for every slot of the enemy.
-                If (ch_Teki1_1_E_Val1_6_1_2_x(ih, 6) <= -100 Or ch_Teki1_1_E_Val1_6_1_2_x(ih, 6) >= B270 + 40 Or ch_Teki1_1_E_Val1_6_1_2_y(ih, 6) <= -60 Or ch_Teki1_1_E_Val1_6_1_2_y(ih, 6) >= B480 + 60) Then
+                ' As in 6_1_1, each slot is tested on its own limits.
+                If (ch_Teki1_1_E_Val1_6_1_2_x(ih, ic) <= -100 Or ch_Teki1_1_E_Val1_6_1_2_x(ih, ic) >= B270 + 40 Or ch_Teki1_1_E_Val1_6_1_2_y(ih, ic) <= -60 Or ch_Teki1_1_E_Val1_6_1_2_y(ih, ic) >= B480 + 60) Then
                     'アクティブ初期化
                     ch_Teki1_1_E_Val1_6_1_2_x(ih, ic) = -5550
                     ch_Teki1_1_E_Val1_6_1_2_y(ih, ic) = -5550
@@ -284,8 +283,8 @@ Partial Public Class Form1
                     ch_Teki1_1_E_Val1_6_1_3_x(ih, ic) = ch_Teki1_1_E_Val1_6_1_3_x(ih, ic) + CInt(ch_Teki1_1_E_Val1_6_1_3_dx(ih, ic) * Math.Cos(0 + ch_Teki1_1_E_Val1_6_1_3_dr(ih, ic)))
                     ch_Teki1_1_E_Val1_6_1_3_y(ih, ic) = ch_Teki1_1_E_Val1_6_1_3_y(ih, ic) + CInt(ch_Teki1_1_E_Val1_6_1_3_dy(ih, ic) * Math.Sin(0 + ch_Teki1_1_E_Val1_6_1_3_dr(ih, ic)))
                 End If
-                ' As in 6_1_1, slot 6 decides the reset for every slot of the enemy.
-                If (ch_Teki1_1_E_Val1_6_1_3_x(ih, 6) <= -100 Or ch_Teki1_1_E_Val1_6_1_3_x(ih, 6) >= B270 + 40 Or ch_Teki1_1_E_Val1_6_1_3_y(ih, 6) <= -60 Or ch_Teki1_1_E_Val1_6_1_3_y(ih, 6) >= B480 + 60) Then
+                ' As in 6_1_1, each slot is tested on its own limits.
+                If (ch_Teki1_1_E_Val1_6_1_3_x(ih, ic) <= -100 Or ch_Teki1_1_E_Val1_6_1_3_x(ih, ic) >= B270 + 40 Or ch_Teki1_1_E_Val1_6_1_3_y(ih, ic) <= -60 Or ch_Teki1_1_E_Val1_6_1_3_y(ih, ic) >= B480 + 60) Then
                     'アクティブ初期化
                     ch_Teki1_1_E_Val1_6_1_3_x(ih, ic) = -5550
                     ch_Teki1_1_E_Val1_6_1_3_y(ih, ic) = -5550
@@ -362,8 +361,8 @@ Partial Public Class Form1
                     ch_Teki1_1_E_Val1_6_1_4_x(ih, ic) = ch_Teki1_1_E_Val1_6_1_4_x(ih, ic) + CInt(ch_Teki1_1_E_Val1_6_1_4_dx(ih, ic) * Math.Cos(0 + ch_Teki1_1_E_Val1_6_1_4_dr(ih, ic)))
                     ch_Teki1_1_E_Val1_6_1_4_y(ih, ic) = ch_Teki1_1_E_Val1_6_1_4_y(ih, ic) + CInt(ch_Teki1_1_E_Val1_6_1_4_dy(ih, ic) * Math.Sin(0 + ch_Teki1_1_E_Val1_6_1_4_dr(ih, ic)))
                 End If
-                ' As in 6_1_1, slot 6 decides the reset for every slot of the enemy.
-                If (ch_Teki1_1_E_Val1_6_1_4_x(ih, 6) <= -100 Or ch_Teki1_1_E_Val1_6_1_4_x(ih, 6) >= B270 + 40 Or ch_Teki1_1_E_Val1_6_1_4_y(ih, 6) <= -60 Or ch_Teki1_1_E_Val1_6_1_4_y(ih, 6) >= B480 + 60) Then
+                ' As in 6_1_1, each slot is tested on its own limits.
+                If (ch_Teki1_1_E_Val1_6_1_4_x(ih, ic) <= -100 Or ch_Teki1_1_E_Val1_6_1_4_x(ih, ic) >= B270 + 40 Or ch_Teki1_1_E_Val1_6_1_4_y(ih, ic) <= -60 Or ch_Teki1_1_E_Val1_6_1_4_y(ih, ic) >= B480 + 60) Then
                     'アクティブ初期化
                     ch_Teki1_1_E_Val1_6_1_4_x(ih, ic) = -5550
                     ch_Teki1_1_E_Val1_6_1_4_y(ih, ic) = -5550

@@ -21,10 +21,8 @@ Partial Public Class Form1
                     ch_Teki1_1_E_Val1_6_2_1_x(i, j) = ch_Teki1_1_E_Val1_6_2_1_x(i, j) + ch_Teki1_1_E_Val1_6_2_1_dx(i, j) * Math.Cos(GameCnt * 0 + ch_Teki1_1_E_Val1_6_2_1_dr(i, j))
                     ch_Teki1_1_E_Val1_6_2_1_y(i, j) = ch_Teki1_1_E_Val1_6_2_1_y(i, j) + ch_Teki1_1_E_Val1_6_2_1_dy(i, j) * Math.Sin(GameCnt * 0 + ch_Teki1_1_E_Val1_6_2_1_dr(i, j))
                 End If
-                ' The edge test reads slot 6, not slot j. The whole row of seven is parked
-                ' together once bullet 6 leaves, and earlier bullets keep flying past the edge
-                ' until then.
-                If ch_Teki1_1_E_Val1_6_2_1_x(i, 6) <= -100 Or ch_Teki1_1_E_Val1_6_2_1_x(i, 6) >= B270 + 40 Or ch_Teki1_1_E_Val1_6_2_1_y(i, 6) <= -60 Or ch_Teki1_1_E_Val1_6_2_1_y(i, 6) >= B480 + 60 Then
+                ' The edge test reads slot j, so each bullet is parked as soon as it leaves.
+                If ch_Teki1_1_E_Val1_6_2_1_x(i, j) <= -100 Or ch_Teki1_1_E_Val1_6_2_1_x(i, j) >= B270 + 40 Or ch_Teki1_1_E_Val1_6_2_1_y(i, j) <= -60 Or ch_Teki1_1_E_Val1_6_2_1_y(i, j) >= B480 + 60 Then
                     ch_Teki1_1_E_Val1_6_2_1_x(i, j) = -5550
                     ch_Teki1_1_E_Val1_6_2_1_y(i, j) = -5550
                     ch_Teki1_1_E_Val1_6_2_1_dx(i, j) = 0
@@ -116,7 +114,7 @@ Partial Public Class Form1
                     ch_Teki1_1_E_Val1_6_2_2_x(i, j) = ch_Teki1_1_E_Val1_6_2_2_x(i, j) + ch_Teki1_1_E_Val1_6_2_2_dx(i, j) * Math.Cos(GameCnt * 0 + ch_Teki1_1_E_Val1_6_2_2_dr(i, j))
                     ch_Teki1_1_E_Val1_6_2_2_y(i, j) = ch_Teki1_1_E_Val1_6_2_2_y(i, j) + ch_Teki1_1_E_Val1_6_2_2_dy(i, j) * Math.Sin(GameCnt * 0 + ch_Teki1_1_E_Val1_6_2_2_dr(i, j))
                 End If
-                If ch_Teki1_1_E_Val1_6_2_2_x(i, 6) <= -100 Or ch_Teki1_1_E_Val1_6_2_2_x(i, 6) >= B270 + 40 Or ch_Teki1_1_E_Val1_6_2_2_y(i, 6) <= -60 Or ch_Teki1_1_E_Val1_6_2_2_y(i, 6) >= B480 + 60 Then
+                If ch_Teki1_1_E_Val1_6_2_2_x(i, j) <= -100 Or ch_Teki1_1_E_Val1_6_2_2_x(i, j) >= B270 + 40 Or ch_Teki1_1_E_Val1_6_2_2_y(i, j) <= -60 Or ch_Teki1_1_E_Val1_6_2_2_y(i, j) >= B480 + 60 Then
                     ch_Teki1_1_E_Val1_6_2_2_x(i, j) = -5550
                     ch_Teki1_1_E_Val1_6_2_2_y(i, j) = -5550
                     ch_Teki1_1_E_Val1_6_2_2_dx(i, j) = 0
@@ -195,7 +193,7 @@ Partial Public Class Form1
                     ch_Teki1_1_E_Val1_6_2_3_x(i, j) = ch_Teki1_1_E_Val1_6_2_3_x(i, j) + ch_Teki1_1_E_Val1_6_2_3_dx(i, j) * Math.Cos(GameCnt * 0 + ch_Teki1_1_E_Val1_6_2_3_dr(i, j))
                     ch_Teki1_1_E_Val1_6_2_3_y(i, j) = ch_Teki1_1_E_Val1_6_2_3_y(i, j) + ch_Teki1_1_E_Val1_6_2_3_dy(i, j) * Math.Sin(GameCnt * 0 + ch_Teki1_1_E_Val1_6_2_3_dr(i, j))
                 End If
-                If ch_Teki1_1_E_Val1_6_2_3_x(i, 6) <= -100 Or ch_Teki1_1_E_Val1_6_2_3_x(i, 6) >= B270 + 40 Or ch_Teki1_1_E_Val1_6_2_3_y(i, 6) <= -60 Or ch_Teki1_1_E_Val1_6_2_3_y(i, 6) >= B480 + 60 Then
+                If ch_Teki1_1_E_Val1_6_2_3_x(i, j) <= -100 Or ch_Teki1_1_E_Val1_6_2_3_x(i, j) >= B270 + 40 Or ch_Teki1_1_E_Val1_6_2_3_y(i, j) <= -60 Or ch_Teki1_1_E_Val1_6_2_3_y(i, j) >= B480 + 60 Then
                     ch_Teki1_1_E_Val1_6_2_3_x(i, j) = -5550
                     ch_Teki1_1_E_Val1_6_2_3_y(i, j) = -5550
                     ch_Teki1_1_E_Val1_6_2_3_dx(i, j) = 0
@@ -272,7 +270,7 @@ Partial Public Class Form1
                     ch_Teki1_1_E_Val1_6_2_4_x(i, j) = ch_Teki1_1_E_Val1_6_2_4_x(i, j) + ch_Teki1_1_E_Val1_6_2_4_dx(i, j) * Math.Cos(GameCnt * 0 + ch_Teki1_1_E_Val1_6_2_4_dr(i, j))
                     ch_Teki1_1_E_Val1_6_2_4_y(i, j) = ch_Teki1_1_E_Val1_6_2_4_y(i, j) + ch_Teki1_1_E_Val1_6_2_4_dy(i, j) * Math.Sin(GameCnt * 0 + ch_Teki1_1_E_Val1_6_2_4_dr(i, j))
                 End If
-                If ch_Teki1_1_E_Val1_6_2_4_x(i, 6) <= -100 Or ch_Teki1_1_E_Val1_6_2_4_x(i, 6) >= B270 + 40 Or ch_Teki1_1_E_Val1_6_2_4_y(i, 6) <= -60 Or ch_Teki1_1_E_Val1_6_2_4_y(i, 6) >= B480 + 60 Then
+                If ch_Teki1_1_E_Val1_6_2_4_x(i, j) <= -100 Or ch_Teki1_1_E_Val1_6_2_4_x(i, j) >= B270 + 40 Or ch_Teki1_1_E_Val1_6_2_4_y(i, j) <= -60 Or ch_Teki1_1_E_Val1_6_2_4_y(i, j) >= B480 + 60 Then
                     ch_Teki1_1_E_Val1_6_2_4_x(i, j) = -5550
                     ch_Teki1_1_E_Val1_6_2_4_y(i, j) = -5550
                     ch_Teki1_1_E_Val1_6_2_4_dx(i, j) = 0
@@ -312,12 +310,11 @@ Partial Public Class Form1
 		
 	End Sub
 	''' <summary>
-	''' Since cnt is raised before the checks, slots 1 to 36 fire every second call at counts 2 to
+	''' Since cnt is raised after the checks, slots 0 to 36 fire every second call at counts 0 to
 	''' 72. A slot still active at its count is skipped for that cycle.
 	''' </summary>
 	Public Sub SetTeki1_1Val36_1_1_1(ByVal Kazu0 As Integer)
 		
-		ch_Teki1_1_Val36_1_1_1_cnt(Kazu0) = ch_Teki1_1_Val36_1_1_1_cnt(Kazu0) + 1
 		If ch_Teki1_1_Val36_1_1_1_cnt(Kazu0) = 0 Then
 			PutTeki1_1Val36_1_1_1(Kazu0, 0)
 		End If
@@ -437,8 +434,9 @@ Partial Public Class Form1
 		End If
 		
 		' This runs after the cnt = 72 check, so slot 36 is fired before the counter wraps. The
-		' cycle is 72 calls long.
-		If ch_Teki1_1_Val36_1_1_1_cnt(Kazu0) >= 72 Then
+		' cycle is 73 calls long.
+		ch_Teki1_1_Val36_1_1_1_cnt(Kazu0) = ch_Teki1_1_Val36_1_1_1_cnt(Kazu0) + 1
+		If ch_Teki1_1_Val36_1_1_1_cnt(Kazu0) > 72 Then
 			ch_Teki1_1_Val36_1_1_1_cnt(Kazu0) = 0
 		End If
 	End Sub

@@ -38,15 +38,11 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Call once per frame for each enemy. The counter is raised before the checks, so launches
-    ''' happen at counts 2, 4 and so on up to 72. That gives balls 1 to 36 in order, one every two
+    ''' Call once per frame for each enemy. The counter is raised after the checks, so launches
+    ''' happen at counts 0, 2 and so on up to 72. That gives balls 0 to 36 in order, one every two
     ''' calls, and the ring then starts over.
     ''' </summary>
     Public Sub SetTeki1_1Val36_1_1_2(ByVal Kazu0 As Integer)
-
-        '毎回１ずつ増えていく
-        ch_Teki1_1_Val36_1_1_2_cnt(Kazu0) = ch_Teki1_1_Val36_1_1_2_cnt(Kazu0) + 1
-
 
         '敵キャラを指定の場所へ移動させる
         If ch_Teki1_1_Val36_1_1_2_cnt(Kazu0) = 0 Then PutTeki1_1Val36_1_1_2(Kazu0, 0)
@@ -90,7 +86,9 @@ Partial Public Class Form1
         If ch_Teki1_1_Val36_1_1_2_cnt(Kazu0) = 72 Then PutTeki1_1Val36_1_1_2(Kazu0, 36)
         ' The reset comes after the checks, so ball 36 is still launched on the call that reaches
         ' 72.
-        If ch_Teki1_1_Val36_1_1_2_cnt(Kazu0) >= 72 Then ch_Teki1_1_Val36_1_1_2_cnt(Kazu0) = 0
+        '毎回１ずつ増えていく
+        ch_Teki1_1_Val36_1_1_2_cnt(Kazu0) = ch_Teki1_1_Val36_1_1_2_cnt(Kazu0) + 1
+        If ch_Teki1_1_Val36_1_1_2_cnt(Kazu0) > 72 Then ch_Teki1_1_Val36_1_1_2_cnt(Kazu0) = 0
 
     End Sub
 
@@ -200,10 +198,6 @@ Partial Public Class Form1
     ''' </summary>
     Public Sub SetTeki1_1Val36_1_1_3(ByVal Kazu0 As Integer)
 
-        '毎回１ずつ増えていく
-        ch_Teki1_1_Val36_1_1_3_cnt(Kazu0) = ch_Teki1_1_Val36_1_1_3_cnt(Kazu0) + 1
-
-
         '敵キャラを指定の場所へ移動させる
         If ch_Teki1_1_Val36_1_1_3_cnt(Kazu0) = 0 Then PutTeki1_1Val36_1_1_3(Kazu0, 0)
         If ch_Teki1_1_Val36_1_1_3_cnt(Kazu0) = 2 Then PutTeki1_1Val36_1_1_3(Kazu0, 1)
@@ -242,7 +236,9 @@ Partial Public Class Form1
         If ch_Teki1_1_Val36_1_1_3_cnt(Kazu0) = 68 Then PutTeki1_1Val36_1_1_3(Kazu0, 34)
         If ch_Teki1_1_Val36_1_1_3_cnt(Kazu0) = 70 Then PutTeki1_1Val36_1_1_3(Kazu0, 35)
         If ch_Teki1_1_Val36_1_1_3_cnt(Kazu0) = 72 Then PutTeki1_1Val36_1_1_3(Kazu0, 36)
-        If ch_Teki1_1_Val36_1_1_3_cnt(Kazu0) >= 72 Then ch_Teki1_1_Val36_1_1_3_cnt(Kazu0) = 0
+        '毎回１ずつ増えていく
+        ch_Teki1_1_Val36_1_1_3_cnt(Kazu0) = ch_Teki1_1_Val36_1_1_3_cnt(Kazu0) + 1
+        If ch_Teki1_1_Val36_1_1_3_cnt(Kazu0) > 72 Then ch_Teki1_1_Val36_1_1_3_cnt(Kazu0) = 0
 
     End Sub
 

@@ -23,16 +23,16 @@ Partial Public Class Form1
     Sub SetTeki1_1Val36_1_1_4(ByVal Kazu0 As Integer)
 
         ''(P,x,x)
-        ch_Teki1_1_Val36_1_1_4_cnt(Kazu0) = ch_Teki1_1_Val36_1_1_4_cnt(Kazu0) + 1
-        ' The counter is tested after it is incremented, so this branch fires only if the counter
-        ' was -1 on entry. After the reset below, counting resumes at 1.
+        ' The counter is incremented after the tests, so this branch fires on the first call and
+        ' again after each reset below.
         If ch_Teki1_1_Val36_1_1_4_cnt(Kazu0) = 0 Then
             Call PutTeki1_1Val36_1_1_4(Kazu0, 0)
 
         End If
 
-        ' Each even count from 2 to 72 launches bullet count/2, so one ring of 36 bullets builds
-        ' over 72 calls, one new bullet every second call, each 10 degrees further round.
+        ' Each even count from 2 to 72 launches bullet count/2, so with bullet 0 one ring of 37
+        ' bullets builds over 73 calls, one new bullet every second call, each 10 degrees further
+        ' round.
         If ch_Teki1_1_Val36_1_1_4_cnt(Kazu0) = 2 Then
             Call PutTeki1_1Val36_1_1_4(Kazu0, 1)
 
@@ -197,9 +197,10 @@ Partial Public Class Form1
 
         End If
 
-        ' The reset comes after the launch checks, so bullet 36 still fires on count 72 before the
-        ' counter wraps. Any count above 72 also wraps to 0, and the next call then sees 1.
-        If ch_Teki1_1_Val36_1_1_4_cnt(Kazu0) >= 72 Then
+        ' The step and the reset come after the launch checks, so bullet 36 still fires on count 72
+        ' before the counter wraps. Any count above 72 wraps to 0, and the next call then sees 0.
+        ch_Teki1_1_Val36_1_1_4_cnt(Kazu0) = ch_Teki1_1_Val36_1_1_4_cnt(Kazu0) + 1
+        If ch_Teki1_1_Val36_1_1_4_cnt(Kazu0) > 72 Then
             ch_Teki1_1_Val36_1_1_4_cnt(Kazu0) = 0
         End If
 
@@ -312,12 +313,11 @@ Partial Public Class Form1
 
 
     ''' <summary>
-    ''' Same schedule as SetTeki1_1Val36_1_1_4: bullet count/2 launches on each even count from 2 to
+    ''' Same schedule as SetTeki1_1Val36_1_1_4: bullet count/2 launches on each even count from 0 to
     ''' 72, then the counter wraps.
     ''' </summary>
     Sub SetTeki1_1Val36_1_2_1(ByVal Kazu0 As Integer)
 
-        ch_Teki1_1_Val36_1_2_1_cnt(Kazu0) = ch_Teki1_1_Val36_1_2_1_cnt(Kazu0) + 1
         If ch_Teki1_1_Val36_1_2_1_cnt(Kazu0) = 0 Then
             Call PutTeki1_1Val36_1_2_1(Kazu0, 0)
 
@@ -507,7 +507,8 @@ Partial Public Class Form1
         End If
 
 
-        If ch_Teki1_1_Val36_1_2_1_cnt(Kazu0) >= 72 Then
+        ch_Teki1_1_Val36_1_2_1_cnt(Kazu0) = ch_Teki1_1_Val36_1_2_1_cnt(Kazu0) + 1
+        If ch_Teki1_1_Val36_1_2_1_cnt(Kazu0) > 72 Then
             ch_Teki1_1_Val36_1_2_1_cnt(Kazu0) = 0
         End If
 
@@ -607,11 +608,10 @@ Partial Public Class Form1
 
 
     ''' <summary>
-    ''' Same 72-call schedule as the other two patterns, and it uses its own per-enemy counter.
+    ''' Same 73-call schedule as the other two patterns, and it uses its own per-enemy counter.
     ''' </summary>
     Sub SetTeki1_1Val36_1_2_2(ByVal Kazu0 As Integer)
 
-        ch_Teki1_1_Val36_1_2_2_cnt(Kazu0) = ch_Teki1_1_Val36_1_2_2_cnt(Kazu0) + 1
         If ch_Teki1_1_Val36_1_2_2_cnt(Kazu0) = 0 Then
             Call PutTeki1_1Val36_1_2_2(Kazu0, 0)
 
@@ -801,7 +801,8 @@ Partial Public Class Form1
         End If
 
         ' The wrap must stay after the launch checks so that bullet 36 fires on count 72.
-        If ch_Teki1_1_Val36_1_2_2_cnt(Kazu0) >= 72 Then
+        ch_Teki1_1_Val36_1_2_2_cnt(Kazu0) = ch_Teki1_1_Val36_1_2_2_cnt(Kazu0) + 1
+        If ch_Teki1_1_Val36_1_2_2_cnt(Kazu0) > 72 Then
             ch_Teki1_1_Val36_1_2_2_cnt(Kazu0) = 0
         End If
 

@@ -107,9 +107,8 @@ Partial Public Class Form1
     End Sub
 
     Sub SetTeki1_1Val36_1_2_3(ByVal Kazu0 As Integer)
-        ' The counter is raised before the checks. Slot k goes out when the count reaches 2k; for
+        ' The counter is raised after the checks. Slot k goes out when the count is 2k; for
         ' example, count 10 places slot 5. So one bullet leaves every two calls.
-        ch_Teki1_1_Val36_1_2_3_cnt(Kazu0) = ch_Teki1_1_Val36_1_2_3_cnt(Kazu0) + 1
         If ch_Teki1_1_Val36_1_2_3_cnt(Kazu0) = 0 Then PutTeki1_1Val36_1_2_3(Kazu0, 0)
         If ch_Teki1_1_Val36_1_2_3_cnt(Kazu0) = 2 Then PutTeki1_1Val36_1_2_3(Kazu0, 1)
         If ch_Teki1_1_Val36_1_2_3_cnt(Kazu0) = 4 Then PutTeki1_1Val36_1_2_3(Kazu0, 2)
@@ -147,9 +146,10 @@ Partial Public Class Form1
         If ch_Teki1_1_Val36_1_2_3_cnt(Kazu0) = 68 Then PutTeki1_1Val36_1_2_3(Kazu0, 34)
         If ch_Teki1_1_Val36_1_2_3_cnt(Kazu0) = 70 Then PutTeki1_1Val36_1_2_3(Kazu0, 35)
         If ch_Teki1_1_Val36_1_2_3_cnt(Kazu0) = 72 Then PutTeki1_1Val36_1_2_3(Kazu0, 36)
-        ' At 72, slot 36 is placed first and then the counter returns to 0, so each cycle lasts 72
+        ' At 72, slot 36 is placed first and then the counter returns to 0, so each cycle lasts 73
         ' calls.
-        If ch_Teki1_1_Val36_1_2_3_cnt(Kazu0) >= 72 Then ch_Teki1_1_Val36_1_2_3_cnt(Kazu0) = 0
+        ch_Teki1_1_Val36_1_2_3_cnt(Kazu0) = ch_Teki1_1_Val36_1_2_3_cnt(Kazu0) + 1
+        If ch_Teki1_1_Val36_1_2_3_cnt(Kazu0) > 72 Then ch_Teki1_1_Val36_1_2_3_cnt(Kazu0) = 0
     End Sub
 
     Sub MoveTeki1_1Val36_1_2_3()
@@ -228,11 +228,10 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' This follows the same timing as SetTeki1_1Val36_1_2_3: one slot every two calls and 72 calls
+    ''' This follows the same timing as SetTeki1_1Val36_1_2_3: one slot every two calls and 73 calls
     ''' per cycle.
     ''' </summary>
     Sub SetTeki1_1Val36_1_2_4(ByVal Kazu0 As Integer)
-        ch_Teki1_1_Val36_1_2_4_cnt(Kazu0) = ch_Teki1_1_Val36_1_2_4_cnt(Kazu0) + 1
         If ch_Teki1_1_Val36_1_2_4_cnt(Kazu0) = 0 Then PutTeki1_1Val36_1_2_4(Kazu0, 0)
         If ch_Teki1_1_Val36_1_2_4_cnt(Kazu0) = 2 Then PutTeki1_1Val36_1_2_4(Kazu0, 1)
         If ch_Teki1_1_Val36_1_2_4_cnt(Kazu0) = 4 Then PutTeki1_1Val36_1_2_4(Kazu0, 2)
@@ -270,7 +269,8 @@ Partial Public Class Form1
         If ch_Teki1_1_Val36_1_2_4_cnt(Kazu0) = 68 Then PutTeki1_1Val36_1_2_4(Kazu0, 34)
         If ch_Teki1_1_Val36_1_2_4_cnt(Kazu0) = 70 Then PutTeki1_1Val36_1_2_4(Kazu0, 35)
         If ch_Teki1_1_Val36_1_2_4_cnt(Kazu0) = 72 Then PutTeki1_1Val36_1_2_4(Kazu0, 36)
-        If ch_Teki1_1_Val36_1_2_4_cnt(Kazu0) >= 72 Then ch_Teki1_1_Val36_1_2_4_cnt(Kazu0) = 0
+        ch_Teki1_1_Val36_1_2_4_cnt(Kazu0) = ch_Teki1_1_Val36_1_2_4_cnt(Kazu0) + 1
+        If ch_Teki1_1_Val36_1_2_4_cnt(Kazu0) > 72 Then ch_Teki1_1_Val36_1_2_4_cnt(Kazu0) = 0
     End Sub
 
     Sub MoveTeki1_1Val36_1_2_4()

@@ -311,7 +311,7 @@ Partial Public Class Form1
         End If
 
         If (m_GameTime >= 1370 And m_GameTime <= 1570) Then
-            If (ch_Teki1_1_BonBon(30) = 0) Then
+            If (ch_Teki1_1_BonBon(31) = 0) Then
                 ch_Teki1_1_Px(31) = ch_Teki1_1_Px(31) + 4
             Else
                 ch_Teki1_1_Px(31) = ch_Teki1_1_Px(31) - 0
@@ -537,7 +537,7 @@ Partial Public Class Form1
         End If
 
         If (m_GameTime >= 3370 And m_GameTime <= 3570) Then
-            If (ch_Teki1_1_BonBon(30) = 0) Then
+            If (ch_Teki1_1_BonBon(31) = 0) Then
                 ch_Teki1_1_Px(31) = ch_Teki1_1_Px(31) + 4
             Else
                 ch_Teki1_1_Px(31) = ch_Teki1_1_Px(31) - 0

@@ -76,7 +76,7 @@ Partial Public Class Form1
         End If
         If m_GameTime = 5340 Then PutTeki1_1p(31, CInt((B270 - 30) / 2 + 220), CInt((B480 - 30) / 2 - 140), -4, 0)
         If m_GameTime >= 5370 And m_GameTime <= 5570 Then
-            If ch_Teki1_1_BonBon(30) = 0 Then ch_Teki1_1_Px(31) += 4 Else ch_Teki1_1_Px(31) -= 0
+            If ch_Teki1_1_BonBon(31) = 0 Then ch_Teki1_1_Px(31) += 4 Else ch_Teki1_1_Px(31) -= 0
             ch_Teki1_1_Py(31) += 1.52
         End If
 
@@ -148,7 +148,7 @@ Partial Public Class Form1
         End If
         If m_GameTime = 7340 Then PutTeki1_1p(31, CInt((B270 - 30) / 2 + 220), CInt((B480 - 30) / 2 - 140), -4, 0)
         If m_GameTime >= 7370 And m_GameTime <= 7570 Then
-            If ch_Teki1_1_BonBon(30) = 0 Then ch_Teki1_1_Px(31) += 4 Else ch_Teki1_1_Px(31) -= 0
+            If ch_Teki1_1_BonBon(31) = 0 Then ch_Teki1_1_Px(31) += 4 Else ch_Teki1_1_Px(31) -= 0
             ch_Teki1_1_Py(31) += 1.52
         End If
 

@@ -123,7 +123,7 @@ Partial Public Class Form1
         End If
         If (m_GameTime = 8000 + 1340) Then Call PutTeki1_1p(31, (B270 - 30) / 2 + 220, (B480 - 30) / 2 - 140, -4, 0)
         If (m_GameTime >= 8000 + 1370 And m_GameTime <= 8000 + 1570) Then
-            If (ch_Teki1_1_BonBon(30) = 0) Then ch_Teki1_1_Px(31) += 4 Else ch_Teki1_1_Px(31) -= 0
+            If (ch_Teki1_1_BonBon(31) = 0) Then ch_Teki1_1_Px(31) += 4 Else ch_Teki1_1_Px(31) -= 0
             ch_Teki1_1_Py(31) += 1.52
         End If
 

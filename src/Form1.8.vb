@@ -524,9 +524,11 @@ Partial Public Class Form1
 
                             sp_bl_1y_Ray2_ww1_rot(m_Suu, m_Suu_I) = 0
 
-                            ' The laser for this enemy is released only when the last segment,
-                            ' index 19, is inside the box. On the next frame it can be armed again
-                            ' with a new 90-frame wait.
+                            ' This tests segment 19 inside the box, but a segment that hits is
+                            ' parked just above, so segment 19 itself never passes it. The
+                            ' off-screen test below, which the parked value meets, releases the
+                            ' laser instead. On the next frame it can be armed again with a new
+                            ' 90-frame wait.
                             If sp_bl_1y_Ray2_ww1_x(m_Suu, 19) > (ch_Teki1_1_Px(m_Suu)) And sp_bl_1y_Ray2_ww1_x(m_Suu, 19) < ch_Teki1_1_Px(m_Suu) + 30 And sp_bl_1y_Ray2_ww1_y(m_Suu, 19) > ch_Teki1_1_Py(m_Suu) And sp_bl_1y_Ray2_ww1_y(m_Suu, 19) < ch_Teki1_1_Py(m_Suu) + 30 Then
                                 bl_Ray2_ww1_Set_Active(m_Suu) = 0
                                 bl_Ray2_ww1_St(m_Suu) = -1
