@@ -9,7 +9,7 @@ Partial Public Class Form1
         Dim i As Integer
         Dim j As Integer
         For i = 0 To ch_Teki1_1_MAX
-            For j = 0 To 4
+            For j = 0 To ch_Teki1_1_E_Val0_1_0_MAX
                 If ch_Teki1_1_E_Val0_1_0_active(i, j) = 1 Then
                     ' The sum is rounded back to an Integer every frame. A per-axis step under 0.5
                     ' px never accumulates, so the direction snaps to whole pixels.
@@ -102,7 +102,7 @@ Partial Public Class Form1
         Dim i As Integer
         Dim j As Integer
         For i = 0 To ch_Teki1_1_MAX
-            For j = 0 To 6
+            For j = 0 To ch_Teki1_1_E_Val1_1_0_MAX
                 If ch_Teki1_1_E_Val1_1_0_active(i, j) = 1 Then
                     ' Adding PI reverses the aim angle, so the shot travels toward where the
                     ' player was at spawn.
@@ -276,7 +276,7 @@ Partial Public Class Form1
         Dim i As Integer
         Dim j As Integer
         For i = 0 To ch_Teki1_1_MAX
-            For j = 0 To 36
+            For j = 0 To ch_Teki1_1_E_Val1_36_1_0_MAX
                 If ch_Teki1_1_E_Val1_36_1_0_active(i, j) = 1 Then
                     ch_Teki1_1_E_Val1_36_1_0_drt(i, j) = ch_Teki1_1_E_Val1_36_1_0_drt(i, j) + 1
                     ' Frames 1–10 of the cycle head down-left (3PI/4) and frames 11–20 head

@@ -240,7 +240,7 @@ Partial Public Class Form1
         Dim ti1 As Integer
         Dim ti2 As Integer
         For ti1 = 0 To 19
-            For ti2 = 0 To 2
+            For ti2 = 0 To ch_Teki1_1_E_K_Val0_1_0_MAX
                 ' -5550 lies far past the bounds in MoveTeki1_1_E_K_Val0_1_0, so that method
                 ' treats these slots as gone.
                 ch_Teki1_1_E_K_Val0_1_0_x(ti1, ti2) = -5550
@@ -308,7 +308,7 @@ Partial Public Class Form1
         Dim ti1 As Integer
         Dim ti2 As Integer
         For ti1 = 0 To 19
-            For ti2 = 0 To 2
+            For ti2 = 0 To ch_Teki1_1_E_K_Val0_1_0_MAX
                 If ch_Teki1_1_E_K_Val0_1_0_active(ti1, ti2) = 1 Then
                     ' With a speed of 10 and dr at PI/4, each step is CInt(7.07), so the bullet
                     ' moves +7 in x and +7 in y. At 3*PI/4 the x step becomes -7.
@@ -359,7 +359,7 @@ Partial Public Class Form1
         Dim ti1 As Integer
         Dim ti2 As Integer
         For ti1 = 0 To ch_Teki1_1_MAX
-            For ti2 = 0 To 4
+            For ti2 = 0 To ch_Teki1_1_E_Val0_1_0_MAX
                 ' These slots are parked at 0, 0, unlike the -5550 used by the other bullet set.
                 ch_Teki1_1_E_Val0_1_0_x(ti1, ti2) = 0
                 ch_Teki1_1_E_Val0_1_0_y(ti1, ti2) = 0

@@ -16,7 +16,7 @@ Partial Public Class Form1
         ' IndexOutOfRangeException.
         For i = 0 To ch_Teki1_1_MAX
             Dim k As Integer
-            For k = 0 To 36
+            For k = 0 To ch_Teki1_1_E_Val1_36_1_1_1_1_MAX
                 If ch_Teki1_1_E_Val1_36_1_1_1_1_active(i, k) = 1 Then
                     ' CInt rounds half to even. With dx = 24 and dr = 140 degrees, the step is
                     ' CInt(24 * -0.766) = -18 in x and CInt(24 * 0.643) = 15 in y. At 40 degrees
@@ -260,7 +260,7 @@ Partial Public Class Form1
 
         For i = 0 To ch_Teki1_1_MAX
             Dim k As Integer
-            For k = 0 To 36
+            For k = 0 To ch_Teki1_1_E_Val1_S1_36_1_1_1_0_MAX
                 If ch_Teki1_1_E_Val1_S1_36_1_1_1_0_active(i, k) = 1 Then
                     ' At 100 degrees the step is CInt(24 * -0.174) = -4 in x and CInt(24 * 0.985)
                     ' = 24 in y. No step from these fans exceeds 24 either way, which is under the

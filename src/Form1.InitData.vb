@@ -178,7 +178,7 @@ Partial Public Class Form1
         For n3 As Integer = 0 To 19
             ' This table has a fixed 20 rows, 0 to 19, and does not follow ch_Teki1_1_MAX. If that
             ' maximum rises past 19, this table does not grow with it.
-            For n4 As Integer = 0 To 2
+            For n4 As Integer = 0 To ch_Teki1_1_E_K_Val0_1_0_MAX
                 ch_Teki1_1_E_K_Val0_1_0_x(n3, n4) = -5550
                 ch_Teki1_1_E_K_Val0_1_0_y(n3, n4) = -5550
                 ch_Teki1_1_E_K_Val0_1_0_dx(n3, n4) = 0
@@ -195,7 +195,7 @@ Partial Public Class Form1
         For n3 As Integer = 0 To ch_Teki1_1_MAX
             ' Positions here reset to 0 rather than to a negative parking value, so only active =
             ' 0 sets these slots apart after the reset.
-            For n4 As Integer = 0 To 4
+            For n4 As Integer = 0 To ch_Teki1_1_E_Val0_1_0_MAX
                 ch_Teki1_1_E_Val0_1_0_x(n3, n4) = 0
                 ch_Teki1_1_E_Val0_1_0_y(n3, n4) = 0
                 ch_Teki1_1_E_Val0_1_0_dx(n3, n4) = 0
@@ -211,7 +211,7 @@ Partial Public Class Form1
 
         '╋E_Val1_1_0
         For n3 As Integer = 0 To ch_Teki1_1_MAX
-            For n4 As Integer = 0 To 6
+            For n4 As Integer = 0 To ch_Teki1_1_E_Val1_1_0_MAX
                 ch_Teki1_1_E_Val1_1_0_x(n3, n4) = 0
                 ch_Teki1_1_E_Val1_1_0_y(n3, n4) = 0
                 ch_Teki1_1_E_Val1_1_0_dx(n3, n4) = 0
@@ -231,7 +231,7 @@ Partial Public Class Form1
         For n3 As Integer = 0 To ch_Teki1_1_MAX
             ' The 0~4 in the labels below numbers the five sub-tables _0 to _4 of each group. The
             ' slot index itself runs 0 to 6, giving seven slots per table.
-            For n4 As Integer = 0 To 6
+            For n4 As Integer = 0 To ch_Teki1_1_E_Val1_6_1_0_MAX
                 '------------------------------
                 'Md1_1 0~4
                 ch_Teki1_1_E_Val1_6_1_0_x(n3, n4) = 0
@@ -375,7 +375,7 @@ Partial Public Class Form1
         For n3 As Integer = 0 To ch_Teki1_1_MAX
             ' Each enemy gets 37 slots, 0 to 36. The S1_36 and S1_36r tables below use the same
             ' size.
-            For n4 As Integer = 0 To 36
+            For n4 As Integer = 0 To ch_Teki1_1_E_Val1_36_1_1_1_0_MAX
                 ch_Teki1_1_E_Val1_36_1_1_1_0_x(n3, n4) = 0
                 ch_Teki1_1_E_Val1_36_1_1_1_0_y(n3, n4) = 0
                 ch_Teki1_1_E_Val1_36_1_1_1_0_dx(n3, n4) = 0
@@ -405,7 +405,7 @@ Partial Public Class Form1
         '╋E_Val1_S1_36_1_1_1_0~1-------------------------------------
         For n3 As Integer = 0 To ch_Teki1_1_MAX
             ' Same layout and reset values as the table above, under the S1 name.
-            For n4 As Integer = 0 To 36
+            For n4 As Integer = 0 To ch_Teki1_1_E_Val1_S1_36_1_1_1_0_MAX
                 ch_Teki1_1_E_Val1_S1_36_1_1_1_0_x(n3, n4) = 0
                 ch_Teki1_1_E_Val1_S1_36_1_1_1_0_y(n3, n4) = 0
                 ch_Teki1_1_E_Val1_S1_36_1_1_1_0_dx(n3, n4) = 0
@@ -431,7 +431,7 @@ Partial Public Class Form1
         '╋E_Val1_36_1_1_1_0~1-------------------------------------
         For n3 As Integer = 0 To ch_Teki1_1_MAX
             ' The 36r variant has the same layout and is cleared the same way as the S1 table.
-            For n4 As Integer = 0 To 36
+            For n4 As Integer = 0 To ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_MAX
                 ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_x(n3, n4) = 0
                 ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_y(n3, n4) = 0
                 ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dx(n3, n4) = 0

@@ -7,7 +7,7 @@ Partial Public Class Form1
         For Ti1_1 = 0 To ch_Teki1_1_MAX
             ' The upper bound 0 gives one item per enemy; the second array dimension must be
             ' allocated to match.
-            For Ti1_1_i = 0 To 0 'アイテムの数
+            For Ti1_1_i = 0 To ch_Item1_1_MAX 'アイテムの数
 
                 ' The item spawns only on the frame the enemy's BonBon_Cnt is 18 and its slot is
                 ' idle, then moves in this same call.
@@ -94,7 +94,7 @@ Partial Public Class Form1
     Public Sub InitCoinItem1_1()
         For Ti1_1 = 0 To ch_Teki1_1_MAX
             ' Eight coins per enemy; every coin array needs a second upper bound of at least 7.
-            For Ti1_1_i = 0 To 7 'コインアイテムの数
+            For Ti1_1_i = 0 To ch_CoinItem1_1_MAX 'コインアイテムの数
                 ' Parking at (-5550, 5550) keeps the collision test, which ignores Active, from
                 ' collecting idle coins; zeroed slots would sit at (0, 0).
                 ch_CoinItem1_1_x(Ti1_1, Ti1_1_i) = -5550
@@ -117,7 +117,7 @@ Partial Public Class Form1
     Public Sub MoveCoinItem1_1()
         Dim rnd As New System.Random
         For Ti1_1 = 0 To ch_Teki1_1_MAX
-            For Ti1_1_i = 0 To 7 'コインアイテムの数
+            For Ti1_1_i = 0 To ch_CoinItem1_1_MAX 'コインアイテムの数
 
                 ' Coins spawn at BonBon_Cnt 20, two counts after the item, all eight in one frame.
                 If ch_CoinItem1_1_Active(Ti1_1, Ti1_1_i) = 0 And ch_Teki1_1_BonBon_Cnt(Ti1_1) = 20 Then

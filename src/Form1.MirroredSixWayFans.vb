@@ -14,7 +14,7 @@ Partial Public Class Form1
         Dim j As Integer
 
         For i = 0 To ch_Teki1_1_MAX
-            For j = 0 To 6
+            For j = 0 To ch_Teki1_1_E_Val1_6_2_1_MAX
                 If ch_Teki1_1_E_Val1_6_2_1_active(i, j) = 1 Then
                     ' GameCnt * 0 is always zero, so the heading is just dr and stays fixed for
                     ' the bullet's life.
@@ -109,7 +109,7 @@ Partial Public Class Form1
         Dim j As Integer
 
         For i = 0 To ch_Teki1_1_MAX
-            For j = 0 To 6
+            For j = 0 To ch_Teki1_1_E_Val1_6_2_2_MAX
                 If ch_Teki1_1_E_Val1_6_2_2_active(i, j) = 1 Then
                     ch_Teki1_1_E_Val1_6_2_2_x(i, j) = ch_Teki1_1_E_Val1_6_2_2_x(i, j) + ch_Teki1_1_E_Val1_6_2_2_dx(i, j) * Math.Cos(GameCnt * 0 + ch_Teki1_1_E_Val1_6_2_2_dr(i, j))
                     ch_Teki1_1_E_Val1_6_2_2_y(i, j) = ch_Teki1_1_E_Val1_6_2_2_y(i, j) + ch_Teki1_1_E_Val1_6_2_2_dy(i, j) * Math.Sin(GameCnt * 0 + ch_Teki1_1_E_Val1_6_2_2_dr(i, j))
@@ -188,7 +188,7 @@ Partial Public Class Form1
         Dim j As Integer
 
         For i = 0 To ch_Teki1_1_MAX
-            For j = 0 To 6
+            For j = 0 To ch_Teki1_1_E_Val1_6_2_3_MAX
                 If ch_Teki1_1_E_Val1_6_2_3_active(i, j) = 1 Then
                     ch_Teki1_1_E_Val1_6_2_3_x(i, j) = ch_Teki1_1_E_Val1_6_2_3_x(i, j) + ch_Teki1_1_E_Val1_6_2_3_dx(i, j) * Math.Cos(GameCnt * 0 + ch_Teki1_1_E_Val1_6_2_3_dr(i, j))
                     ch_Teki1_1_E_Val1_6_2_3_y(i, j) = ch_Teki1_1_E_Val1_6_2_3_y(i, j) + ch_Teki1_1_E_Val1_6_2_3_dy(i, j) * Math.Sin(GameCnt * 0 + ch_Teki1_1_E_Val1_6_2_3_dr(i, j))
@@ -265,7 +265,7 @@ Partial Public Class Form1
         Dim j As Integer
 
         For i = 0 To ch_Teki1_1_MAX
-            For j = 0 To 6
+            For j = 0 To ch_Teki1_1_E_Val1_6_2_4_MAX
                 If ch_Teki1_1_E_Val1_6_2_4_active(i, j) = 1 Then
                     ch_Teki1_1_E_Val1_6_2_4_x(i, j) = ch_Teki1_1_E_Val1_6_2_4_x(i, j) + ch_Teki1_1_E_Val1_6_2_4_dx(i, j) * Math.Cos(GameCnt * 0 + ch_Teki1_1_E_Val1_6_2_4_dr(i, j))
                     ch_Teki1_1_E_Val1_6_2_4_y(i, j) = ch_Teki1_1_E_Val1_6_2_4_y(i, j) + ch_Teki1_1_E_Val1_6_2_4_dy(i, j) * Math.Sin(GameCnt * 0 + ch_Teki1_1_E_Val1_6_2_4_dr(i, j))

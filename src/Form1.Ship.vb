@@ -328,7 +328,7 @@ Partial Public Class Form1
 
             For m_Suu3 = 0 To ch_Teki1_1_MAX
 
-                For m_Suu_S = 0 To 5
+                For m_Suu_S = 0 To ch_Teki1_1_M_Val1_1_0_MAX
                     ' Side units count only once they are below B480 - 300. Their box reaches 10
                     ' px further left and is 40 tall.
                     If ch_Teki1_1_M_Val1_1_0_y(m_Suu3, m_Suu_S) >= B480 - 6 * 50 And ch_Jiki1_1_Shot1_1_Px(m_Suu) + 30 >= ch_Teki1_1_M_Val1_1_0_x(m_Suu3, m_Suu_S) - 10 And ch_Jiki1_1_Shot1_1_Px(m_Suu) <= ch_Teki1_1_M_Val1_1_0_x(m_Suu3, m_Suu_S) + 30 And ch_Jiki1_1_Shot1_1_Py(m_Suu) + 30 >= ch_Teki1_1_M_Val1_1_0_y(m_Suu3, m_Suu_S) And ch_Jiki1_1_Shot1_1_Py(m_Suu) <= ch_Teki1_1_M_Val1_1_0_y(m_Suu3, m_Suu_S) + 40 Then
@@ -345,7 +345,7 @@ Partial Public Class Form1
 
             For m_Suu4 = 0 To ch_Teki1_1_MAX
 
-                For m_Suu_R = 0 To 5
+                For m_Suu_R = 0 To ch_Teki1_1_M_Val1_1_1_MAX
                     If ch_Teki1_1_M_Val1_1_1_y(m_Suu4, m_Suu_R) >= B480 - 6 * 50 And ch_Jiki1_1_Shot1_1_Px(m_Suu) + 30 >= ch_Teki1_1_M_Val1_1_1_x(m_Suu4, m_Suu_R) - 10 And ch_Jiki1_1_Shot1_1_Px(m_Suu) <= ch_Teki1_1_M_Val1_1_1_x(m_Suu4, m_Suu_R) + 30 And ch_Jiki1_1_Shot1_1_Py(m_Suu) + 30 >= ch_Teki1_1_M_Val1_1_1_y(m_Suu4, m_Suu_R) And ch_Jiki1_1_Shot1_1_Py(m_Suu) <= ch_Teki1_1_M_Val1_1_1_y(m_Suu4, m_Suu_R) + 40 Then
                         ch_Teki1_1_M_Val1_1_1_bonbon(m_Suu4, m_Suu_R) = 1
 
@@ -654,7 +654,7 @@ Partial Public Class Form1
         For m_Suu = 0 To ch_Teki1_1_MAX
             ' Only one item per enemy exists, at second index 0. Items are parked off screen with
             ' all counters and flags cleared.
-            For m_Suu2 = 0 To 0
+            For m_Suu2 = 0 To ch_Item1_1_MAX
                 ch_Item1_1_x(m_Suu, m_Suu2) = 5 * -1110
 
                 ch_Item1_1_y(m_Suu, m_Suu2) = 5 * 1110

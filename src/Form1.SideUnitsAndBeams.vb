@@ -53,7 +53,7 @@ Partial Public Class Form1
         Dim j As Integer
 
         For i = 0 To ch_Teki1_1_MAX
-            For j = 0 To 5
+            For j = 0 To ch_Teki1_1_M_Val1_1_0_MAX
                 ' A parked shot sits far right of the play area with every counter at zero and
                 ' Active 0, until Put claims it.
                 ch_Teki1_1_M_Val1_1_0_x(i, j) = B270 + 2550
@@ -121,7 +121,7 @@ Partial Public Class Form1
         Dim j As Integer
 
         For i = 0 To ch_Teki1_1_MAX
-            For j = 0 To 5
+            For j = 0 To ch_Teki1_1_M_Val1_1_0_MAX
                 If ch_Teki1_1_M_Val1_1_0_active(i, j) = 1 Then
                     ch_Teki1_1_M_Val1_1_0_drt(i, j) = ch_Teki1_1_M_Val1_1_0_drt(i, j) + 1
                     If ch_Teki1_1_M_Val1_1_0_drt(i, j) >= 1 And ch_Teki1_1_M_Val1_1_0_drt(i, j) <= 6 Then
@@ -185,7 +185,7 @@ Partial Public Class Form1
         Dim j As Integer
 
         For i = 0 To ch_Teki1_1_MAX
-            For j = 0 To 5
+            For j = 0 To ch_Teki1_1_M_Val1_1_1_MAX
                 ch_Teki1_1_M_Val1_1_1_x(i, j) = B270 + 2550
                 ch_Teki1_1_M_Val1_1_1_y(i, j) = (B480 - 10) / 2
                 ch_Teki1_1_M_Val1_1_1_dx(i, j) = 0
@@ -247,7 +247,7 @@ Partial Public Class Form1
         Dim j As Integer
 
         For i = 0 To ch_Teki1_1_MAX
-            For j = 0 To 5
+            For j = 0 To ch_Teki1_1_M_Val1_1_1_MAX
                 If ch_Teki1_1_M_Val1_1_1_active(i, j) = 1 Then
                     ch_Teki1_1_M_Val1_1_1_drt(i, j) = ch_Teki1_1_M_Val1_1_1_drt(i, j) + 1
                     If ch_Teki1_1_M_Val1_1_1_drt(i, j) >= 1 And ch_Teki1_1_M_Val1_1_1_drt(i, j) <= 6 Then

@@ -16,7 +16,7 @@ Partial Public Class Form1
 
         'Pを動かす
         For ih = 0 To ch_Teki1_1_MAX
-            For ic = 0 To 36
+            For ic = 0 To ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_MAX
                 ' The step is recomputed from dr each tick and rounded by CInt, so a shot moves by
                 ' a fixed whole-pixel step, not along the exact angle.
                 If (ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_active(ih, ic) = 1) Then
@@ -118,7 +118,7 @@ Partial Public Class Form1
 
         'Pを動かす
         For ih = 0 To ch_Teki1_1_MAX
-            For ic = 0 To 6
+            For ic = 0 To ch_Teki1_1_E_Val1_6_1_1_MAX
                 If (ch_Teki1_1_E_Val1_6_1_1_active(ih, ic) = 1) Then
                     '移動
                     ch_Teki1_1_E_Val1_6_1_1_x(ih, ic) = ch_Teki1_1_E_Val1_6_1_1_x(ih, ic) + CInt(ch_Teki1_1_E_Val1_6_1_1_dx(ih, ic) * Math.Cos(0 + ch_Teki1_1_E_Val1_6_1_1_dr(ih, ic)))
@@ -198,7 +198,7 @@ Partial Public Class Form1
 
         'Pを動かす
         For ih = 0 To ch_Teki1_1_MAX
-            For ic = 0 To 6
+            For ic = 0 To ch_Teki1_1_E_Val1_6_1_2_MAX
                 If (ch_Teki1_1_E_Val1_6_1_2_active(ih, ic) = 1) Then
                     '移動
                     ch_Teki1_1_E_Val1_6_1_2_x(ih, ic) = ch_Teki1_1_E_Val1_6_1_2_x(ih, ic) + CInt(ch_Teki1_1_E_Val1_6_1_2_dx(ih, ic) * Math.Cos(0 + ch_Teki1_1_E_Val1_6_1_2_dr(ih, ic)))
@@ -277,7 +277,7 @@ Partial Public Class Form1
 
         'Pを動かす
         For ih = 0 To ch_Teki1_1_MAX
-            For ic = 0 To 6
+            For ic = 0 To ch_Teki1_1_E_Val1_6_1_3_MAX
                 If (ch_Teki1_1_E_Val1_6_1_3_active(ih, ic) = 1) Then
                     '移動
                     ch_Teki1_1_E_Val1_6_1_3_x(ih, ic) = ch_Teki1_1_E_Val1_6_1_3_x(ih, ic) + CInt(ch_Teki1_1_E_Val1_6_1_3_dx(ih, ic) * Math.Cos(0 + ch_Teki1_1_E_Val1_6_1_3_dr(ih, ic)))
@@ -355,7 +355,7 @@ Partial Public Class Form1
 
         'Pを動かす
         For ih = 0 To ch_Teki1_1_MAX
-            For ic = 0 To 6
+            For ic = 0 To ch_Teki1_1_E_Val1_6_1_4_MAX
                 If (ch_Teki1_1_E_Val1_6_1_4_active(ih, ic) = 1) Then
                     '移動
                     ch_Teki1_1_E_Val1_6_1_4_x(ih, ic) = ch_Teki1_1_E_Val1_6_1_4_x(ih, ic) + CInt(ch_Teki1_1_E_Val1_6_1_4_dx(ih, ic) * Math.Cos(0 + ch_Teki1_1_E_Val1_6_1_4_dr(ih, ic)))

@@ -295,7 +295,7 @@ Partial Public Class Form1
         'SetTeki1_Val0_1_0_*
 
         For i = 0 To 19
-            For j = 0 To 2
+            For j = 0 To ch_Teki1_1_E_K_Val0_1_0_MAX
                 ' This runs three times per enemy, with j = 0, 1 and 2, while Rt1_1 is in 16..30
                 ' inclusive.
                 If (ch_Teki1_1_Py(i) >= 0 - 30) Then

@@ -10,7 +10,7 @@ Partial Public Class Form1
         ' The bounds are inclusive, so the arrays must hold indices 0 to ch_Teki1_1_MAX and 0 to
         ' 36 (37 bullets per enemy).
         For i = 0 To ch_Teki1_1_MAX
-            For j = 0 To 36
+            For j = 0 To ch_Teki1_1_E_Val1_S1_36_1_1_1_1_MAX
                 If (ch_Teki1_1_E_Val1_S1_36_1_1_1_1_active(i, j) = 1) Then
                     ' Only active bullets move. CInt rounds each step to a whole unit, so the
                     ' fraction is lost every frame. For example, with speed 20 at 140 degrees, 20
@@ -237,7 +237,7 @@ Partial Public Class Form1
     Public Sub MoveTeki1_1_E_Val1_S1_36r_1_1_1_0()
         Dim i, j As Integer
         For i = 0 To ch_Teki1_1_MAX
-            For j = 0 To 36
+            For j = 0 To ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_MAX
                 If (ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_active(i, j) = 1) Then
                     ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_x(i, j) = ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_x(i, j) + CInt(ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dx(i, j) * Math.Cos(ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dr(i, j)))
                     ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_y(i, j) = ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_y(i, j) + CInt(ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dy(i, j) * Math.Sin(ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dr(i, j)))

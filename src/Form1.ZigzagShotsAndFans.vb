@@ -10,7 +10,7 @@ Partial Public Class Form1
     Public Sub MoveTeki1_1_E_Val1_36_1_1()
 
         For Kazu0 As Integer = 0 To ch_Teki1_1_MAX
-            For Kazu1 As Integer = 0 To 36
+            For Kazu1 As Integer = 0 To ch_Teki1_1_E_Val1_36_1_1_MAX
 
                 If ch_Teki1_1_E_Val1_36_1_1_active(Kazu0, Kazu1) = 1 Then
 
@@ -152,7 +152,7 @@ Partial Public Class Form1
     Public Sub MoveTeki1_1_E_Val1_36_1_1_1_0()
 
         For Kazu0 As Integer = 0 To ch_Teki1_1_MAX
-            For Kazu1 As Integer = 0 To 36
+            For Kazu1 As Integer = 0 To ch_Teki1_1_E_Val1_36_1_1_1_0_MAX
 
                 If ch_Teki1_1_E_Val1_36_1_1_1_0_active(Kazu0, Kazu1) = 1 Then
                     ' Angles are in radians. At 170 degrees a step is CInt(24 * -0.985) = -24 in x
