@@ -259,8 +259,8 @@ Partial Public Class Form1
         ' An already active slot is left untouched and cnt is not reset. Only an idle slot is
         ' launched.
         If ch_Teki1_1_E_K_Val0_1_0_active(Kazu0, Kazu1) = 0 Then
-            ch_Teki1_1_E_K_Val0_1_0_x(Kazu0, Kazu1) = CInt(ch_Teki1_1_Px(Kazu0) + (-15))
-            ch_Teki1_1_E_K_Val0_1_0_y(Kazu0, Kazu1) = CInt(ch_Teki1_1_Py(Kazu0) + (-15))
+            ch_Teki1_1_E_K_Val0_1_0_x(Kazu0, Kazu1) = ch_Teki1_1_Px(Kazu0) - 15
+            ch_Teki1_1_E_K_Val0_1_0_y(Kazu0, Kazu1) = ch_Teki1_1_Py(Kazu0) - 15
             ch_Teki1_1_E_K_Val0_1_0_dx(Kazu0, Kazu1) = 2 * 5
             ch_Teki1_1_E_K_Val0_1_0_dy(Kazu0, Kazu1) = 2 * 5
             ' A Kazu0 outside 0 to 19 matches neither list, and dr keeps whatever it held before.
@@ -376,8 +376,8 @@ Partial Public Class Form1
 
     Public Sub PutTeki1_1_E_Val0_1_0(ByVal Kazu0 As Integer, ByVal Kazu1 As Integer)
         If ch_Teki1_1_E_Val0_1_0_active(Kazu0, Kazu1) = 0 Then
-            ch_Teki1_1_E_Val0_1_0_x(Kazu0, Kazu1) = CInt(ch_Teki1_1_Px(Kazu0) + (10))
-            ch_Teki1_1_E_Val0_1_0_y(Kazu0, Kazu1) = CInt(ch_Teki1_1_Py(Kazu0) + (10))
+            ch_Teki1_1_E_Val0_1_0_x(Kazu0, Kazu1) = ch_Teki1_1_Px(Kazu0) + 10
+            ch_Teki1_1_E_Val0_1_0_y(Kazu0, Kazu1) = ch_Teki1_1_Py(Kazu0) + 10
             ch_Teki1_1_E_Val0_1_0_dx(Kazu0, Kazu1) = 2 * 5
             ch_Teki1_1_E_Val0_1_0_dy(Kazu0, Kazu1) = 2 * 5
             ' Every enemy gets the same angle, PI/2, unlike the even/odd split of the other bullet

@@ -11,8 +11,6 @@ Partial Public Class Form1
     ''' all run, in source order.
     ''' </summary>
     Private Sub Put_Game_No1_3()
-        Dim i As Integer
-
         ' Data is reset one tick before the background switch. Both happen well before the first
         ' spawn at 4160.
         If m_GameTime = 4001 Then InitData1_1()
@@ -98,8 +96,6 @@ Partial Public Class Form1
     ''' 54).
     ''' </summary>
     Private Sub Put_Game_No1_4()
-        Dim i As Integer
-
         If m_GameTime = 6001 Then InitData1_1()
         ' As in stage 3, background 4 is set one tick after InitData1_1.
         If m_GameTime = 6002 Then m_Back_No = 4
