@@ -1,6 +1,4 @@
 Option Explicit On
-Imports System
-Imports System.Drawing.Drawing2D
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form

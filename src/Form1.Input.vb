@@ -1,6 +1,4 @@
 Option Explicit On
-Imports System.Drawing
-Imports System.Drawing.Imaging
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form

@@ -1,6 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports VB = Microsoft.VisualBasic
 Partial Public Class Form1
 	Inherits System.Windows.Forms.Form
 
@@ -221,16 +220,16 @@ Partial Public Class Form1
 
         ' Both loops are inclusive, so every array used here must cover indexes 0 to 55 by 0 to
         ' 36.
-        For i = 0 To Form1.ch_Teki1_1_MAX
+        For i = 0 To ch_Teki1_1_MAX
             For j = 0 To 36
 
-                If Me.ch_Teki1_1_Val36_1_1_4_active(i, j) = 1 Then
+                If ch_Teki1_1_Val36_1_1_4_active(i, j) = 1 Then
                     If m_Back_No = 1 Then
                         ' CInt rounds the cosine before the multiply, so each axis moves a whole
                         ' dx or dy or not at all. For example, j = 4 (40 degrees) gives cos 0.766
                         ' and sin 0.643, both rounding to 1, so x -= dx and y += dy.
-                        Me.ch_Teki1_1_Val36_1_1_4_x(i, j) = Me.ch_Teki1_1_Val36_1_1_4_x(i, j) - Me.ch_Teki1_1_Val36_1_1_4_dx(i, j) * CInt(Math.Cos(10 * j * Math.PI / 180))
-                        Me.ch_Teki1_1_Val36_1_1_4_y(i, j) = Me.ch_Teki1_1_Val36_1_1_4_y(i, j) + Me.ch_Teki1_1_Val36_1_1_4_dy(i, j) * CInt(Math.Sin(10 * j * Math.PI / 180))
+                        ch_Teki1_1_Val36_1_1_4_x(i, j) = ch_Teki1_1_Val36_1_1_4_x(i, j) - ch_Teki1_1_Val36_1_1_4_dx(i, j) * CInt(Math.Cos(10 * j * Math.PI / 180))
+                        ch_Teki1_1_Val36_1_1_4_y(i, j) = ch_Teki1_1_Val36_1_1_4_y(i, j) + ch_Teki1_1_Val36_1_1_4_dy(i, j) * CInt(Math.Sin(10 * j * Math.PI / 180))
                     End If
                     ' No branch handles m_Back_No 0 or values above 5, so active bullets keep
                     ' their position in those stages.
@@ -238,27 +237,27 @@ Partial Public Class Form1
                         ' Here the product is rounded, so the step follows the angle. If dx and dy
                         ' are 16, j = 4 gives 310 degrees: 16 * 0.643 rounds to 10 and 16 * -0.766
                         ' rounds to -12, so x -= 10 and y += -12.
-                        Me.ch_Teki1_1_Val36_1_1_4_x(i, j) = Me.ch_Teki1_1_Val36_1_1_4_x(i, j) - CInt(Me.ch_Teki1_1_Val36_1_1_4_dx(i, j) * Math.Cos(270 * Math.PI / 180 + 10 * j * Math.PI / 180))
-                        Me.ch_Teki1_1_Val36_1_1_4_y(i, j) = Me.ch_Teki1_1_Val36_1_1_4_y(i, j) + CInt(Me.ch_Teki1_1_Val36_1_1_4_dy(i, j) * Math.Sin(270 * Math.PI / 180 + 10 * j * Math.PI / 180))
+                        ch_Teki1_1_Val36_1_1_4_x(i, j) = ch_Teki1_1_Val36_1_1_4_x(i, j) - CInt(ch_Teki1_1_Val36_1_1_4_dx(i, j) * Math.Cos(270 * Math.PI / 180 + 10 * j * Math.PI / 180))
+                        ch_Teki1_1_Val36_1_1_4_y(i, j) = ch_Teki1_1_Val36_1_1_4_y(i, j) + CInt(ch_Teki1_1_Val36_1_1_4_dy(i, j) * Math.Sin(270 * Math.PI / 180 + 10 * j * Math.PI / 180))
                     End If
                 End If
 
                 ''画面外では消すよう
 
-                If Me.ch_Teki1_1_Val36_1_1_4_x(i, j) <= -30 Or Me.ch_Teki1_1_Val36_1_1_4_x(i, j) >= Me.B270 + 30 Or Me.ch_Teki1_1_Val36_1_1_4_y(i, j) <= -30 Or Me.ch_Teki1_1_Val36_1_1_4_y(i, j) >= Me.B480 + 30 Then '自機やられた時点でもダメ
+                If ch_Teki1_1_Val36_1_1_4_x(i, j) <= -30 Or ch_Teki1_1_Val36_1_1_4_x(i, j) >= B270 + 30 Or ch_Teki1_1_Val36_1_1_4_y(i, j) <= -30 Or ch_Teki1_1_Val36_1_1_4_y(i, j) >= B480 + 30 Then '自機やられた時点でもダメ
 
                     ' These far-off coordinates keep a freed slot out of the x > 0 hit test. Slots
                     ' that are already parked fail the bounds test every frame and are parked
                     ' again.
-                    Me.ch_Teki1_1_Val36_1_1_4_x(i, j) = -2550
-                    Me.ch_Teki1_1_Val36_1_1_4_y(i, j) = -3550
+                    ch_Teki1_1_Val36_1_1_4_x(i, j) = -2550
+                    ch_Teki1_1_Val36_1_1_4_y(i, j) = -3550
 
-                    Me.ch_Teki1_1_Val36_1_1_4_dx(i, j) = 0
-                    Me.ch_Teki1_1_Val36_1_1_4_dy(i, j) = 0
+                    ch_Teki1_1_Val36_1_1_4_dx(i, j) = 0
+                    ch_Teki1_1_Val36_1_1_4_dy(i, j) = 0
 
                     ' Put launches only into slots whose active flag is 0, so this frees the slot
                     ' for the next ring.
-                    Me.ch_Teki1_1_Val36_1_1_4_active(i, j) = 0
+                    ch_Teki1_1_Val36_1_1_4_active(i, j) = 0
                 End If
 
 
@@ -267,15 +266,15 @@ Partial Public Class Form1
                 ' while on screen.
                 If ch_Teki1_1_Val36_1_1_4_x(i, j) > 0 Then
                     ' The check runs while the ship is active or not yet hit.
-                    If Me.ch_Jiki1_1_Active = 1 Or Me.ch_Jiki1_1_BonBon = 0 Then
+                    If ch_Jiki1_1_Active = 1 Or ch_Jiki1_1_BonBon = 0 Then
                         ' The hit box is the bullet lying 10 to 30 units right of and below the
                         ' ship's Px, Py, both ends inclusive. For example, ship at (100, 200) and
                         ' bullet at (115, 225) gives offsets 15 and 25, which is a hit.
-                        If (10 <= Me.ch_Teki1_1_Val36_1_1_4_x(i, j) - Me.ch_Jiki1_1_Px) And (Me.ch_Teki1_1_Val36_1_1_4_x(i, j) - Me.ch_Jiki1_1_Px <= 30) Then
-                            If (10 <= Me.ch_Teki1_1_Val36_1_1_4_y(i, j) - Me.ch_Jiki1_1_Py) And (Me.ch_Teki1_1_Val36_1_1_4_y(i, j) - Me.ch_Jiki1_1_Py <= 30) Then
+                        If (10 <= ch_Teki1_1_Val36_1_1_4_x(i, j) - ch_Jiki1_1_Px) And (ch_Teki1_1_Val36_1_1_4_x(i, j) - ch_Jiki1_1_Px <= 30) Then
+                            If (10 <= ch_Teki1_1_Val36_1_1_4_y(i, j) - ch_Jiki1_1_Py) And (ch_Teki1_1_Val36_1_1_4_y(i, j) - ch_Jiki1_1_Py <= 30) Then
                                 ' The flag is only ever set here, never cleared; the hit check
                                 ' runs after this frame's move and removal.
-                                Me.ch_Jiki1_1_BonBon = 1
+                                ch_Jiki1_1_BonBon = 1
                             End If
                         End If
                     End If
@@ -525,17 +524,17 @@ Partial Public Class Form1
         Dim j As Integer
 
 
-        For i = 0 To Form1.ch_Teki1_1_MAX
+        For i = 0 To ch_Teki1_1_MAX
             For j = 0 To 36
 
-                If Me.ch_Teki1_1_Val36_1_2_1_active(i, j) = 1 Then
+                If ch_Teki1_1_Val36_1_2_1_active(i, j) = 1 Then
 
                     If m_Back_No = 0 Then
                         ' In stage 0 the sine and cosine are rounded to -1, 0 or 1 before scaling.
                         ' For example, j = 0 gives cos 180 = -1, so x += dx, while sin rounds to 0
                         ' and y stays put.
-                        Me.ch_Teki1_1_Val36_1_2_1_x(i, j) = Me.ch_Teki1_1_Val36_1_2_1_x(i, j) - Me.ch_Teki1_1_Val36_1_2_1_dx(i, j) * CInt(Math.Cos(Math.PI + 10 * j * Math.PI / 180))
-                        Me.ch_Teki1_1_Val36_1_2_1_y(i, j) = Me.ch_Teki1_1_Val36_1_2_1_y(i, j) - Me.ch_Teki1_1_Val36_1_2_1_dy(i, j) * CInt(Math.Sin(Math.PI + 10 * j * Math.PI / 180))
+                        ch_Teki1_1_Val36_1_2_1_x(i, j) = ch_Teki1_1_Val36_1_2_1_x(i, j) - ch_Teki1_1_Val36_1_2_1_dx(i, j) * CInt(Math.Cos(Math.PI + 10 * j * Math.PI / 180))
+                        ch_Teki1_1_Val36_1_2_1_y(i, j) = ch_Teki1_1_Val36_1_2_1_y(i, j) - ch_Teki1_1_Val36_1_2_1_dy(i, j) * CInt(Math.Sin(Math.PI + 10 * j * Math.PI / 180))
                     End If
 
                     ' Stages outside 0 to 5 leave active bullets where they are.
@@ -543,8 +542,8 @@ Partial Public Class Form1
                         ' With dx = dy = 16 and j = 3 the angle is 210 degrees: 16 * -0.866 rounds
                         ' to -14 and 16 * -0.5 to -8, so x += 14 and y += 8. j = 0 moves right by
                         ' 16 and j = 9 moves down by 16.
-                        Me.ch_Teki1_1_Val36_1_2_1_x(i, j) = Me.ch_Teki1_1_Val36_1_2_1_x(i, j) - CInt(Me.ch_Teki1_1_Val36_1_2_1_dx(i, j) * Math.Cos(Math.PI + 10 * j * Math.PI / 180))
-                        Me.ch_Teki1_1_Val36_1_2_1_y(i, j) = Me.ch_Teki1_1_Val36_1_2_1_y(i, j) - CInt(Me.ch_Teki1_1_Val36_1_2_1_dy(i, j) * Math.Sin(Math.PI + 10 * j * Math.PI / 180))
+                        ch_Teki1_1_Val36_1_2_1_x(i, j) = ch_Teki1_1_Val36_1_2_1_x(i, j) - CInt(ch_Teki1_1_Val36_1_2_1_dx(i, j) * Math.Cos(Math.PI + 10 * j * Math.PI / 180))
+                        ch_Teki1_1_Val36_1_2_1_y(i, j) = ch_Teki1_1_Val36_1_2_1_y(i, j) - CInt(ch_Teki1_1_Val36_1_2_1_dy(i, j) * Math.Sin(Math.PI + 10 * j * Math.PI / 180))
                     End If
 
 
@@ -554,15 +553,15 @@ Partial Public Class Form1
 
                 '画面外では消すよう
 
-                If Me.ch_Teki1_1_Val36_1_2_1_x(i, j) <= -30 Or Me.ch_Teki1_1_Val36_1_2_1_x(i, j) >= Me.B270 + 30 Or Me.ch_Teki1_1_Val36_1_2_1_y(i, j) <= -30 Or Me.ch_Teki1_1_Val36_1_2_1_y(i, j) >= Me.B480 + 30 Then '自機やられた時点でもダメ
+                If ch_Teki1_1_Val36_1_2_1_x(i, j) <= -30 Or ch_Teki1_1_Val36_1_2_1_x(i, j) >= B270 + 30 Or ch_Teki1_1_Val36_1_2_1_y(i, j) <= -30 Or ch_Teki1_1_Val36_1_2_1_y(i, j) >= B480 + 30 Then '自機やられた時点でもダメ
 
-                    Me.ch_Teki1_1_Val36_1_2_1_x(i, j) = -2550
-                    Me.ch_Teki1_1_Val36_1_2_1_y(i, j) = -3550
+                    ch_Teki1_1_Val36_1_2_1_x(i, j) = -2550
+                    ch_Teki1_1_Val36_1_2_1_y(i, j) = -3550
 
-                    Me.ch_Teki1_1_Val36_1_2_1_dx(i, j) = 0
-                    Me.ch_Teki1_1_Val36_1_2_1_dy(i, j) = 0
+                    ch_Teki1_1_Val36_1_2_1_dx(i, j) = 0
+                    ch_Teki1_1_Val36_1_2_1_dy(i, j) = 0
 
-                    Me.ch_Teki1_1_Val36_1_2_1_active(i, j) = 0
+                    ch_Teki1_1_Val36_1_2_1_active(i, j) = 0
                 End If
 
 
@@ -570,10 +569,10 @@ Partial Public Class Form1
 
                 '(x,x,B)
                 If ch_Teki1_1_Val36_1_2_1_x(i, j) > 0 Then
-                    If Me.ch_Jiki1_1_Active = 1 Or Me.ch_Jiki1_1_BonBon = 0 Then
-                        If (10 <= Me.ch_Teki1_1_Val36_1_2_1_x(i, j) - Me.ch_Jiki1_1_Px) And (Me.ch_Teki1_1_Val36_1_2_1_x(i, j) - Me.ch_Jiki1_1_Px <= 30) Then
-                            If (10 <= Me.ch_Teki1_1_Val36_1_2_1_y(i, j) - Me.ch_Jiki1_1_Py) And (Me.ch_Teki1_1_Val36_1_2_1_y(i, j) - Me.ch_Jiki1_1_Py <= 30) Then
-                                Me.ch_Jiki1_1_BonBon = 1
+                    If ch_Jiki1_1_Active = 1 Or ch_Jiki1_1_BonBon = 0 Then
+                        If (10 <= ch_Teki1_1_Val36_1_2_1_x(i, j) - ch_Jiki1_1_Px) And (ch_Teki1_1_Val36_1_2_1_x(i, j) - ch_Jiki1_1_Px <= 30) Then
+                            If (10 <= ch_Teki1_1_Val36_1_2_1_y(i, j) - ch_Jiki1_1_Py) And (ch_Teki1_1_Val36_1_2_1_y(i, j) - ch_Jiki1_1_Py <= 30) Then
+                                ch_Jiki1_1_BonBon = 1
                             End If
                         End If
                     End If

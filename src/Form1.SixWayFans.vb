@@ -1,6 +1,4 @@
 Option Strict Off
-Imports System
-Imports System.Math
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

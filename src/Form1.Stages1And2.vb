@@ -1,8 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports VB = Microsoft.VisualBasic
-Imports System.Drawing.Bitmap
-Imports System.Drawing.Graphics
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
