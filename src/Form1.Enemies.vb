@@ -2,7 +2,6 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Private Sub MoveTeki1_1(ByVal ti1_1 As Integer)
-        '/¶|ÚIðÌÖÍ
         If ch_Teki1_1_Active(ti1_1) = 1 Then
             ' A hit enemy (BonBon) counts its explosion: MoveItem1_1 drops the item at 18 and
             ' MoveCoinItem1_1 the coins at 20. Past 20 it is moved out of the field, so the test at
@@ -13,7 +12,7 @@ Partial Public Class Form1
             End If
             ' BkfCt runs 1 to 20 and then wraps to 0. BkfCnt rises for 10 frames and falls for 10,
             ' so it ends each cycle where it began. A negative BkfCt stays frozen.
-            If (ch_Teki1_1_BkfCt1_1(ti1_1) >= 0) And (ch_Teki1_1_BkfCt1_1(ti1_1) <= 20) Then '//_Ät
+            If (ch_Teki1_1_BkfCt1_1(ti1_1) >= 0) And (ch_Teki1_1_BkfCt1_1(ti1_1) <= 20) Then
                 ch_Teki1_1_BkfCt1_1(ti1_1) += 1
             End If
             If (ch_Teki1_1_BkfCt1_1(ti1_1) >= 1) And (ch_Teki1_1_BkfCt1_1(ti1_1) <= 10) Then
@@ -52,7 +51,7 @@ Partial Public Class Form1
                     ch_Teki1_1_Sxyt1_1(ti1_1) = 0
                 End If
             End If
-            If (ti1_1 >= 0) And (ti1_1 <= 19) Then '//½_¶|ÌÐSWÆÚ®	
+            If (ti1_1 >= 0) And (ti1_1 <= 19) Then
                 ' The cannon's Rt1_1 runs 1 to 60 and wraps: it turns over 1-15, fires over 16-30
                 ' (Timer1_Tick) and rests after. Rot1_1 is its frame for DisplayImage: 1-5 while it
                 ' turns, 6 while it fires, 0 at rest.
@@ -91,30 +90,29 @@ Partial Public Class Form1
                     ' are left to their own loop patterns.
                     If (ti1_1 >= 20) And (ti1_1 <= 29) Or (ti1_1 >= 32) And (ti1_1 <= 50) Then
                         If (m_Back_No = 1) Or (m_Back_No = 3) Or (m_Back_No = 5) Then
-                            If (ch_Teki1_1_Mrt1_1(ti1_1) >= 0) And (ch_Teki1_1_Mrt1_1(ti1_1) <= 120) Then '//_Ät
+                            If (ch_Teki1_1_Mrt1_1(ti1_1) >= 0) And (ch_Teki1_1_Mrt1_1(ti1_1) <= 120) Then
                                 ch_Teki1_1_Mrt1_1(ti1_1) += 1
                             End If
                             ' Over one 120-frame Mrt cycle, Mr gains 180 for 60 frames and then
                             ' loses 180, so the swing angle returns to its start. A negative Mrt
                             ' never advances.
                             If (ch_Teki1_1_Mrt1_1(ti1_1) >= 1) And (ch_Teki1_1_Mrt1_1(ti1_1) <= 30) Then
-                                ch_Teki1_1_Mr1_1(ti1_1) += 3 '//ÈºÛé]p
+                                ch_Teki1_1_Mr1_1(ti1_1) += 3
                             End If
                             If (ch_Teki1_1_Mrt1_1(ti1_1) >= 31) And (ch_Teki1_1_Mrt1_1(ti1_1) <= 60) Then
-                                ch_Teki1_1_Mr1_1(ti1_1) += 3 '//ÈºÛé]p
+                                ch_Teki1_1_Mr1_1(ti1_1) += 3
                             End If
                             If (ch_Teki1_1_Mrt1_1(ti1_1) >= 61) And (ch_Teki1_1_Mrt1_1(ti1_1) <= 90) Then
-                                ch_Teki1_1_Mr1_1(ti1_1) -= 3 '//ÈºÛé]p
+                                ch_Teki1_1_Mr1_1(ti1_1) -= 3
                             End If
                             If (ch_Teki1_1_Mrt1_1(ti1_1) >= 91) And (ch_Teki1_1_Mrt1_1(ti1_1) <= 120) Then
-                                ch_Teki1_1_Mr1_1(ti1_1) -= 3 '//ÈºÛé]p
+                                ch_Teki1_1_Mr1_1(ti1_1) -= 3
                             End If
 
                             If ch_Teki1_1_Mrt1_1(ti1_1) >= 120 Then
                                 ch_Teki1_1_Mrt1_1(ti1_1) = 0
                             End If
 
-                            '//½_¶|ÌÛ¦ÊuÆÚ®	
                             ch_Teki1_1_Px(ti1_1) += (ch_Teki1_1_Dy(ti1_1) / 2) * Math.Cos(0 + (ch_Teki1_1_Mr1_1(ti1_1) * Math.PI) / 180)
                             ' Px and Py are Integer, so each step is rounded to a whole number.
                             ' For example, Dy = 4 at Mr = 0 moves x by 2 and y by 0. At Mr = 90 it
@@ -122,27 +120,26 @@ Partial Public Class Form1
                             ch_Teki1_1_Py(ti1_1) += (ch_Teki1_1_Dy(ti1_1) * 1.54) * Math.Sin(0 + (ch_Teki1_1_Mr1_1(ti1_1) * Math.PI) / 180)
                         End If
                         If (m_Back_No = 2) Or (m_Back_No = 4) Then
-                            If (ch_Teki1_1_Mrt1_1(ti1_1) >= 0) And (ch_Teki1_1_Mrt1_1(ti1_1) <= 120) Then '//_Ät
+                            If (ch_Teki1_1_Mrt1_1(ti1_1) >= 0) And (ch_Teki1_1_Mrt1_1(ti1_1) <= 120) Then
                                 ch_Teki1_1_Mrt1_1(ti1_1) += 1
                             End If
                             If (ch_Teki1_1_Mrt1_1(ti1_1) >= 1) And (ch_Teki1_1_Mrt1_1(ti1_1) <= 30) Then
-                                ch_Teki1_1_Mr1_1(ti1_1) -= 3 '//ÈºÛé]p
+                                ch_Teki1_1_Mr1_1(ti1_1) -= 3
                             End If
                             If (ch_Teki1_1_Mrt1_1(ti1_1) >= 31) And (ch_Teki1_1_Mrt1_1(ti1_1) <= 60) Then
-                                ch_Teki1_1_Mr1_1(ti1_1) -= 3 '//ÈºÛé]p
+                                ch_Teki1_1_Mr1_1(ti1_1) -= 3
                             End If
                             If (ch_Teki1_1_Mrt1_1(ti1_1) >= 61) And (ch_Teki1_1_Mrt1_1(ti1_1) <= 90) Then
-                                ch_Teki1_1_Mr1_1(ti1_1) += 3 '//ÈºÛé]p
+                                ch_Teki1_1_Mr1_1(ti1_1) += 3
                             End If
                             If (ch_Teki1_1_Mrt1_1(ti1_1) >= 91) And (ch_Teki1_1_Mrt1_1(ti1_1) <= 120) Then
-                                ch_Teki1_1_Mr1_1(ti1_1) += 3 '//ÈºÛé]p
+                                ch_Teki1_1_Mr1_1(ti1_1) += 3
                             End If
 
                             If ch_Teki1_1_Mrt1_1(ti1_1) >= 120 Then
                                 ch_Teki1_1_Mrt1_1(ti1_1) = 0
                             End If
 
-                            '//½_¶|ÌÛ¦ÊuÆÚ®	
                             ch_Teki1_1_Px(ti1_1) += (ch_Teki1_1_Dy(ti1_1) / 2) * Math.Cos(Math.PI + (ch_Teki1_1_Mr1_1(ti1_1) * Math.PI) / 180)
                             ' Adding PI and turning Mr the other way mirrors the path of stages 1,
                             ' 3 and 5 in x. cos(PI - a) = -cos a, and sin(PI - a) = sin a.
@@ -151,30 +148,29 @@ Partial Public Class Form1
                     End If
                     If (ti1_1 = 30) Then
                         If (m_Back_No >= 1) Then
-                            If (ch_Teki1_1_Mrt1_1(ti1_1) >= 0) And (ch_Teki1_1_Mrt1_1(ti1_1) <= 120) Then '//_Ät
+                            If (ch_Teki1_1_Mrt1_1(ti1_1) >= 0) And (ch_Teki1_1_Mrt1_1(ti1_1) <= 120) Then
                                 ch_Teki1_1_Mrt1_1(ti1_1) += 1
                             End If
                             If (ch_Teki1_1_Mrt1_1(ti1_1) >= 1) And (ch_Teki1_1_Mrt1_1(ti1_1) <= 30) Then
                                 ' Here Mr only rises, by 3 for each of 120 frames, so it turns a
                                 ' full 360 degrees per cycle. Only Mrt is wrapped, and Mr keeps
                                 ' growing.
-                                ch_Teki1_1_Mr1_1(ti1_1) += 3 '//ÈºÛé]p
+                                ch_Teki1_1_Mr1_1(ti1_1) += 3
                             End If
                             If (ch_Teki1_1_Mrt1_1(ti1_1) >= 31) And (ch_Teki1_1_Mrt1_1(ti1_1) <= 60) Then
-                                ch_Teki1_1_Mr1_1(ti1_1) += 3 '//ÈºÛé]p
+                                ch_Teki1_1_Mr1_1(ti1_1) += 3
                             End If
                             If (ch_Teki1_1_Mrt1_1(ti1_1) >= 61) And (ch_Teki1_1_Mrt1_1(ti1_1) <= 90) Then
-                                ch_Teki1_1_Mr1_1(ti1_1) += 3 '//ÈºÛé]p
+                                ch_Teki1_1_Mr1_1(ti1_1) += 3
                             End If
                             If (ch_Teki1_1_Mrt1_1(ti1_1) >= 91) And (ch_Teki1_1_Mrt1_1(ti1_1) <= 120) Then
-                                ch_Teki1_1_Mr1_1(ti1_1) += 3 '//ÈºÛé]p
+                                ch_Teki1_1_Mr1_1(ti1_1) += 3
                             End If
 
                             If ch_Teki1_1_Mrt1_1(ti1_1) >= 120 Then
                                 ch_Teki1_1_Mrt1_1(ti1_1) = 0
                             End If
 
-                            '//½_¶|ÌÛ¦ÊuÆÚ®	
                             ch_Teki1_1_Px(ti1_1) += (1 / 1) * Math.Cos((4.71238898038469) + (ch_Teki1_1_Mr1_1(ti1_1) * Math.PI) / 180)
                             ' Each term has a size of at most 1 and is rounded into an Integer, so
                             ' the circle adds only -1, 0 or +1 per frame on top of the Dx/Dy
@@ -186,27 +182,26 @@ Partial Public Class Form1
                     End If
                     If (ti1_1 = 31) Then
                         If (m_Back_No >= 1) Then
-                            If (ch_Teki1_1_Mrt1_1(ti1_1) >= 0) And (ch_Teki1_1_Mrt1_1(ti1_1) <= 120) Then '//_Ät
+                            If (ch_Teki1_1_Mrt1_1(ti1_1) >= 0) And (ch_Teki1_1_Mrt1_1(ti1_1) <= 120) Then
                                 ch_Teki1_1_Mrt1_1(ti1_1) += 1
                             End If
                             If (ch_Teki1_1_Mrt1_1(ti1_1) >= 1) And (ch_Teki1_1_Mrt1_1(ti1_1) <= 30) Then
-                                ch_Teki1_1_Mr1_1(ti1_1) -= 3 '//ÈºÛé]p
+                                ch_Teki1_1_Mr1_1(ti1_1) -= 3
                             End If
                             If (ch_Teki1_1_Mrt1_1(ti1_1) >= 31) And (ch_Teki1_1_Mrt1_1(ti1_1) <= 60) Then
-                                ch_Teki1_1_Mr1_1(ti1_1) -= 3 '//ÈºÛé]p
+                                ch_Teki1_1_Mr1_1(ti1_1) -= 3
                             End If
                             If (ch_Teki1_1_Mrt1_1(ti1_1) >= 61) And (ch_Teki1_1_Mrt1_1(ti1_1) <= 90) Then
-                                ch_Teki1_1_Mr1_1(ti1_1) -= 3 '//ÈºÛé]p
+                                ch_Teki1_1_Mr1_1(ti1_1) -= 3
                             End If
                             If (ch_Teki1_1_Mrt1_1(ti1_1) >= 91) And (ch_Teki1_1_Mrt1_1(ti1_1) <= 120) Then
-                                ch_Teki1_1_Mr1_1(ti1_1) -= 3 '//ÈºÛé]p
+                                ch_Teki1_1_Mr1_1(ti1_1) -= 3
                             End If
 
                             If ch_Teki1_1_Mrt1_1(ti1_1) >= 120 Then
                                 ch_Teki1_1_Mrt1_1(ti1_1) = 0
                             End If
 
-                            '//½_¶|ÌÛ¦ÊuÆÚ®	
                             ch_Teki1_1_Px(ti1_1) += (1 / 1) * Math.Cos((4.71238898038469) + (ch_Teki1_1_Mr1_1(ti1_1) * Math.PI) / 180)
                             ch_Teki1_1_Py(ti1_1) += (1 / 1) * Math.Sin((4.71238898038469) + (ch_Teki1_1_Mr1_1(ti1_1) * Math.PI) / 180)
                             ch_Teki1_1_Px(ti1_1) += ch_Teki1_1_Dx(ti1_1)
