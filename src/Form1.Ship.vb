@@ -435,14 +435,14 @@ Partial Public Class Form1
                         sp_bl_1y_Ray2_ww1_x(m_Suu, bl_Ray2_ww1_St(m_Suu)) = ch_jiki1_Ray2_ww1_x(m_Suu) + 1
                         sp_bl_1y_Ray2_ww1_y(m_Suu, bl_Ray2_ww1_St(m_Suu)) = ch_jiki1_Ray2_ww1_y(m_Suu) + 1
 
-                        bl_Ray2_ww1_Dr(m_Suu, bl_Ray2_ww1_St(m_Suu)) = System.Math.PI
+                        bl_Ray2_ww1_Dr(m_Suu, bl_Ray2_ww1_St(m_Suu)) = Math.PI
 
                         bl_Ray2_ww1_Dr2(m_Suu, bl_Ray2_ww1_St(m_Suu)) = Math.Atan2((ch_Teki1_1_Py(m_Suu) + 15) - (sp_bl_1y_Ray2_ww1_y(m_Suu, bl_Ray2_ww1_St(m_Suu)) + 1), (ch_Teki1_1_Px(m_Suu) + 15) - (sp_bl_1y_Ray2_ww1_x(m_Suu, bl_Ray2_ww1_St(m_Suu)) + 1))
 
-                        ' 57.29577951308232 is 180/π, converting the radian heading to degrees for
-                        ' the sprite rotation. Dr starts at π, so a new segment first points
-                        ' directly away from the enemy centre.
-                        bl_Ray2_ww1_D_Mt(m_Suu, bl_Ray2_ww1_St(m_Suu)) = (bl_Ray2_ww1_Dr(m_Suu, bl_Ray2_ww1_St(m_Suu)) + bl_Ray2_ww1_Dr2(m_Suu, bl_Ray2_ww1_St(m_Suu))) * 57.29577951308232
+                        ' 180/π turns the radian heading into degrees for the sprite rotation. Dr
+                        ' starts at π, so a new segment first points directly away from the enemy
+                        ' centre.
+                        bl_Ray2_ww1_D_Mt(m_Suu, bl_Ray2_ww1_St(m_Suu)) = (bl_Ray2_ww1_Dr(m_Suu, bl_Ray2_ww1_St(m_Suu)) + bl_Ray2_ww1_Dr2(m_Suu, bl_Ray2_ww1_St(m_Suu))) * (180 / Math.PI)
 
                         sp_bl_1y_Ray2_ww1_rot(m_Suu, bl_Ray2_ww1_St(m_Suu)) = bl_Ray2_ww1_D_Mt(m_Suu, bl_Ray2_ww1_St(m_Suu))
 
@@ -467,26 +467,25 @@ Partial Public Class Form1
                     If sp_bl_1y_Ray2_ww1_active(m_Suu, m_Suu_I) = 1 Then
                         If bl_Ray2_ww1_St(m_Suu) >= 0 + m_Suu_I And bl_Ray2_ww1_St(m_Suu) <= 20 + m_Suu_I Then
 
-                            ' Segments of odd-numbered enemies turn by minus 0.14959965017094254
-                            ' rad per frame and those of even ones turn by plus the same, so
-                            ' paired lasers curl in opposite directions. That step is π/21, so 21
-                            ' frames turn the start offset of π to 0 or 2π, and the heading ends
-                            ' up pointing straight at the target.
+                            ' Segments of odd-numbered enemies turn by minus π/21 rad per frame
+                            ' and those of even ones turn by plus the same, so paired lasers curl
+                            ' in opposite directions. 21 frames turn the start offset of π to 0
+                            ' or 2π, and the heading ends up pointing straight at the target.
                             If m_Suu = 1 Or m_Suu = 3 Or m_Suu = 5 Or m_Suu = 7 Or m_Suu = 9 Or m_Suu = 11 Or m_Suu = 13 Or m_Suu = 15 Or m_Suu = 17 Or m_Suu = 19 Or m_Suu = 21 Or m_Suu = 23 Or m_Suu = 25 Or m_Suu = 27 Or m_Suu = 29 Or m_Suu = 31 Or m_Suu = 33 Or m_Suu = 35 Or m_Suu = 37 Or m_Suu = 39 Or m_Suu = 41 Or m_Suu = 43 Or m_Suu = 45 Or m_Suu = 47 Or m_Suu = 49 Or m_Suu = 51 Or m_Suu = 53 Or m_Suu = ch_Teki1_1_MAX Then _
-                            bl_Ray2_ww1_Dr(m_Suu, m_Suu_I) = bl_Ray2_ww1_Dr(m_Suu, m_Suu_I) + -0.14959965017094254
+                            bl_Ray2_ww1_Dr(m_Suu, m_Suu_I) = bl_Ray2_ww1_Dr(m_Suu, m_Suu_I) - Math.PI / 21
 
                             If m_Suu = 0 Or m_Suu = 2 Or m_Suu = 4 Or m_Suu = 6 Or m_Suu = 8 Or m_Suu = 10 Or m_Suu = 12 Or m_Suu = 14 Or m_Suu = 16 Or m_Suu = 18 Or m_Suu = 20 Or m_Suu = 22 Or m_Suu = 24 Or m_Suu = 26 Or m_Suu = 28 Or m_Suu = 30 Or m_Suu = 32 Or m_Suu = 34 Or m_Suu = 36 Or m_Suu = 38 Or m_Suu = 40 Or m_Suu = 42 Or m_Suu = 44 Or m_Suu = 46 Or m_Suu = 48 Or m_Suu = 50 Or m_Suu = 52 Or m_Suu = 54 Then _
-                            bl_Ray2_ww1_Dr(m_Suu, m_Suu_I) = bl_Ray2_ww1_Dr(m_Suu, m_Suu_I) + 0.14959965017094254
+                            bl_Ray2_ww1_Dr(m_Suu, m_Suu_I) = bl_Ray2_ww1_Dr(m_Suu, m_Suu_I) + Math.PI / 21
 
-                            bl_Ray2_ww1_Dr2(m_Suu, m_Suu_I) = System.Math.Atan2((ch_Teki1_1_Py(m_Suu) + 15) - (sp_bl_1y_Ray2_ww1_y(m_Suu, m_Suu_I) + 1), (ch_Teki1_1_Px(m_Suu) + 15) - (sp_bl_1y_Ray2_ww1_x(m_Suu, m_Suu_I) + 1))
+                            bl_Ray2_ww1_Dr2(m_Suu, m_Suu_I) = Math.Atan2((ch_Teki1_1_Py(m_Suu) + 15) - (sp_bl_1y_Ray2_ww1_y(m_Suu, m_Suu_I) + 1), (ch_Teki1_1_Px(m_Suu) + 15) - (sp_bl_1y_Ray2_ww1_x(m_Suu, m_Suu_I) + 1))
 
-                            bl_Ray2_ww1_D_Mt(m_Suu, m_Suu_I) = (bl_Ray2_ww1_Dr(m_Suu, m_Suu_I) + bl_Ray2_ww1_Dr2(m_Suu, m_Suu_I)) * 57.29577951308232
+                            bl_Ray2_ww1_D_Mt(m_Suu, m_Suu_I) = (bl_Ray2_ww1_Dr(m_Suu, m_Suu_I) + bl_Ray2_ww1_Dr2(m_Suu, m_Suu_I)) * (180 / Math.PI)
 
                             sp_bl_1y_Ray2_ww1_rot(m_Suu, m_Suu_I) = bl_Ray2_ww1_D_Mt(m_Suu, m_Suu_I)
 
-                            bl_Ray2_ww1_dx(m_Suu, m_Suu_I) = 8 * System.Math.Cos(bl_Ray2_ww1_Dr(m_Suu, m_Suu_I) + bl_Ray2_ww1_Dr2(m_Suu, m_Suu_I))
+                            bl_Ray2_ww1_dx(m_Suu, m_Suu_I) = 8 * Math.Cos(bl_Ray2_ww1_Dr(m_Suu, m_Suu_I) + bl_Ray2_ww1_Dr2(m_Suu, m_Suu_I))
 
-                            bl_Ray2_ww1_dy(m_Suu, m_Suu_I) = 12 * System.Math.Sin(bl_Ray2_ww1_Dr(m_Suu, m_Suu_I) + bl_Ray2_ww1_Dr2(m_Suu, m_Suu_I))
+                            bl_Ray2_ww1_dy(m_Suu, m_Suu_I) = 12 * Math.Sin(bl_Ray2_ww1_Dr(m_Suu, m_Suu_I) + bl_Ray2_ww1_Dr2(m_Suu, m_Suu_I))
 
                             sp_bl_1y_Ray2_ww1_x(m_Suu, m_Suu_I) = sp_bl_1y_Ray2_ww1_x(m_Suu, m_Suu_I) + bl_Ray2_ww1_dx(m_Suu, m_Suu_I)
                             sp_bl_1y_Ray2_ww1_y(m_Suu, m_Suu_I) = sp_bl_1y_Ray2_ww1_y(m_Suu, m_Suu_I) + bl_Ray2_ww1_dy(m_Suu, m_Suu_I)
@@ -497,15 +496,15 @@ Partial Public Class Form1
                         ' px per frame along the target heading, aimed again each frame.
                         If bl_Ray2_ww1_St(m_Suu) >= 21 + m_Suu_I Then
 
-                            bl_Ray2_ww1_Dr2(m_Suu, m_Suu_I) = System.Math.Atan2((ch_Teki1_1_Py(m_Suu) + 15) - (sp_bl_1y_Ray2_ww1_y(m_Suu, m_Suu_I) + 1), (ch_Teki1_1_Px(m_Suu) + 15) - (sp_bl_1y_Ray2_ww1_x(m_Suu, m_Suu_I) + 1))
+                            bl_Ray2_ww1_Dr2(m_Suu, m_Suu_I) = Math.Atan2((ch_Teki1_1_Py(m_Suu) + 15) - (sp_bl_1y_Ray2_ww1_y(m_Suu, m_Suu_I) + 1), (ch_Teki1_1_Px(m_Suu) + 15) - (sp_bl_1y_Ray2_ww1_x(m_Suu, m_Suu_I) + 1))
 
-                            bl_Ray2_ww1_D_Mt(m_Suu, m_Suu_I) = (bl_Ray2_ww1_Dr(m_Suu, m_Suu_I) + bl_Ray2_ww1_Dr2(m_Suu, m_Suu_I)) * 57.29577951308232
+                            bl_Ray2_ww1_D_Mt(m_Suu, m_Suu_I) = (bl_Ray2_ww1_Dr(m_Suu, m_Suu_I) + bl_Ray2_ww1_Dr2(m_Suu, m_Suu_I)) * (180 / Math.PI)
 
                             sp_bl_1y_Ray2_ww1_rot(m_Suu, m_Suu_I) = bl_Ray2_ww1_D_Mt(m_Suu, m_Suu_I)
 
-                            bl_Ray2_ww1_dx(m_Suu, m_Suu_I) = 15 * System.Math.Cos(bl_Ray2_ww1_Dr(m_Suu, m_Suu_I) + bl_Ray2_ww1_Dr2(m_Suu, m_Suu_I))
+                            bl_Ray2_ww1_dx(m_Suu, m_Suu_I) = 15 * Math.Cos(bl_Ray2_ww1_Dr(m_Suu, m_Suu_I) + bl_Ray2_ww1_Dr2(m_Suu, m_Suu_I))
 
-                            bl_Ray2_ww1_dy(m_Suu, m_Suu_I) = 15 * System.Math.Sin(bl_Ray2_ww1_Dr(m_Suu, m_Suu_I) + bl_Ray2_ww1_Dr2(m_Suu, m_Suu_I))
+                            bl_Ray2_ww1_dy(m_Suu, m_Suu_I) = 15 * Math.Sin(bl_Ray2_ww1_Dr(m_Suu, m_Suu_I) + bl_Ray2_ww1_Dr2(m_Suu, m_Suu_I))
 
                             sp_bl_1y_Ray2_ww1_x(m_Suu, m_Suu_I) = sp_bl_1y_Ray2_ww1_x(m_Suu, m_Suu_I) + bl_Ray2_ww1_dx(m_Suu, m_Suu_I)
                             sp_bl_1y_Ray2_ww1_y(m_Suu, m_Suu_I) = sp_bl_1y_Ray2_ww1_y(m_Suu, m_Suu_I) + bl_Ray2_ww1_dy(m_Suu, m_Suu_I)

@@ -15,8 +15,8 @@ Partial Public Class Form1
                     ' The step for bullet j uses an angle of 10 * j degrees. x subtracts the
                     ' cosine, so j = 0 moves left. CInt rounds the scaled step to a whole pixel
                     ' each tick, for example 5 * Cos(30 deg) = 4.33, which rounds to 4.
-                    ch_Teki1_1_Val36e_1_1_x(i, j) = ch_Teki1_1_Val36e_1_1_x(i, j) - CInt(ch_Teki1_1_Val36e_1_1_dx(i, j) * System.Math.Cos(10 * j * System.Math.PI / 180))
-                    ch_Teki1_1_Val36e_1_1_y(i, j) = ch_Teki1_1_Val36e_1_1_y(i, j) + CInt(ch_Teki1_1_Val36e_1_1_dy(i, j) * System.Math.Sin(10 * j * System.Math.PI / 180))
+                    ch_Teki1_1_Val36e_1_1_x(i, j) = ch_Teki1_1_Val36e_1_1_x(i, j) - CInt(ch_Teki1_1_Val36e_1_1_dx(i, j) * Math.Cos(10 * j * Math.PI / 180))
+                    ch_Teki1_1_Val36e_1_1_y(i, j) = ch_Teki1_1_Val36e_1_1_y(i, j) + CInt(ch_Teki1_1_Val36e_1_1_dy(i, j) * Math.Sin(10 * j * Math.PI / 180))
                 End If
                 ' The test reads bullet 0 of row i, not bullet j. Once bullet 0 passes the margins
                 ' (500 sideways, 1000 vertically), it is parked at -2550, so every later j in the
@@ -78,7 +78,7 @@ Partial Public Class Form1
             ' Speed rises by one per m_Back_No.
             ch_Teki1_1_M_Val1_1_0_dx(Kazu0, Kazu1) = 12 + m_Back_No
             ch_Teki1_1_M_Val1_1_0_dy(Kazu0, Kazu1) = 12 + m_Back_No
-            ch_Teki1_1_M_Val1_1_0_dr(Kazu0, Kazu1) = System.Math.PI
+            ch_Teki1_1_M_Val1_1_0_dr(Kazu0, Kazu1) = Math.PI
             ch_Teki1_1_M_Val1_1_0_drt(Kazu0, Kazu1) = 0
             ch_Teki1_1_M_Val1_1_0_acnt(Kazu0, Kazu1) = 0
             ch_Teki1_1_M_Val1_1_0_cnt(Kazu0) = 0
@@ -127,10 +127,10 @@ Partial Public Class Form1
                         ' With dr = PI, Sin(PI) * 12 rounds to 0, so for ticks 1 to 6 the shot
                         ' moves only left, 12 per tick. From tick 7 the PI / 2 angle moves it
                         ' straight down.
-                        ch_Teki1_1_M_Val1_1_0_dr(i, j) = System.Math.PI
+                        ch_Teki1_1_M_Val1_1_0_dr(i, j) = Math.PI
                     End If
                     If ch_Teki1_1_M_Val1_1_0_drt(i, j) >= 7 And ch_Teki1_1_M_Val1_1_0_drt(i, j) <= 15 Then
-                        ch_Teki1_1_M_Val1_1_0_dr(i, j) = System.Math.PI / 2
+                        ch_Teki1_1_M_Val1_1_0_dr(i, j) = Math.PI / 2
                     End If
                     If ch_Teki1_1_M_Val1_1_0_drt(i, j) >= 16 And ch_Teki1_1_M_Val1_1_0_drt(i, j) <= 60 Then
                         ' This angle is just under PI / 2. With dx = dy = 12 (m_Back_No 0), x
@@ -144,8 +144,8 @@ Partial Public Class Form1
                     If ch_Teki1_1_M_Val1_1_0_drt(i, j) >= 60 Then
                         ch_Teki1_1_M_Val1_1_0_drt(i, j) = 61
                     End If
-                    ch_Teki1_1_M_Val1_1_0_x(i, j) = ch_Teki1_1_M_Val1_1_0_x(i, j) + CInt(ch_Teki1_1_M_Val1_1_0_dx(i, j) * System.Math.Cos(ch_Teki1_1_M_Val1_1_0_dr(i, j)))
-                    ch_Teki1_1_M_Val1_1_0_y(i, j) = ch_Teki1_1_M_Val1_1_0_y(i, j) + CInt(ch_Teki1_1_M_Val1_1_0_dy(i, j) * System.Math.Sin(ch_Teki1_1_M_Val1_1_0_dr(i, j)))
+                    ch_Teki1_1_M_Val1_1_0_x(i, j) = ch_Teki1_1_M_Val1_1_0_x(i, j) + CInt(ch_Teki1_1_M_Val1_1_0_dx(i, j) * Math.Cos(ch_Teki1_1_M_Val1_1_0_dr(i, j)))
+                    ch_Teki1_1_M_Val1_1_0_y(i, j) = ch_Teki1_1_M_Val1_1_0_y(i, j) + CInt(ch_Teki1_1_M_Val1_1_0_dy(i, j) * Math.Sin(ch_Teki1_1_M_Val1_1_0_dr(i, j)))
                     ' A unit hit by a shot (bonbon) explodes for ten ticks, then is moved below the
                     ' field, so the test below clears it.
                     If ch_Teki1_1_M_Val1_1_0_bonbon(i, j) = 1 Then
@@ -255,7 +255,7 @@ Partial Public Class Form1
                         ch_Teki1_1_M_Val1_1_1_dr(i, j) = 0
                     End If
                     If ch_Teki1_1_M_Val1_1_1_drt(i, j) >= 7 And ch_Teki1_1_M_Val1_1_1_drt(i, j) <= 15 Then
-                        ch_Teki1_1_M_Val1_1_1_dr(i, j) = System.Math.PI / 2
+                        ch_Teki1_1_M_Val1_1_1_dr(i, j) = Math.PI / 2
                     End If
                     If ch_Teki1_1_M_Val1_1_1_drt(i, j) >= 16 And ch_Teki1_1_M_Val1_1_1_drt(i, j) <= 60 Then
                         ' This angle is just over PI / 2, so Cos is small and negative. With speed
@@ -266,8 +266,8 @@ Partial Public Class Form1
                     If ch_Teki1_1_M_Val1_1_1_drt(i, j) >= 60 Then
                         ch_Teki1_1_M_Val1_1_1_drt(i, j) = 61
                     End If
-                    ch_Teki1_1_M_Val1_1_1_x(i, j) = ch_Teki1_1_M_Val1_1_1_x(i, j) + CInt(ch_Teki1_1_M_Val1_1_1_dx(i, j) * System.Math.Cos(ch_Teki1_1_M_Val1_1_1_dr(i, j)))
-                    ch_Teki1_1_M_Val1_1_1_y(i, j) = ch_Teki1_1_M_Val1_1_1_y(i, j) + CInt(ch_Teki1_1_M_Val1_1_1_dy(i, j) * System.Math.Sin(ch_Teki1_1_M_Val1_1_1_dr(i, j)))
+                    ch_Teki1_1_M_Val1_1_1_x(i, j) = ch_Teki1_1_M_Val1_1_1_x(i, j) + CInt(ch_Teki1_1_M_Val1_1_1_dx(i, j) * Math.Cos(ch_Teki1_1_M_Val1_1_1_dr(i, j)))
+                    ch_Teki1_1_M_Val1_1_1_y(i, j) = ch_Teki1_1_M_Val1_1_1_y(i, j) + CInt(ch_Teki1_1_M_Val1_1_1_dy(i, j) * Math.Sin(ch_Teki1_1_M_Val1_1_1_dr(i, j)))
                     ' A unit hit by a shot (bonbon) explodes for ten ticks, then is moved below the
                     ' field, so the test below clears it.
                     If ch_Teki1_1_M_Val1_1_1_bonbon(i, j) = 1 Then
