@@ -171,11 +171,11 @@ Partial Public Class Form1
                                 ch_Teki1_1_Mrt1_1(ti1_1) = 0
                             End If
 
-                            ch_Teki1_1_Px(ti1_1) += (1 / 1) * Math.Cos((4.71238898038469) + (ch_Teki1_1_Mr1_1(ti1_1) * Math.PI) / 180)
+                            ch_Teki1_1_Px(ti1_1) += (1 / 1) * Math.Cos(3 * Math.PI / 2 + (ch_Teki1_1_Mr1_1(ti1_1) * Math.PI) / 180)
                             ' Each term has a size of at most 1 and is rounded into an Integer, so
                             ' the circle adds only -1, 0 or +1 per frame on top of the Dx/Dy
                             ' drift.
-                            ch_Teki1_1_Py(ti1_1) += (1 / 1) * Math.Sin((4.71238898038469) + (ch_Teki1_1_Mr1_1(ti1_1) * Math.PI) / 180)
+                            ch_Teki1_1_Py(ti1_1) += (1 / 1) * Math.Sin(3 * Math.PI / 2 + (ch_Teki1_1_Mr1_1(ti1_1) * Math.PI) / 180)
                             ch_Teki1_1_Px(ti1_1) += ch_Teki1_1_Dx(ti1_1)
                             ch_Teki1_1_Py(ti1_1) += ch_Teki1_1_Dy(ti1_1)
                         End If
@@ -202,8 +202,8 @@ Partial Public Class Form1
                                 ch_Teki1_1_Mrt1_1(ti1_1) = 0
                             End If
 
-                            ch_Teki1_1_Px(ti1_1) += (1 / 1) * Math.Cos((4.71238898038469) + (ch_Teki1_1_Mr1_1(ti1_1) * Math.PI) / 180)
-                            ch_Teki1_1_Py(ti1_1) += (1 / 1) * Math.Sin((4.71238898038469) + (ch_Teki1_1_Mr1_1(ti1_1) * Math.PI) / 180)
+                            ch_Teki1_1_Px(ti1_1) += (1 / 1) * Math.Cos(3 * Math.PI / 2 + (ch_Teki1_1_Mr1_1(ti1_1) * Math.PI) / 180)
+                            ch_Teki1_1_Py(ti1_1) += (1 / 1) * Math.Sin(3 * Math.PI / 2 + (ch_Teki1_1_Mr1_1(ti1_1) * Math.PI) / 180)
                             ch_Teki1_1_Px(ti1_1) += ch_Teki1_1_Dx(ti1_1)
                             ch_Teki1_1_Py(ti1_1) += ch_Teki1_1_Dy(ti1_1)
                         End If

@@ -62,7 +62,7 @@ Partial Public Class Form1
 			ch_Teki1_1_E_Val1_6_2_2_dy(Kazu0, Kazu1) = 16
 			' dr is 5*pi/8 radians (112.5 degrees). With dx = dy = 16, each move gives x about
 			' -6.1 and y about +14.8.
-			ch_Teki1_1_E_Val1_6_2_2_dr(Kazu0, Kazu1) = 1.9634954084936207
+			ch_Teki1_1_E_Val1_6_2_2_dr(Kazu0, Kazu1) = 5 * Math.PI / 8
 			ch_Teki1_1_E_Val1_6_2_2_drt(Kazu0, Kazu1) = 0
 			' Clearing cnt here means the gaps between shots widen. From a fresh start with every
 			' slot free, SetTeki1_1_E_Val1_6_2_2 fires slots 1 to 6 on calls 2, 5, 9, 14, 20 and
@@ -144,7 +144,7 @@ Partial Public Class Form1
 			ch_Teki1_1_E_Val1_6_2_3_dy(Kazu0, Kazu1) = 16
 			' 11*pi/16 radians (123.75 degrees), giving a step of about x -8.9 and y +13.3 per
 			' move.
-			ch_Teki1_1_E_Val1_6_2_3_dr(Kazu0, Kazu1) = 2.1598449493429825
+			ch_Teki1_1_E_Val1_6_2_3_dr(Kazu0, Kazu1) = 11 * Math.PI / 16
 			ch_Teki1_1_E_Val1_6_2_3_drt(Kazu0, Kazu1) = 0
 			ch_Teki1_1_E_Val1_6_2_3_cnt(Kazu0) = 0
 			ch_Teki1_1_E_Val1_6_2_3_active(Kazu0, Kazu1) = 1
@@ -221,7 +221,7 @@ Partial Public Class Form1
 			ch_Teki1_1_E_Val1_6_2_4_dx(Kazu0, Kazu1) = 16
 			ch_Teki1_1_E_Val1_6_2_4_dy(Kazu0, Kazu1) = 16
 			' 3*pi/4 radians (135 degrees), giving a step of about x -11.3 and y +11.3 per move.
-			ch_Teki1_1_E_Val1_6_2_4_dr(Kazu0, Kazu1) = 2.356194490192345
+			ch_Teki1_1_E_Val1_6_2_4_dr(Kazu0, Kazu1) = 3 * Math.PI / 4
 			ch_Teki1_1_E_Val1_6_2_4_drt(Kazu0, Kazu1) = 0
 			ch_Teki1_1_E_Val1_6_2_4_cnt(Kazu0) = 0
 			ch_Teki1_1_E_Val1_6_2_4_active(Kazu0, Kazu1) = 1

@@ -136,7 +136,7 @@ Partial Public Class Form1
                         ' This angle is just under PI / 2. With dx = dy = 12 (m_Back_No 0), x
                         ' moves by CInt(12 * Cos) = 1 and y by 12 per tick, so the shot drifts
                         ' slightly right while falling.
-                        ch_Teki1_1_M_Val1_1_0_dr(i, j) = 1.4835298641951802
+                        ch_Teki1_1_M_Val1_1_0_dr(i, j) = (Math.PI / 180) * 85
                     End If
                     ' This runs after the range checks, so tick 60 still sets dr. The clamp to 61
                     ' stops drt from growing, and later ticks match no range, so dr keeps its last
@@ -261,7 +261,7 @@ Partial Public Class Form1
                         ' This angle is just over PI / 2, so Cos is small and negative. With speed
                         ' 12, x moves by -1 and y by 12 per tick, mirroring the drift of
                         ' M_Val1_1_0.
-                        ch_Teki1_1_M_Val1_1_1_dr(i, j) = 1.6580627893946132
+                        ch_Teki1_1_M_Val1_1_1_dr(i, j) = (Math.PI / 180) * 95
                     End If
                     If ch_Teki1_1_M_Val1_1_1_drt(i, j) >= 60 Then
                         ch_Teki1_1_M_Val1_1_1_drt(i, j) = 61

@@ -70,34 +70,33 @@ Partial Public Class Form1
             ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dx(Kazu0, Kazu1) = 20
             ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dy(Kazu0, Kazu1) = 20
             ' Slot angles sweep back and forth in 10 degree steps: 140 to 100 over slots 0 to 4,
-            ' back to 140 by slot 8, and the same pattern repeats from slot 18. The constants are
-            ' these angles in radians, so 2.4435 is 140 degrees.
+            ' back to 140 by slot 8, and the same pattern repeats from slot 18.
             If (Kazu1 = 0 Or Kazu1 = 17 Or Kazu1 = 18 Or Kazu1 = 35 Or Kazu1 = 36) Then
-                ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dr(Kazu0, Kazu1) = 2.443460952792061
+                ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dr(Kazu0, Kazu1) = (2 * Math.PI) * (140 / 360)
             End If
             If (Kazu1 = 1 Or Kazu1 = 16 Or Kazu1 = 19 Or Kazu1 = 34) Then
-                ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dr(Kazu0, Kazu1) = 2.2689280275926285
+                ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dr(Kazu0, Kazu1) = (2 * Math.PI) * (130 / 360)
             End If
             If (Kazu1 = 2 Or Kazu1 = 15 Or Kazu1 = 20 Or Kazu1 = 33) Then
-                ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dr(Kazu0, Kazu1) = 2.0943951023931957
+                ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dr(Kazu0, Kazu1) = (2 * Math.PI) * (120 / 360)
             End If
             If (Kazu1 = 3 Or Kazu1 = 14 Or Kazu1 = 21 Or Kazu1 = 32) Then
-                ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dr(Kazu0, Kazu1) = 1.9198621771937625
+                ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dr(Kazu0, Kazu1) = (2 * Math.PI) * (110 / 360)
             End If
             If (Kazu1 = 4 Or Kazu1 = 13 Or Kazu1 = 22 Or Kazu1 = 31) Then
-                ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dr(Kazu0, Kazu1) = 1.7453292519943295
+                ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dr(Kazu0, Kazu1) = (2 * Math.PI) * (100 / 360)
             End If
             If (Kazu1 = 5 Or Kazu1 = 12 Or Kazu1 = 23 Or Kazu1 = 30) Then
-                ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dr(Kazu0, Kazu1) = 1.9198621771937625
+                ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dr(Kazu0, Kazu1) = (2 * Math.PI) * (110 / 360)
             End If
             If (Kazu1 = 6 Or Kazu1 = 11 Or Kazu1 = 24 Or Kazu1 = 29) Then
-                ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dr(Kazu0, Kazu1) = 2.0943951023931957
+                ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dr(Kazu0, Kazu1) = (2 * Math.PI) * (120 / 360)
             End If
             If (Kazu1 = 7 Or Kazu1 = 10 Or Kazu1 = 25 Or Kazu1 = 28) Then
-                ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dr(Kazu0, Kazu1) = 2.2689280275926285
+                ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dr(Kazu0, Kazu1) = (2 * Math.PI) * (130 / 360)
             End If
             If (Kazu1 = 8 Or Kazu1 = 9 Or Kazu1 = 26 Or Kazu1 = 27) Then
-                ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dr(Kazu0, Kazu1) = 2.443460952792061
+                ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dr(Kazu0, Kazu1) = (2 * Math.PI) * (140 / 360)
             End If
             ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_drt(Kazu0, Kazu1) = 0
             ' Every placement resets the shared counter. On later Set calls the counter climbs
@@ -279,34 +278,33 @@ Partial Public Class Form1
             ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_y(Kazu0, Kazu1) = ch_Teki1_1_Py(Kazu0) + -5 + 10
             ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_dx(Kazu0, Kazu1) = 20
             ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_dy(Kazu0, Kazu1) = 20
-            ' Slot angles sweep 40 to 80 degrees and back in 10 degree steps. 0.6981 is 40
-            ' degrees, and 1.3963 is 80 degrees.
+            ' Slot angles sweep 40 to 80 degrees and back in 10 degree steps.
             If (Kazu1 = 0 Or Kazu1 = 17 Or Kazu1 = 18 Or Kazu1 = 35 Or Kazu1 = 36) Then
-                ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_dr(Kazu0, Kazu1) = 0.6981317007977318
+                ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_dr(Kazu0, Kazu1) = (2 * Math.PI) * (40 / 360)
             End If
             If (Kazu1 = 1 Or Kazu1 = 16 Or Kazu1 = 19 Or Kazu1 = 34) Then
-                ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_dr(Kazu0, Kazu1) = 0.8726646259971648
+                ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_dr(Kazu0, Kazu1) = (2 * Math.PI) * (50 / 360)
             End If
             If (Kazu1 = 2 Or Kazu1 = 15 Or Kazu1 = 20 Or Kazu1 = 33) Then
-                ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_dr(Kazu0, Kazu1) = 1.0471975511965976
+                ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_dr(Kazu0, Kazu1) = (2 * Math.PI) * (60 / 360)
             End If
             If (Kazu1 = 3 Or Kazu1 = 14 Or Kazu1 = 21 Or Kazu1 = 32) Then
-                ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_dr(Kazu0, Kazu1) = 1.2217304763960306
+                ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_dr(Kazu0, Kazu1) = (2 * Math.PI) * (70 / 360)
             End If
             If (Kazu1 = 4 Or Kazu1 = 13 Or Kazu1 = 22 Or Kazu1 = 31) Then
-                ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_dr(Kazu0, Kazu1) = 1.3962634015954636
+                ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_dr(Kazu0, Kazu1) = (2 * Math.PI) * (80 / 360)
             End If
             If (Kazu1 = 5 Or Kazu1 = 12 Or Kazu1 = 23 Or Kazu1 = 30) Then
-                ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_dr(Kazu0, Kazu1) = 1.2217304763960306
+                ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_dr(Kazu0, Kazu1) = (2 * Math.PI) * (70 / 360)
             End If
             If (Kazu1 = 6 Or Kazu1 = 11 Or Kazu1 = 24 Or Kazu1 = 29) Then
-                ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_dr(Kazu0, Kazu1) = 1.0471975511965976
+                ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_dr(Kazu0, Kazu1) = (2 * Math.PI) * (60 / 360)
             End If
             If (Kazu1 = 7 Or Kazu1 = 10 Or Kazu1 = 25 Or Kazu1 = 28) Then
-                ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_dr(Kazu0, Kazu1) = 0.8726646259971648
+                ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_dr(Kazu0, Kazu1) = (2 * Math.PI) * (50 / 360)
             End If
             If (Kazu1 = 8 Or Kazu1 = 9 Or Kazu1 = 26 Or Kazu1 = 27) Then
-                ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_dr(Kazu0, Kazu1) = 0.6981317007977318
+                ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_dr(Kazu0, Kazu1) = (2 * Math.PI) * (40 / 360)
             End If
             ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_drt(Kazu0, Kazu1) = 0
             ' As with the left-hand volley, each placement restarts this enemy's counter, so the
