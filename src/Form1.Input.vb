@@ -86,43 +86,43 @@ Partial Public Class Form1
         ' Increment first, then match. The first click moves from the default 0 to preset 1.
         igs1_1 = igs1_1 + 1
         If igs1_1 = 0 Then
-            picOnScreen1.Location = New System.Drawing.Size(0, 0)
+            picOnScreen1.Location = New System.Drawing.Point(0, 0)
             picOnScreen1.Size = New System.Drawing.Size(270, 480)
         End If
         ' Only this preset moves the window, to the screen origin.
         If igs1_1 = 1 Then
-            Me.Location = New System.Drawing.Size(0, 0)
-            picOnScreen1.Location = New System.Drawing.Size(548, 144)
+            Me.Location = New System.Drawing.Point(0, 0)
+            picOnScreen1.Location = New System.Drawing.Point(548, 144)
             picOnScreen1.Size = New System.Drawing.Size(270, 480)
         End If
         ' Presets 0 to 5 are portrait (width below height, for example 270x480). Presets 6 to 8
         ' are landscape.
         If igs1_1 = 2 Then
-            picOnScreen1.Location = New System.Drawing.Size(503, 64)
+            picOnScreen1.Location = New System.Drawing.Point(503, 64)
             picOnScreen1.Size = New System.Drawing.Size(360, 640)
         End If
         If igs1_1 = 3 Then
-            picOnScreen1.Location = New System.Drawing.Size(467, 0)
+            picOnScreen1.Location = New System.Drawing.Point(467, 0)
             picOnScreen1.Size = New System.Drawing.Size(432, 768)
         End If
         If igs1_1 = 4 Then
-            picOnScreen1.Location = New System.Drawing.Size(383, 0)
+            picOnScreen1.Location = New System.Drawing.Point(383, 0)
             picOnScreen1.Size = New System.Drawing.Size(600, 1067)
         End If
         If igs1_1 = 5 Then
-            picOnScreen1.Location = New System.Drawing.Size(548, 144)
+            picOnScreen1.Location = New System.Drawing.Point(548, 144)
             picOnScreen1.Size = New System.Drawing.Size(270, 480)
         End If
         If igs1_1 = 6 Then
-            picOnScreen1.Location = New System.Drawing.Size(440, 264)
+            picOnScreen1.Location = New System.Drawing.Point(440, 264)
             picOnScreen1.Size = New System.Drawing.Size(480, 270)
         End If
         If igs1_1 = 7 Then
-            picOnScreen1.Location = New System.Drawing.Size(365, 184)
+            picOnScreen1.Location = New System.Drawing.Point(365, 184)
             picOnScreen1.Size = New System.Drawing.Size(640, 360)
         End If
         If igs1_1 = 8 Then
-            picOnScreen1.Location = New System.Drawing.Size(0, -1)
+            picOnScreen1.Location = New System.Drawing.Point(0, -1)
             picOnScreen1.Size = New System.Drawing.Size(1369, 776)
         End If
         ' The click that reaches 9 changes no layout and only resets to -1. The next click then

@@ -22,7 +22,7 @@ Partial Public Class Form1
         ' The form's outer size of 286 x 519 leaves 16 px of width and 39 px of height around this
         ' 270 x 480 area for the border and title bar. The real frame size depends on the system's
         ' window style, so the area can end up slightly larger or smaller than the client area.
-        picOnScreen1.Location = New Size(0, 0)
+        picOnScreen1.Location = New Point(0, 0)
         picOnScreen1.Size = New Size(270, 480)
 
         '背景画像設定
