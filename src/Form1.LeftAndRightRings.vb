@@ -298,12 +298,12 @@ Partial Public Class Form1
         ' leaves the screen.
         If ch_Teki1_1_Val36_1_2_1_active(Kazu0, Kazu1) = 0 Then
             ' New bullets start 60 right of and 30 below the enemy's Px, Py.
-            ch_Teki1_1_Val36_1_2_1_x(Kazu0, Kazu1) = ch_Teki1_1_Px(Kazu0) + (10) + (50)
-            ch_Teki1_1_Val36_1_2_1_y(Kazu0, Kazu1) = ch_Teki1_1_Py(Kazu0) + (10) + (20)
+            ch_Teki1_1_Val36_1_2_1_x(Kazu0, Kazu1) = ch_Teki1_1_Px(Kazu0) + 10 + 50
+            ch_Teki1_1_Val36_1_2_1_y(Kazu0, Kazu1) = ch_Teki1_1_Py(Kazu0) + 10 + 20
 
             ' dx and dy are 16, the full step per frame along an axis before the angle scales it.
-            ch_Teki1_1_Val36_1_2_1_dx(Kazu0, Kazu1) = (11) + (5)
-            ch_Teki1_1_Val36_1_2_1_dy(Kazu0, Kazu1) = (11) + (5)
+            ch_Teki1_1_Val36_1_2_1_dx(Kazu0, Kazu1) = 16
+            ch_Teki1_1_Val36_1_2_1_dy(Kazu0, Kazu1) = 16
 
             ch_Teki1_1_Val36_1_2_1_active(Kazu0, Kazu1) = 1
         End If
@@ -594,11 +594,11 @@ Partial Public Class Form1
         ' As with the other pattern, only a free slot is launched: start 60 right of and 30 below
         ' the enemy, with dx and dy of 16.
         If ch_Teki1_1_Val36_1_2_2_active(Kazu0, Kazu1) = 0 Then
-            ch_Teki1_1_Val36_1_2_2_x(Kazu0, Kazu1) = ch_Teki1_1_Px(Kazu0) + (10) + (50)
-            ch_Teki1_1_Val36_1_2_2_y(Kazu0, Kazu1) = ch_Teki1_1_Py(Kazu0) + (10) + (20)
+            ch_Teki1_1_Val36_1_2_2_x(Kazu0, Kazu1) = ch_Teki1_1_Px(Kazu0) + 10 + 50
+            ch_Teki1_1_Val36_1_2_2_y(Kazu0, Kazu1) = ch_Teki1_1_Py(Kazu0) + 10 + 20
 
-            ch_Teki1_1_Val36_1_2_2_dx(Kazu0, Kazu1) = (11) + (5)
-            ch_Teki1_1_Val36_1_2_2_dy(Kazu0, Kazu1) = (11) + (5)
+            ch_Teki1_1_Val36_1_2_2_dx(Kazu0, Kazu1) = 16
+            ch_Teki1_1_Val36_1_2_2_dy(Kazu0, Kazu1) = 16
 
             ch_Teki1_1_Val36_1_2_2_active(Kazu0, Kazu1) = 1
         End If

@@ -56,8 +56,8 @@ Partial Public Class Form1
 		
 		' A slot still in flight is left alone, so a call for an occupied slot does nothing.
 		If ch_Teki1_1_E_Val1_6_2_2_active(Kazu0, Kazu1) = 0 Then
-			ch_Teki1_1_E_Val1_6_2_2_x(Kazu0, Kazu1) = ch_Teki1_1_Px(Kazu0) + (-5) + 90
-			ch_Teki1_1_E_Val1_6_2_2_y(Kazu0, Kazu1) = ch_Teki1_1_Py(Kazu0) + (-5)
+			ch_Teki1_1_E_Val1_6_2_2_x(Kazu0, Kazu1) = ch_Teki1_1_Px(Kazu0) + -5 + 90
+			ch_Teki1_1_E_Val1_6_2_2_y(Kazu0, Kazu1) = ch_Teki1_1_Py(Kazu0) + -5
 			ch_Teki1_1_E_Val1_6_2_2_dx(Kazu0, Kazu1) = 16
 			ch_Teki1_1_E_Val1_6_2_2_dy(Kazu0, Kazu1) = 16
 			' dr is 5*pi/8 radians (112.5 degrees). With dx = dy = 16, each move gives x about
@@ -138,8 +138,8 @@ Partial Public Class Form1
 
 		
 		If ch_Teki1_1_E_Val1_6_2_3_active(Kazu0, Kazu1) = 0 Then
-			ch_Teki1_1_E_Val1_6_2_3_x(Kazu0, Kazu1) = ch_Teki1_1_Px(Kazu0) + (-5) + 90
-			ch_Teki1_1_E_Val1_6_2_3_y(Kazu0, Kazu1) = ch_Teki1_1_Py(Kazu0) + (-5)
+			ch_Teki1_1_E_Val1_6_2_3_x(Kazu0, Kazu1) = ch_Teki1_1_Px(Kazu0) + -5 + 90
+			ch_Teki1_1_E_Val1_6_2_3_y(Kazu0, Kazu1) = ch_Teki1_1_Py(Kazu0) + -5
 			ch_Teki1_1_E_Val1_6_2_3_dx(Kazu0, Kazu1) = 16
 			ch_Teki1_1_E_Val1_6_2_3_dy(Kazu0, Kazu1) = 16
 			' 11*pi/16 radians (123.75 degrees), giving a step of about x -8.9 and y +13.3 per
@@ -216,8 +216,8 @@ Partial Public Class Form1
 
 		
 		If ch_Teki1_1_E_Val1_6_2_4_active(Kazu0, Kazu1) = 0 Then
-			ch_Teki1_1_E_Val1_6_2_4_x(Kazu0, Kazu1) = ch_Teki1_1_Px(Kazu0) + (-5) + 90
-			ch_Teki1_1_E_Val1_6_2_4_y(Kazu0, Kazu1) = ch_Teki1_1_Py(Kazu0) + (-5)
+			ch_Teki1_1_E_Val1_6_2_4_x(Kazu0, Kazu1) = ch_Teki1_1_Px(Kazu0) + -5 + 90
+			ch_Teki1_1_E_Val1_6_2_4_y(Kazu0, Kazu1) = ch_Teki1_1_Py(Kazu0) + -5
 			ch_Teki1_1_E_Val1_6_2_4_dx(Kazu0, Kazu1) = 16
 			ch_Teki1_1_E_Val1_6_2_4_dy(Kazu0, Kazu1) = 16
 			' 3*pi/4 radians (135 degrees), giving a step of about x -11.3 and y +11.3 per move.

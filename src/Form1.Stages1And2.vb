@@ -25,7 +25,7 @@ Partial Public Class Form1
 
             ' While the laser is active it is re-anchored to enemy slot 54 on every call: 49 to
             ' the left and 46 (15 + 31) below.
-            ch_Teki1_1_E54_B_Laser1_1_Px = ch_Teki1_1_Px(54) + (-49)
+            ch_Teki1_1_E54_B_Laser1_1_Px = ch_Teki1_1_Px(54) + -25 - 24
             ch_Teki1_1_E54_B_Laser1_1_Py = ch_Teki1_1_Py(54) + 15 + 31
             ch_Teki1_1_E54_B_Laser1_1_acnt = Math.Min(ch_Teki1_1_E54_B_Laser1_1_acnt + 20, picB_Laser1_1.Image.Height)
 
@@ -71,7 +71,7 @@ Partial Public Class Form1
             ' ch_Teki1_1_MAX (55) is used here as an index, so this laser always rides on the last
             ' enemy slot, and the position arrays must include index 55. Only a parked laser
             ' (Active = 0) is placed, so calling Set again while it is live does not restart it.
-            ch_Teki1_1_E55_B_Laser1_1_Px = ch_Teki1_1_Px(ch_Teki1_1_MAX) + (-49)
+            ch_Teki1_1_E55_B_Laser1_1_Px = ch_Teki1_1_Px(ch_Teki1_1_MAX) + -25 - 24
             ch_Teki1_1_E55_B_Laser1_1_Py = ch_Teki1_1_Py(ch_Teki1_1_MAX) + 15 + 31
 
             ch_Teki1_1_E55_B_Laser1_1_Dx = 0
@@ -98,7 +98,7 @@ Partial Public Class Form1
         If (ch_Teki1_1_E55_B_Laser1_1_Active = 1) Then
 
             ' Same anchoring as E54, but to slot 55, so the laser moves with that ship every call.
-            ch_Teki1_1_E55_B_Laser1_1_Px = ch_Teki1_1_Px(ch_Teki1_1_MAX) + (-49)
+            ch_Teki1_1_E55_B_Laser1_1_Px = ch_Teki1_1_Px(ch_Teki1_1_MAX) + -25 - 24
             ch_Teki1_1_E55_B_Laser1_1_Py = ch_Teki1_1_Py(ch_Teki1_1_MAX) + 15 + 31
             ch_Teki1_1_E55_B_Laser1_1_acnt = Math.Min(ch_Teki1_1_E55_B_Laser1_1_acnt + 20, picB_Laser1_1.Image.Height)
 

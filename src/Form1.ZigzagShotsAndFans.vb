@@ -68,8 +68,8 @@ Partial Public Class Form1
         If ch_Teki1_1_E_Val1_36_1_1_1_0_active(Kazu0, Kazu1) = 0 Then
             ' Spawns 35 pixels before Px and 45 past Py. The mirrored pattern uses 25 past Px
             ' instead.
-            ch_Teki1_1_E_Val1_36_1_1_1_0_x(Kazu0, Kazu1) = ch_Teki1_1_Px(Kazu0) + (-5) - 30
-            ch_Teki1_1_E_Val1_36_1_1_1_0_y(Kazu0, Kazu1) = ch_Teki1_1_Py(Kazu0) + (-5) + 50
+            ch_Teki1_1_E_Val1_36_1_1_1_0_x(Kazu0, Kazu1) = ch_Teki1_1_Px(Kazu0) + -5 - 30
+            ch_Teki1_1_E_Val1_36_1_1_1_0_y(Kazu0, Kazu1) = ch_Teki1_1_Py(Kazu0) + -5 + 50
 
             ch_Teki1_1_E_Val1_36_1_1_1_0_dx(Kazu0, Kazu1) = 24
             ch_Teki1_1_E_Val1_36_1_1_1_0_dy(Kazu0, Kazu1) = 24
@@ -198,8 +198,8 @@ Partial Public Class Form1
         If ch_Teki1_1_E_Val1_36_1_1_1_1_active(Kazu0, Kazu1) = 0 Then
             ' Mirror of the 1_0 spawn: 25 past Px instead of 35 before it, with the same 45 past
             ' Py.
-            ch_Teki1_1_E_Val1_36_1_1_1_1_x(Kazu0, Kazu1) = ch_Teki1_1_Px(Kazu0) + (-5) + 30
-            ch_Teki1_1_E_Val1_36_1_1_1_1_y(Kazu0, Kazu1) = ch_Teki1_1_Py(Kazu0) + (-5) + 50
+            ch_Teki1_1_E_Val1_36_1_1_1_1_x(Kazu0, Kazu1) = ch_Teki1_1_Px(Kazu0) + -5 + 30
+            ch_Teki1_1_E_Val1_36_1_1_1_1_y(Kazu0, Kazu1) = ch_Teki1_1_Py(Kazu0) + -5 + 50
 
             ch_Teki1_1_E_Val1_36_1_1_1_1_dx(Kazu0, Kazu1) = 24
             ch_Teki1_1_E_Val1_36_1_1_1_1_dy(Kazu0, Kazu1) = 24
