@@ -166,7 +166,7 @@ Partial Public Class Form1
 
     '自機メインキャラショットの動き
 
-    Private Sub PutJiki1_1Shot1_1(ByVal m_Suu)
+    Private Sub PutJiki1_1Shot1_1(ByVal m_Suu As Integer)
 
         ' A slot is reused only when free, so a shot still in flight is never moved back to the
         ' ship.
