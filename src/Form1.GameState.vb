@@ -47,82 +47,82 @@ Partial Public Class Form1
     ''' This is 30 by 56 cells, indexed (shot 0..29, 0..55). Integer array cells start at 0, so
     ''' every flag and counter here begins cleared.
     ''' </summary>
-    Public ch_Jiki1_1_Shot1_1_Stb(29, 55) As Integer
+    Public ch_Jiki1_1_Shot1_1_Stb(29, ch_Teki1_1_MAX) As Integer
 
     ''' <summary>
     ''' Each of these Double arrays is 56 by 22 cells, indexed (0..55, 0..21). The arrays that take
-    ''' a single index, (55), hold one value per row.
+    ''' a single index, (ch_Teki1_1_MAX), hold one value per row.
     ''' </summary>
-    Public sp_bl_1y_Ray2_ww1_x(55, 21) As Double
-    Public sp_bl_1y_Ray2_ww1_y(55, 21) As Double
-    Public sp_bl_1y_Ray2_ww1_active(55, 21) As Integer
-    Public bl_Ray2_ww1_Dr(55, 21) As Double
-    Public bl_Ray2_ww1_Dr2(55, 21) As Double
-    Public bl_Ray2_ww1_D_Mt(55, 21) As Double
-    Public sp_bl_1y_Ray2_ww1_rot(55, 21) As Double
-    Public bl_Ray2_ww1_dx(55, 21) As Double
-    Public bl_Ray2_ww1_dy(55, 21) As Double
-    Public bl_Ray2_ww1_D_Mv(55, 21) As Double
-    Public bl_Ray2_ww1_St(55) As Integer
-    Public bl_Ray2_ww1_Set_Active(55) As Integer
-    Public bl_Ray2_ww1_On(55) As Double
-    Public bl_Ray2_ww1_Suugi100(55) As Double
-    Public bl_Ray2_ww1_Suugi100_2(55) As Double
-    Public ch_jiki1_Ray2_ww1_x(55) As Double
-    Public ch_jiki1_Ray2_ww1_y(55) As Double
+    Public sp_bl_1y_Ray2_ww1_x(ch_Teki1_1_MAX, 21) As Double
+    Public sp_bl_1y_Ray2_ww1_y(ch_Teki1_1_MAX, 21) As Double
+    Public sp_bl_1y_Ray2_ww1_active(ch_Teki1_1_MAX, 21) As Integer
+    Public bl_Ray2_ww1_Dr(ch_Teki1_1_MAX, 21) As Double
+    Public bl_Ray2_ww1_Dr2(ch_Teki1_1_MAX, 21) As Double
+    Public bl_Ray2_ww1_D_Mt(ch_Teki1_1_MAX, 21) As Double
+    Public sp_bl_1y_Ray2_ww1_rot(ch_Teki1_1_MAX, 21) As Double
+    Public bl_Ray2_ww1_dx(ch_Teki1_1_MAX, 21) As Double
+    Public bl_Ray2_ww1_dy(ch_Teki1_1_MAX, 21) As Double
+    Public bl_Ray2_ww1_D_Mv(ch_Teki1_1_MAX, 21) As Double
+    Public bl_Ray2_ww1_St(ch_Teki1_1_MAX) As Integer
+    Public bl_Ray2_ww1_Set_Active(ch_Teki1_1_MAX) As Integer
+    Public bl_Ray2_ww1_On(ch_Teki1_1_MAX) As Double
+    Public bl_Ray2_ww1_Suugi100(ch_Teki1_1_MAX) As Double
+    Public bl_Ray2_ww1_Suugi100_2(ch_Teki1_1_MAX) As Double
+    Public ch_jiki1_Ray2_ww1_x(ch_Teki1_1_MAX) As Double
+    Public ch_jiki1_Ray2_ww1_y(ch_Teki1_1_MAX) As Double
 
     ''' <summary>
     ''' Lock-on state has 56 slots, indices 0 to 55, kept in parallel across these five arrays.
     ''' </summary>
-    Public ch_Jiki1_1_Lock1_1_x(55) As Integer
-    Public ch_Jiki1_1_Lock1_1_y(55) As Integer
-    Public ch_Jiki1_1_Lock1_1_cnt(55) As Integer
-    Public ch_Jiki1_1_Lock1_1_cn(55) As Integer
-    Public ch_Jiki1_1_Lock1_1_Active(55) As Integer
+    Public ch_Jiki1_1_Lock1_1_x(ch_Teki1_1_MAX) As Integer
+    Public ch_Jiki1_1_Lock1_1_y(ch_Teki1_1_MAX) As Integer
+    Public ch_Jiki1_1_Lock1_1_cnt(ch_Teki1_1_MAX) As Integer
+    Public ch_Jiki1_1_Lock1_1_cn(ch_Teki1_1_MAX) As Integer
+    Public ch_Jiki1_1_Lock1_1_Active(ch_Teki1_1_MAX) As Integer
 
     ''' <summary>
-    ''' Each per-enemy array is declared (55), giving 56 slots indexed 0 to 55. The Px, Py, Active
-    ''' and other fields for one enemy sit at the same index, so a loop over enemies must run 0 To
-    ''' 55 on every array together.
+    ''' Each per-enemy array is declared (ch_Teki1_1_MAX), giving 56 slots indexed 0 to 55. The Px,
+    ''' Py, Active and other fields for one enemy sit at the same index, so a loop over enemies must
+    ''' run 0 To ch_Teki1_1_MAX on every array together.
     ''' </summary>
-    Public ch_Teki1_1_Px(55) As Integer
-    Public ch_Teki1_1_Py(55) As Integer
-    Public ch_Teki1_1_Dx(55) As Integer
-    Public ch_Teki1_1_Dy(55) As Integer
-    Public ch_Teki1_1_BonBon(55) As Integer
-    Public ch_Teki1_1_BonBon_Cnt(55) As Integer
-    Public ch_Teki1_1_Active(55) As Integer
-    Public ch_Teki1_1_Mrt1_1(55) As Integer
-    Public ch_Teki1_1_Mr1_1(55) As Integer
-    Public ch_Teki1_1_Drt1_1(55) As Integer
-    Public ch_Teki1_1_Dr1_1(55) As Integer
-    Public ch_Teki1_1_Rt1_1(55) As Integer
-    Public ch_Teki1_1_Rot1_1(55) As Integer
-    Public ch_Teki1_1_Rt1_2(55) As Integer
-    Public ch_Teki1_1_Rot1_2(55) As Integer
-    Public ch_Teki1_1_Rt1_3(55) As Integer
-    Public ch_Teki1_1_Rot1_3(55) As Integer
-    Public ch_Teki1_1_Sxyt1_1(55) As Integer
-    Public ch_Teki1_1_Sx1_1(55) As Integer
-    Public ch_Teki1_1_Sx1_2(55) As Integer
-    Public ch_Teki1_1_Sy1_1(55) As Integer
-    Public ch_Teki1_1_Sy1_2(55) As Integer
+    Public ch_Teki1_1_Px(ch_Teki1_1_MAX) As Integer
+    Public ch_Teki1_1_Py(ch_Teki1_1_MAX) As Integer
+    Public ch_Teki1_1_Dx(ch_Teki1_1_MAX) As Integer
+    Public ch_Teki1_1_Dy(ch_Teki1_1_MAX) As Integer
+    Public ch_Teki1_1_BonBon(ch_Teki1_1_MAX) As Integer
+    Public ch_Teki1_1_BonBon_Cnt(ch_Teki1_1_MAX) As Integer
+    Public ch_Teki1_1_Active(ch_Teki1_1_MAX) As Integer
+    Public ch_Teki1_1_Mrt1_1(ch_Teki1_1_MAX) As Integer
+    Public ch_Teki1_1_Mr1_1(ch_Teki1_1_MAX) As Integer
+    Public ch_Teki1_1_Drt1_1(ch_Teki1_1_MAX) As Integer
+    Public ch_Teki1_1_Dr1_1(ch_Teki1_1_MAX) As Integer
+    Public ch_Teki1_1_Rt1_1(ch_Teki1_1_MAX) As Integer
+    Public ch_Teki1_1_Rot1_1(ch_Teki1_1_MAX) As Integer
+    Public ch_Teki1_1_Rt1_2(ch_Teki1_1_MAX) As Integer
+    Public ch_Teki1_1_Rot1_2(ch_Teki1_1_MAX) As Integer
+    Public ch_Teki1_1_Rt1_3(ch_Teki1_1_MAX) As Integer
+    Public ch_Teki1_1_Rot1_3(ch_Teki1_1_MAX) As Integer
+    Public ch_Teki1_1_Sxyt1_1(ch_Teki1_1_MAX) As Integer
+    Public ch_Teki1_1_Sx1_1(ch_Teki1_1_MAX) As Integer
+    Public ch_Teki1_1_Sx1_2(ch_Teki1_1_MAX) As Integer
+    Public ch_Teki1_1_Sy1_1(ch_Teki1_1_MAX) As Integer
+    Public ch_Teki1_1_Sy1_2(ch_Teki1_1_MAX) As Integer
 
 
-    Public ch_Teki1_1_BkfCt1_1(55) As Integer
-    Public ch_Teki1_1_BkfCnt1_1(55) As Integer
+    Public ch_Teki1_1_BkfCt1_1(ch_Teki1_1_MAX) As Integer
+    Public ch_Teki1_1_BkfCnt1_1(ch_Teki1_1_MAX) As Integer
 
     ''' <summary>
-    ''' These arrays have a smaller first bound than the rest, (19, 2), so 20 rows by 3 entries. An
+    ''' These arrays have a smaller first bound than the rest, 19, so 20 rows by 3 entries. An
     ''' index valid for the 56-row arrays can go past 19 here and raise IndexOutOfRangeException.
     ''' </summary>
-    Public ch_Teki1_1_E_K_Val0_1_0_x(19, 2) As Integer
-    Public ch_Teki1_1_E_K_Val0_1_0_y(19, 2) As Integer
-    Public ch_Teki1_1_E_K_Val0_1_0_dx(19, 2) As Integer
-    Public ch_Teki1_1_E_K_Val0_1_0_dy(19, 2) As Integer
-    Public ch_Teki1_1_E_K_Val0_1_0_dr(19, 2) As Double
-    Public ch_Teki1_1_E_K_Val0_1_0_drt(19, 2) As Integer
-    Public ch_Teki1_1_E_K_Val0_1_0_active(19, 2) As Integer
+    Public ch_Teki1_1_E_K_Val0_1_0_x(19, ch_Teki1_1_E_K_Val0_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_K_Val0_1_0_y(19, ch_Teki1_1_E_K_Val0_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_K_Val0_1_0_dx(19, ch_Teki1_1_E_K_Val0_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_K_Val0_1_0_dy(19, ch_Teki1_1_E_K_Val0_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_K_Val0_1_0_dr(19, ch_Teki1_1_E_K_Val0_1_0_MAX) As Double
+    Public ch_Teki1_1_E_K_Val0_1_0_drt(19, ch_Teki1_1_E_K_Val0_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_K_Val0_1_0_active(19, ch_Teki1_1_E_K_Val0_1_0_MAX) As Integer
     ''' <summary>
     ''' There is one counter per row, with no second index, unlike the x, y and active arrays beside
     ''' it.
@@ -130,314 +130,314 @@ Partial Public Class Form1
     Public ch_Teki1_1_E_K_Val0_1_0_cnt(19) As Integer
 
     ''' <summary>
-    ''' Each group of arrays is declared (rows, n) and gives every row n + 1 entries: (55, 4) gives
-    ''' 5, (55, 6) gives 7 and (55, 36) gives 37. Loops over a group's second index must stop at
-    ''' that group's own bound.
+    ''' Each group of arrays is declared (rows, n), n being the group's own _MAX, and gives every row
+    ''' n + 1 entries: 4 gives 5, 6 gives 7 and 36 gives 37. Loops over a group's second index must
+    ''' stop at that group's own bound.
     ''' </summary>
-    Public ch_Teki1_1_E_Val0_1_0_x(55, 4) As Integer
-    Public ch_Teki1_1_E_Val0_1_0_y(55, 4) As Integer
-    Public ch_Teki1_1_E_Val0_1_0_dx(55, 4) As Integer
-    Public ch_Teki1_1_E_Val0_1_0_dy(55, 4) As Integer
-    Public ch_Teki1_1_E_Val0_1_0_dr(55, 4) As Double
-    Public ch_Teki1_1_E_Val0_1_0_drt(55, 4) As Integer
-    Public ch_Teki1_1_E_Val0_1_0_active(55, 4) As Integer
-    Public ch_Teki1_1_E_Val0_1_0_cnt(55) As Integer
+    Public ch_Teki1_1_E_Val0_1_0_x(ch_Teki1_1_MAX, ch_Teki1_1_E_Val0_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val0_1_0_y(ch_Teki1_1_MAX, ch_Teki1_1_E_Val0_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val0_1_0_dx(ch_Teki1_1_MAX, ch_Teki1_1_E_Val0_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val0_1_0_dy(ch_Teki1_1_MAX, ch_Teki1_1_E_Val0_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val0_1_0_dr(ch_Teki1_1_MAX, ch_Teki1_1_E_Val0_1_0_MAX) As Double
+    Public ch_Teki1_1_E_Val0_1_0_drt(ch_Teki1_1_MAX, ch_Teki1_1_E_Val0_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val0_1_0_active(ch_Teki1_1_MAX, ch_Teki1_1_E_Val0_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val0_1_0_cnt(ch_Teki1_1_MAX) As Integer
 
-    Public ch_Teki1_1_E_Val1_1_0_x(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_1_0_y(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_1_0_dx(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_1_0_dy(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_1_0_dr(55, 6) As Double
-    Public ch_Teki1_1_E_Val1_1_0_drt(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_1_0_active(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_1_0_cnt(55) As Integer
+    Public ch_Teki1_1_E_Val1_1_0_x(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_1_0_y(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_1_0_dx(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_1_0_dy(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_1_0_dr(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_1_0_MAX) As Double
+    Public ch_Teki1_1_E_Val1_1_0_drt(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_1_0_active(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_1_0_cnt(ch_Teki1_1_MAX) As Integer
 
-    Public ch_Teki1_1_E_Val1_6_1_0_x(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_1_0_y(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_1_0_dx(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_1_0_dy(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_1_0_dr(55, 6) As Double
-    Public ch_Teki1_1_E_Val1_6_1_0_drt(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_1_0_active(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_1_0_cnt(55) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_0_x(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_0_y(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_0_dx(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_0_dy(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_0_dr(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_0_MAX) As Double
+    Public ch_Teki1_1_E_Val1_6_1_0_drt(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_0_active(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_0_cnt(ch_Teki1_1_MAX) As Integer
 
-    Public ch_Teki1_1_E_Val1_6_1_1_x(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_1_1_y(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_1_1_dx(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_1_1_dy(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_1_1_dr(55, 6) As Double
-    Public ch_Teki1_1_E_Val1_6_1_1_drt(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_1_1_active(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_1_1_cnt(55) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_1_x(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_1_y(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_1_dx(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_1_dy(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_1_dr(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_1_MAX) As Double
+    Public ch_Teki1_1_E_Val1_6_1_1_drt(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_1_active(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_1_cnt(ch_Teki1_1_MAX) As Integer
 
-    Public ch_Teki1_1_E_Val1_6_1_2_x(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_1_2_y(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_1_2_dx(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_1_2_dy(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_1_2_dr(55, 6) As Double
-    Public ch_Teki1_1_E_Val1_6_1_2_drt(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_1_2_active(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_1_2_cnt(55) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_2_x(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_2_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_2_y(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_2_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_2_dx(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_2_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_2_dy(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_2_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_2_dr(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_2_MAX) As Double
+    Public ch_Teki1_1_E_Val1_6_1_2_drt(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_2_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_2_active(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_2_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_2_cnt(ch_Teki1_1_MAX) As Integer
 
-    Public ch_Teki1_1_E_Val1_6_1_3_x(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_1_3_y(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_1_3_dx(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_1_3_dy(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_1_3_dr(55, 6) As Double
-    Public ch_Teki1_1_E_Val1_6_1_3_drt(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_1_3_active(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_1_3_cnt(55) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_3_x(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_3_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_3_y(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_3_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_3_dx(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_3_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_3_dy(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_3_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_3_dr(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_3_MAX) As Double
+    Public ch_Teki1_1_E_Val1_6_1_3_drt(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_3_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_3_active(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_3_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_3_cnt(ch_Teki1_1_MAX) As Integer
 
-    Public ch_Teki1_1_E_Val1_6_1_4_x(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_1_4_y(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_1_4_dx(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_1_4_dy(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_1_4_dr(55, 6) As Double
-    Public ch_Teki1_1_E_Val1_6_1_4_drt(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_1_4_active(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_1_4_cnt(55) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_4_x(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_4_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_4_y(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_4_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_4_dx(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_4_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_4_dy(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_4_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_4_dr(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_4_MAX) As Double
+    Public ch_Teki1_1_E_Val1_6_1_4_drt(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_4_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_4_active(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_1_4_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_1_4_cnt(ch_Teki1_1_MAX) As Integer
 
-    Public ch_Teki1_1_E_Val1_6_2_0_x(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_2_0_y(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_2_0_dx(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_2_0_dy(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_2_0_dr(55, 6) As Double
-    Public ch_Teki1_1_E_Val1_6_2_0_drt(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_2_0_active(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_2_0_cnt(55) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_0_x(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_0_y(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_0_dx(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_0_dy(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_0_dr(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_0_MAX) As Double
+    Public ch_Teki1_1_E_Val1_6_2_0_drt(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_0_active(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_0_cnt(ch_Teki1_1_MAX) As Integer
 
-    Public ch_Teki1_1_E_Val1_6_2_1_x(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_2_1_y(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_2_1_dx(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_2_1_dy(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_2_1_dr(55, 6) As Double
-    Public ch_Teki1_1_E_Val1_6_2_1_drt(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_2_1_active(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_2_1_cnt(55) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_1_x(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_1_y(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_1_dx(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_1_dy(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_1_dr(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_1_MAX) As Double
+    Public ch_Teki1_1_E_Val1_6_2_1_drt(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_1_active(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_1_cnt(ch_Teki1_1_MAX) As Integer
 
-    Public ch_Teki1_1_E_Val1_6_2_2_x(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_2_2_y(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_2_2_dx(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_2_2_dy(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_2_2_dr(55, 6) As Double
-    Public ch_Teki1_1_E_Val1_6_2_2_drt(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_2_2_active(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_2_2_cnt(55) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_2_x(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_2_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_2_y(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_2_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_2_dx(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_2_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_2_dy(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_2_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_2_dr(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_2_MAX) As Double
+    Public ch_Teki1_1_E_Val1_6_2_2_drt(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_2_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_2_active(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_2_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_2_cnt(ch_Teki1_1_MAX) As Integer
 
-    Public ch_Teki1_1_E_Val1_6_2_3_x(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_2_3_y(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_2_3_dx(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_2_3_dy(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_2_3_dr(55, 6) As Double
-    Public ch_Teki1_1_E_Val1_6_2_3_drt(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_2_3_active(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_2_3_cnt(55) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_3_x(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_3_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_3_y(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_3_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_3_dx(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_3_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_3_dy(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_3_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_3_dr(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_3_MAX) As Double
+    Public ch_Teki1_1_E_Val1_6_2_3_drt(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_3_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_3_active(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_3_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_3_cnt(ch_Teki1_1_MAX) As Integer
 
-    Public ch_Teki1_1_E_Val1_6_2_4_x(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_2_4_y(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_2_4_dx(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_2_4_dy(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_2_4_dr(55, 6) As Double
-    Public ch_Teki1_1_E_Val1_6_2_4_drt(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_2_4_active(55, 6) As Integer
-    Public ch_Teki1_1_E_Val1_6_2_4_cnt(55) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_4_x(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_4_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_4_y(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_4_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_4_dx(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_4_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_4_dy(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_4_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_4_dr(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_4_MAX) As Double
+    Public ch_Teki1_1_E_Val1_6_2_4_drt(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_4_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_4_active(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_6_2_4_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_6_2_4_cnt(ch_Teki1_1_MAX) As Integer
 
     ''' <summary>
-    ''' A (55, 36) Integer array holds 56 × 37 = 2072 cells, or about 8.3 KB, and this file declares
+    ''' A 56 by 37 Integer array holds 56 × 37 = 2072 cells, or about 8.3 KB, and this file declares
     ''' many such groups. All of them are allocated when the form is constructed, whether or not
     ''' they are used.
     ''' </summary>
-    Public ch_Teki1_1_E_Val1_36_1_0_x(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_36_1_0_y(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_36_1_0_dx(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_36_1_0_dy(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_36_1_0_dr(55, 36) As Double
-    Public ch_Teki1_1_E_Val1_36_1_0_drt(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_36_1_0_active(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_36_1_0_cnt(55) As Integer
+    Public ch_Teki1_1_E_Val1_36_1_0_x(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_36_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_36_1_0_y(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_36_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_36_1_0_dx(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_36_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_36_1_0_dy(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_36_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_36_1_0_dr(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_36_1_0_MAX) As Double
+    Public ch_Teki1_1_E_Val1_36_1_0_drt(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_36_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_36_1_0_active(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_36_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_36_1_0_cnt(ch_Teki1_1_MAX) As Integer
 
-    Public ch_Teki1_1_E_Val1_36_1_1_x(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_36_1_1_y(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_36_1_1_dx(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_36_1_1_dy(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_36_1_1_dr(55, 36) As Double
-    Public ch_Teki1_1_E_Val1_36_1_1_drt(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_36_1_1_active(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_36_1_1_cnt(55) As Integer
+    Public ch_Teki1_1_E_Val1_36_1_1_x(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_36_1_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_36_1_1_y(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_36_1_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_36_1_1_dx(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_36_1_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_36_1_1_dy(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_36_1_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_36_1_1_dr(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_36_1_1_MAX) As Double
+    Public ch_Teki1_1_E_Val1_36_1_1_drt(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_36_1_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_36_1_1_active(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_36_1_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_36_1_1_cnt(ch_Teki1_1_MAX) As Integer
 
-    Public ch_Teki1_1_E_Val1_36_1_1_1_0_x(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_36_1_1_1_0_y(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_36_1_1_1_0_dx(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_36_1_1_1_0_dy(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_36_1_1_1_0_dr(55, 36) As Double
-    Public ch_Teki1_1_E_Val1_36_1_1_1_0_drt(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_36_1_1_1_0_active(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_36_1_1_1_0_cnt(55) As Integer
+    Public ch_Teki1_1_E_Val1_36_1_1_1_0_x(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_36_1_1_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_36_1_1_1_0_y(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_36_1_1_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_36_1_1_1_0_dx(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_36_1_1_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_36_1_1_1_0_dy(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_36_1_1_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_36_1_1_1_0_dr(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_36_1_1_1_0_MAX) As Double
+    Public ch_Teki1_1_E_Val1_36_1_1_1_0_drt(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_36_1_1_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_36_1_1_1_0_active(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_36_1_1_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_36_1_1_1_0_cnt(ch_Teki1_1_MAX) As Integer
 
-    Public ch_Teki1_1_E_Val1_36_1_1_1_1_x(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_36_1_1_1_1_y(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_36_1_1_1_1_dx(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_36_1_1_1_1_dy(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_36_1_1_1_1_dr(55, 36) As Double
-    Public ch_Teki1_1_E_Val1_36_1_1_1_1_drt(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_36_1_1_1_1_active(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_36_1_1_1_1_cnt(55) As Integer
+    Public ch_Teki1_1_E_Val1_36_1_1_1_1_x(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_36_1_1_1_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_36_1_1_1_1_y(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_36_1_1_1_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_36_1_1_1_1_dx(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_36_1_1_1_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_36_1_1_1_1_dy(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_36_1_1_1_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_36_1_1_1_1_dr(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_36_1_1_1_1_MAX) As Double
+    Public ch_Teki1_1_E_Val1_36_1_1_1_1_drt(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_36_1_1_1_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_36_1_1_1_1_active(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_36_1_1_1_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_36_1_1_1_1_cnt(ch_Teki1_1_MAX) As Integer
 
-    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_0_x(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_0_y(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_0_dx(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_0_dy(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_0_dr(55, 36) As Double
-    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_0_drt(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_0_active(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_0_cnt(55) As Integer
+    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_0_x(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_S1_36_1_1_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_0_y(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_S1_36_1_1_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_0_dx(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_S1_36_1_1_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_0_dy(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_S1_36_1_1_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_0_dr(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_S1_36_1_1_1_0_MAX) As Double
+    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_0_drt(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_S1_36_1_1_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_0_active(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_S1_36_1_1_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_0_cnt(ch_Teki1_1_MAX) As Integer
 
-    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_1_x(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_1_y(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_1_dx(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_1_dy(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_1_dr(55, 36) As Double
-    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_1_drt(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_1_active(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_1_cnt(55) As Integer
+    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_1_x(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_S1_36_1_1_1_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_1_y(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_S1_36_1_1_1_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_1_dx(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_S1_36_1_1_1_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_1_dy(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_S1_36_1_1_1_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_1_dr(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_S1_36_1_1_1_1_MAX) As Double
+    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_1_drt(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_S1_36_1_1_1_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_1_active(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_S1_36_1_1_1_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_S1_36_1_1_1_1_cnt(ch_Teki1_1_MAX) As Integer
 
-    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_x(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_y(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dx(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dy(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dr(55, 36) As Double
-    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_drt(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_active(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_cnt(55) As Integer
+    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_x(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_y(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dx(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dy(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_dr(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_MAX) As Double
+    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_drt(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_active(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_0_cnt(ch_Teki1_1_MAX) As Integer
 
-    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_x(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_y(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_dx(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_dy(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_dr(55, 36) As Double
-    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_drt(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_active(55, 36) As Integer
-    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_cnt(55) As Integer
+    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_x(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_y(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_dx(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_dy(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_dr(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_MAX) As Double
+    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_drt(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_active(ch_Teki1_1_MAX, ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_MAX) As Integer
+    Public ch_Teki1_1_E_Val1_S1_36r_1_1_1_1_cnt(ch_Teki1_1_MAX) As Integer
 
     ''' <summary>
     ''' The Val36 groups have no dr or drt arrays, unlike the E_Val groups, so code that copies
     ''' between the two kinds cannot move those two fields.
     ''' </summary>
-    Public ch_Teki1_1_Val36_1_1_1_x(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_1_1_y(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_1_1_dx(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_1_1_dy(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_1_1_active(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_1_1_cnt(55) As Integer
+    Public ch_Teki1_1_Val36_1_1_1_x(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_1_1_y(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_1_1_dx(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_1_1_dy(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_1_1_active(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_1_1_cnt(ch_Teki1_1_MAX) As Integer
 
-    Public ch_Teki1_1_Val36_1_1_2_x(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_1_2_y(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_1_2_dx(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_1_2_dy(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_1_2_active(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_1_2_cnt(55) As Integer
+    Public ch_Teki1_1_Val36_1_1_2_x(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_1_2_y(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_1_2_dx(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_1_2_dy(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_1_2_active(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_1_2_cnt(ch_Teki1_1_MAX) As Integer
 
-    Public ch_Teki1_1_Val36_1_1_3_x(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_1_3_y(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_1_3_dx(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_1_3_dy(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_1_3_active(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_1_3_cnt(55) As Integer
+    Public ch_Teki1_1_Val36_1_1_3_x(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_1_3_y(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_1_3_dx(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_1_3_dy(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_1_3_active(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_1_3_cnt(ch_Teki1_1_MAX) As Integer
 
-    Public ch_Teki1_1_Val36_1_1_4_x(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_1_4_y(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_1_4_dx(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_1_4_dy(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_1_4_active(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_1_4_cnt(55) As Integer
+    Public ch_Teki1_1_Val36_1_1_4_x(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_1_4_y(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_1_4_dx(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_1_4_dy(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_1_4_active(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_1_4_cnt(ch_Teki1_1_MAX) As Integer
 
-    Public ch_Teki1_1_Val36_1_2_1_x(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_2_1_y(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_2_1_dx(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_2_1_dy(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_2_1_active(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_2_1_cnt(55) As Integer
+    Public ch_Teki1_1_Val36_1_2_1_x(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_2_1_y(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_2_1_dx(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_2_1_dy(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_2_1_active(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_2_1_cnt(ch_Teki1_1_MAX) As Integer
 
-    Public ch_Teki1_1_Val36_1_2_2_x(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_2_2_y(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_2_2_dx(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_2_2_dy(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_2_2_active(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_2_2_cnt(55) As Integer
+    Public ch_Teki1_1_Val36_1_2_2_x(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_2_2_y(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_2_2_dx(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_2_2_dy(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_2_2_active(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_2_2_cnt(ch_Teki1_1_MAX) As Integer
 
-    Public ch_Teki1_1_Val36_1_2_3_x(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_2_3_y(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_2_3_dx(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_2_3_dy(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_2_3_active(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_2_3_cnt(55) As Integer
+    Public ch_Teki1_1_Val36_1_2_3_x(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_2_3_y(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_2_3_dx(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_2_3_dy(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_2_3_active(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_2_3_cnt(ch_Teki1_1_MAX) As Integer
 
-    Public ch_Teki1_1_Val36_1_2_4_x(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_2_4_y(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_2_4_dx(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_2_4_dy(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_2_4_active(55, 36) As Integer
-    Public ch_Teki1_1_Val36_1_2_4_cnt(55) As Integer
+    Public ch_Teki1_1_Val36_1_2_4_x(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_2_4_y(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_2_4_dx(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_2_4_dy(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_2_4_active(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36_1_2_4_cnt(ch_Teki1_1_MAX) As Integer
 
-    Public ch_Teki1_1_Val36e_1_1_x(55, 36) As Integer
-    Public ch_Teki1_1_Val36e_1_1_y(55, 36) As Integer
-    Public ch_Teki1_1_Val36e_1_1_dx(55, 36) As Integer
-    Public ch_Teki1_1_Val36e_1_1_dy(55, 36) As Integer
-    Public ch_Teki1_1_Val36e_1_1_active(55, 36) As Integer
-    Public ch_Teki1_1_Val36e_1_1_cnt(55) As Integer
+    Public ch_Teki1_1_Val36e_1_1_x(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36e_1_1_y(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36e_1_1_dx(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36e_1_1_dy(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36e_1_1_active(ch_Teki1_1_MAX, 36) As Integer
+    Public ch_Teki1_1_Val36e_1_1_cnt(ch_Teki1_1_MAX) As Integer
 
     ''' <summary>
     ''' The M_Val groups have 6 entries per row, indices 0 to 5. Beyond the usual fields they carry
     ''' acnt, bonbon and bonbon_cnt, and each of these must be sized like the rest of its group.
     ''' </summary>
-    Public ch_Teki1_1_M_Val1_1_0_x(55, 5) As Integer
-    Public ch_Teki1_1_M_Val1_1_0_y(55, 5) As Integer
-    Public ch_Teki1_1_M_Val1_1_0_dx(55, 5) As Integer
-    Public ch_Teki1_1_M_Val1_1_0_dy(55, 5) As Integer
-    Public ch_Teki1_1_M_Val1_1_0_dr(55, 5) As Double
-    Public ch_Teki1_1_M_Val1_1_0_drt(55, 5) As Integer
-    Public ch_Teki1_1_M_Val1_1_0_acnt(55, 5) As Integer
-    Public ch_Teki1_1_M_Val1_1_0_bonbon(55, 5) As Integer
-    Public ch_Teki1_1_M_Val1_1_0_bonbon_cnt(55, 5) As Integer
-    Public ch_Teki1_1_M_Val1_1_0_active(55, 5) As Integer
-    Public ch_Teki1_1_M_Val1_1_0_cnt(55) As Integer
+    Public ch_Teki1_1_M_Val1_1_0_x(ch_Teki1_1_MAX, ch_Teki1_1_M_Val1_1_0_MAX) As Integer
+    Public ch_Teki1_1_M_Val1_1_0_y(ch_Teki1_1_MAX, ch_Teki1_1_M_Val1_1_0_MAX) As Integer
+    Public ch_Teki1_1_M_Val1_1_0_dx(ch_Teki1_1_MAX, ch_Teki1_1_M_Val1_1_0_MAX) As Integer
+    Public ch_Teki1_1_M_Val1_1_0_dy(ch_Teki1_1_MAX, ch_Teki1_1_M_Val1_1_0_MAX) As Integer
+    Public ch_Teki1_1_M_Val1_1_0_dr(ch_Teki1_1_MAX, ch_Teki1_1_M_Val1_1_0_MAX) As Double
+    Public ch_Teki1_1_M_Val1_1_0_drt(ch_Teki1_1_MAX, ch_Teki1_1_M_Val1_1_0_MAX) As Integer
+    Public ch_Teki1_1_M_Val1_1_0_acnt(ch_Teki1_1_MAX, ch_Teki1_1_M_Val1_1_0_MAX) As Integer
+    Public ch_Teki1_1_M_Val1_1_0_bonbon(ch_Teki1_1_MAX, ch_Teki1_1_M_Val1_1_0_MAX) As Integer
+    Public ch_Teki1_1_M_Val1_1_0_bonbon_cnt(ch_Teki1_1_MAX, ch_Teki1_1_M_Val1_1_0_MAX) As Integer
+    Public ch_Teki1_1_M_Val1_1_0_active(ch_Teki1_1_MAX, ch_Teki1_1_M_Val1_1_0_MAX) As Integer
+    Public ch_Teki1_1_M_Val1_1_0_cnt(ch_Teki1_1_MAX) As Integer
 
-    Public ch_Teki1_1_M_Val1_1_1_x(55, 5) As Integer
-    Public ch_Teki1_1_M_Val1_1_1_y(55, 5) As Integer
-    Public ch_Teki1_1_M_Val1_1_1_dx(55, 5) As Integer
-    Public ch_Teki1_1_M_Val1_1_1_dy(55, 5) As Integer
-    Public ch_Teki1_1_M_Val1_1_1_dr(55, 5) As Double
-    Public ch_Teki1_1_M_Val1_1_1_drt(55, 5) As Integer
-    Public ch_Teki1_1_M_Val1_1_1_acnt(55, 5) As Integer
-    Public ch_Teki1_1_M_Val1_1_1_bonbon(55, 5) As Integer
-    Public ch_Teki1_1_M_Val1_1_1_bonbon_cnt(55, 5) As Integer
-    Public ch_Teki1_1_M_Val1_1_1_active(55, 5) As Integer
-    Public ch_Teki1_1_M_Val1_1_1_cnt(55) As Integer
+    Public ch_Teki1_1_M_Val1_1_1_x(ch_Teki1_1_MAX, ch_Teki1_1_M_Val1_1_1_MAX) As Integer
+    Public ch_Teki1_1_M_Val1_1_1_y(ch_Teki1_1_MAX, ch_Teki1_1_M_Val1_1_1_MAX) As Integer
+    Public ch_Teki1_1_M_Val1_1_1_dx(ch_Teki1_1_MAX, ch_Teki1_1_M_Val1_1_1_MAX) As Integer
+    Public ch_Teki1_1_M_Val1_1_1_dy(ch_Teki1_1_MAX, ch_Teki1_1_M_Val1_1_1_MAX) As Integer
+    Public ch_Teki1_1_M_Val1_1_1_dr(ch_Teki1_1_MAX, ch_Teki1_1_M_Val1_1_1_MAX) As Double
+    Public ch_Teki1_1_M_Val1_1_1_drt(ch_Teki1_1_MAX, ch_Teki1_1_M_Val1_1_1_MAX) As Integer
+    Public ch_Teki1_1_M_Val1_1_1_acnt(ch_Teki1_1_MAX, ch_Teki1_1_M_Val1_1_1_MAX) As Integer
+    Public ch_Teki1_1_M_Val1_1_1_bonbon(ch_Teki1_1_MAX, ch_Teki1_1_M_Val1_1_1_MAX) As Integer
+    Public ch_Teki1_1_M_Val1_1_1_bonbon_cnt(ch_Teki1_1_MAX, ch_Teki1_1_M_Val1_1_1_MAX) As Integer
+    Public ch_Teki1_1_M_Val1_1_1_active(ch_Teki1_1_MAX, ch_Teki1_1_M_Val1_1_1_MAX) As Integer
+    Public ch_Teki1_1_M_Val1_1_1_cnt(ch_Teki1_1_MAX) As Integer
 
     ''' <summary>
     ''' A second bound of 0 still leaves one valid column, index 0, so there is one item slot per
     ''' row. Every access must pass the second index as 0.
     ''' </summary>
-    Public ch_Item1_1_x(55, 0) As Integer
-    Public ch_Item1_1_y(55, 0) As Integer
-    Public ch_Item1_1_dx(55, 0) As Integer
-    Public ch_Item1_1_dy(55, 0) As Integer
-    Public ch_Item1_1_cnt1_1(55, 0) As Integer
-    Public ch_Item1_1_cn1_1(55, 0) As Integer
-    Public ch_Item1_1_Active(55, 0) As Integer
-    Public ch_Item1_1_Active2(55, 0) As Integer
+    Public ch_Item1_1_x(ch_Teki1_1_MAX, ch_Item1_1_MAX) As Integer
+    Public ch_Item1_1_y(ch_Teki1_1_MAX, ch_Item1_1_MAX) As Integer
+    Public ch_Item1_1_dx(ch_Teki1_1_MAX, ch_Item1_1_MAX) As Integer
+    Public ch_Item1_1_dy(ch_Teki1_1_MAX, ch_Item1_1_MAX) As Integer
+    Public ch_Item1_1_cnt1_1(ch_Teki1_1_MAX, ch_Item1_1_MAX) As Integer
+    Public ch_Item1_1_cn1_1(ch_Teki1_1_MAX, ch_Item1_1_MAX) As Integer
+    Public ch_Item1_1_Active(ch_Teki1_1_MAX, ch_Item1_1_MAX) As Integer
+    Public ch_Item1_1_Active2(ch_Teki1_1_MAX, ch_Item1_1_MAX) As Integer
 
     ''' <summary>
     ''' There are 8 coin slots per row, indices 0 to 7.
     ''' </summary>
-    Public ch_CoinItem1_1_x(55, 7) As Integer
-    Public ch_CoinItem1_1_y(55, 7) As Integer
-    Public ch_CoinItem1_1_dx(55, 7) As Integer
-    Public ch_CoinItem1_1_dy(55, 7) As Integer
-    Public ch_CoinItem1_1_cnt1_1(55, 7) As Integer
-    Public ch_CoinItem1_1_cn1_1(55, 7) As Integer
-    Public ch_CoinItem1_1_Active(55, 7) As Integer
-    Public ch_CoinItem1_1_Active2(55, 7) As Integer
+    Public ch_CoinItem1_1_x(ch_Teki1_1_MAX, ch_CoinItem1_1_MAX) As Integer
+    Public ch_CoinItem1_1_y(ch_Teki1_1_MAX, ch_CoinItem1_1_MAX) As Integer
+    Public ch_CoinItem1_1_dx(ch_Teki1_1_MAX, ch_CoinItem1_1_MAX) As Integer
+    Public ch_CoinItem1_1_dy(ch_Teki1_1_MAX, ch_CoinItem1_1_MAX) As Integer
+    Public ch_CoinItem1_1_cnt1_1(ch_Teki1_1_MAX, ch_CoinItem1_1_MAX) As Integer
+    Public ch_CoinItem1_1_cn1_1(ch_Teki1_1_MAX, ch_CoinItem1_1_MAX) As Integer
+    Public ch_CoinItem1_1_Active(ch_Teki1_1_MAX, ch_CoinItem1_1_MAX) As Integer
+    Public ch_CoinItem1_1_Active2(ch_Teki1_1_MAX, ch_CoinItem1_1_MAX) As Integer
 
     ''' <summary>
     ''' Both values are negative, so this starting position lies outside the 0..1366 by 0..768
