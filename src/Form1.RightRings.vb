@@ -14,44 +14,39 @@ Partial Public Class Form1
     Sub MoveTeki1_1Val36_1_2_2()
         ' This is the last slot index, inclusive, giving 37 slots 10° apart. Slot 36 lands on
         ' 360°, the same heading as slot 0, so those two bullets travel together.
-        Const Kazu0 As Integer = 36
+        Const Kazu1_MAX As Integer = 36
 
         Dim i As Integer
         Dim j As Integer
-        Dim ix As Integer
-        Dim jy As Integer
         ' Every slot of all 56 enemies is visited each call, 56 × 37 = 2072, active or not. The
         ' arrays must span 0 to 55 by 0 to 36, or an IndexOutOfRangeException is thrown.
         For i = 0 To ch_Teki1_1_MAX
-            For j = 0 To Kazu0
+            For j = 0 To Kazu1_MAX
                 If ch_Teki1_1_Val36_1_2_2_active(i, j) = 1 Then
                     ' キャラを動かす
                     ' Active が 0 でない場合のみ、キャラが動く
 
                     ' キャラを動かす
                     If m_Back_No = 0 Then
-                        ix = i : jy = j
                         ' Here CInt rounds the cosine and sine to -1, 0 or 1 before multiplying,
                         ' so each axis moves by dx, 0 or -dx. Stages 1 to 5 round the product
                         ' instead. With j = 0 the heading is 180°, so x grows by dx and y stays.
-                        ch_Teki1_1_Val36_1_2_2_x(ix, jy) = ch_Teki1_1_Val36_1_2_2_x(ix, jy) - ch_Teki1_1_Val36_1_2_2_dx(i, j) * CInt(Math.Cos(2 * Math.PI / 2 + 10 * j * Math.PI / 180))
-                        ch_Teki1_1_Val36_1_2_2_y(ix, jy) = ch_Teki1_1_Val36_1_2_2_y(ix, jy) - ch_Teki1_1_Val36_1_2_2_dy(i, j) * CInt(Math.Sin(2 * Math.PI / 2 + 10 * j * Math.PI / 180))
+                        ch_Teki1_1_Val36_1_2_2_x(i, j) = ch_Teki1_1_Val36_1_2_2_x(i, j) - ch_Teki1_1_Val36_1_2_2_dx(i, j) * CInt(Math.Cos(2 * Math.PI / 2 + 10 * j * Math.PI / 180))
+                        ch_Teki1_1_Val36_1_2_2_y(i, j) = ch_Teki1_1_Val36_1_2_2_y(i, j) - ch_Teki1_1_Val36_1_2_2_dy(i, j) * CInt(Math.Sin(2 * Math.PI / 2 + 10 * j * Math.PI / 180))
                     End If
                     ' Stages 1 to 4 share one heading. A stage number outside 0 to 5 moves no
                     ' bullet, but active bullets are still bounds-checked and can still hit.
                     If m_Back_No = 1 Or m_Back_No = 2 Or m_Back_No = 3 Or m_Back_No = 4 Then
-                        ix = i : jy = j
                         ' The step is subtracted, so bullets travel opposite to the angle 270° +
                         ' 10j. With j = 0 the cosine term rounds to 0 and the sine is -1, so x
                         ' stays and y grows by dy each frame.
-                        ch_Teki1_1_Val36_1_2_2_x(ix, jy) = ch_Teki1_1_Val36_1_2_2_x(ix, jy) - CInt(ch_Teki1_1_Val36_1_2_2_dx(i, j) * Math.Cos(3 * Math.PI / 2 + 10 * j * Math.PI / 180))
-                        ch_Teki1_1_Val36_1_2_2_y(ix, jy) = ch_Teki1_1_Val36_1_2_2_y(ix, jy) - CInt(ch_Teki1_1_Val36_1_2_2_dy(i, j) * Math.Sin(3 * Math.PI / 2 + 10 * j * Math.PI / 180))
+                        ch_Teki1_1_Val36_1_2_2_x(i, j) = ch_Teki1_1_Val36_1_2_2_x(i, j) - CInt(ch_Teki1_1_Val36_1_2_2_dx(i, j) * Math.Cos(3 * Math.PI / 2 + 10 * j * Math.PI / 180))
+                        ch_Teki1_1_Val36_1_2_2_y(i, j) = ch_Teki1_1_Val36_1_2_2_y(i, j) - CInt(ch_Teki1_1_Val36_1_2_2_dy(i, j) * Math.Sin(3 * Math.PI / 2 + 10 * j * Math.PI / 180))
                     End If
                     If m_Back_No = 5 Then
-                        ix = i : jy = j
                         ' 5π/3 gives stage 5 a 300° offset.
-                        ch_Teki1_1_Val36_1_2_2_x(ix, jy) = ch_Teki1_1_Val36_1_2_2_x(ix, jy) - CInt(ch_Teki1_1_Val36_1_2_2_dx(i, j) * Math.Cos(5 * Math.PI / 3 + 10 * j * Math.PI / 180))
-                        ch_Teki1_1_Val36_1_2_2_y(ix, jy) = ch_Teki1_1_Val36_1_2_2_y(ix, jy) - CInt(ch_Teki1_1_Val36_1_2_2_dy(i, j) * Math.Sin(5 * Math.PI / 3 + 10 * j * Math.PI / 180))
+                        ch_Teki1_1_Val36_1_2_2_x(i, j) = ch_Teki1_1_Val36_1_2_2_x(i, j) - CInt(ch_Teki1_1_Val36_1_2_2_dx(i, j) * Math.Cos(5 * Math.PI / 3 + 10 * j * Math.PI / 180))
+                        ch_Teki1_1_Val36_1_2_2_y(i, j) = ch_Teki1_1_Val36_1_2_2_y(i, j) - CInt(ch_Teki1_1_Val36_1_2_2_dy(i, j) * Math.Sin(5 * Math.PI / 3 + 10 * j * Math.PI / 180))
                     End If
                 End If
                 ' This runs after the move, so a bullet that has just left the area is parked
@@ -153,42 +148,37 @@ Partial Public Class Form1
     End Sub
 
     Sub MoveTeki1_1Val36_1_2_3()
-        Const Kazu0 As Integer = 36
+        Const Kazu1_MAX As Integer = 36
 
         Dim i As Integer
         Dim j As Integer
-        Dim ix As Integer
-        Dim jy As Integer
         For i = 0 To ch_Teki1_1_MAX
-            For j = 0 To Kazu0
+            For j = 0 To Kazu1_MAX
                 If ch_Teki1_1_Val36_1_2_3_active(i, j) = 1 Then
                     ' キャラを動かす
                     ' Active が 0 でない場合のみ、キャラが動く
 
                     ' キャラを動かす
                     If m_Back_No = 1 Then
-                        ix = i : jy = j
                         ' As in stage 0 of MoveTeki1_1Val36_1_2_2, the cosine and sine are rounded
                         ' before multiplying, so with dx = dy = 16 each axis moves by 16, 0 or
                         ' -16.
-                        ch_Teki1_1_Val36_1_2_3_x(ix, jy) = ch_Teki1_1_Val36_1_2_3_x(ix, jy) - ch_Teki1_1_Val36_1_2_3_dx(i, j) * CInt(Math.Cos(2 * Math.PI / 2 + 10 * j * Math.PI / 180))
-                        ch_Teki1_1_Val36_1_2_3_y(ix, jy) = ch_Teki1_1_Val36_1_2_3_y(ix, jy) - ch_Teki1_1_Val36_1_2_3_dy(i, j) * CInt(Math.Sin(2 * Math.PI / 2 + 10 * j * Math.PI / 180))
+                        ch_Teki1_1_Val36_1_2_3_x(i, j) = ch_Teki1_1_Val36_1_2_3_x(i, j) - ch_Teki1_1_Val36_1_2_3_dx(i, j) * CInt(Math.Cos(2 * Math.PI / 2 + 10 * j * Math.PI / 180))
+                        ch_Teki1_1_Val36_1_2_3_y(i, j) = ch_Teki1_1_Val36_1_2_3_y(i, j) - ch_Teki1_1_Val36_1_2_3_dy(i, j) * CInt(Math.Sin(2 * Math.PI / 2 + 10 * j * Math.PI / 180))
                     End If
                     ' For this ring, stage 0 or a value above 5 leaves bullets unmoved but still
                     ' live.
                     If m_Back_No = 2 Or m_Back_No = 3 Or m_Back_No = 4 Then
-                        ix = i : jy = j
                         ' 4π/2 is a full turn, so the heading is just 10j degrees. With dx = dy =
                         ' 16 and j = 1, x drops by CInt(15.76) = 16 and y drops by CInt(2.78) = 3.
-                        ch_Teki1_1_Val36_1_2_3_x(ix, jy) = ch_Teki1_1_Val36_1_2_3_x(ix, jy) - CInt(ch_Teki1_1_Val36_1_2_3_dx(i, j) * Math.Cos(4 * Math.PI / 2 + 10 * j * Math.PI / 180))
-                        ch_Teki1_1_Val36_1_2_3_y(ix, jy) = ch_Teki1_1_Val36_1_2_3_y(ix, jy) - CInt(ch_Teki1_1_Val36_1_2_3_dy(i, j) * Math.Sin(4 * Math.PI / 2 + 10 * j * Math.PI / 180))
+                        ch_Teki1_1_Val36_1_2_3_x(i, j) = ch_Teki1_1_Val36_1_2_3_x(i, j) - CInt(ch_Teki1_1_Val36_1_2_3_dx(i, j) * Math.Cos(4 * Math.PI / 2 + 10 * j * Math.PI / 180))
+                        ch_Teki1_1_Val36_1_2_3_y(i, j) = ch_Teki1_1_Val36_1_2_3_y(i, j) - CInt(ch_Teki1_1_Val36_1_2_3_dy(i, j) * Math.Sin(4 * Math.PI / 2 + 10 * j * Math.PI / 180))
                     End If
                     If m_Back_No = 5 Then
-                        ix = i : jy = j
                         ' 7π/3 is 420°, the same as 60°. With dx = dy = 16 and j = 0, x drops by 8
                         ' and y drops by CInt(13.86) = 14.
-                        ch_Teki1_1_Val36_1_2_3_x(ix, jy) = ch_Teki1_1_Val36_1_2_3_x(ix, jy) - CInt(ch_Teki1_1_Val36_1_2_3_dx(i, j) * Math.Cos(7 * Math.PI / 3 + 10 * j * Math.PI / 180))
-                        ch_Teki1_1_Val36_1_2_3_y(ix, jy) = ch_Teki1_1_Val36_1_2_3_y(ix, jy) - CInt(ch_Teki1_1_Val36_1_2_3_dy(i, j) * Math.Sin(7 * Math.PI / 3 + 10 * j * Math.PI / 180))
+                        ch_Teki1_1_Val36_1_2_3_x(i, j) = ch_Teki1_1_Val36_1_2_3_x(i, j) - CInt(ch_Teki1_1_Val36_1_2_3_dx(i, j) * Math.Cos(7 * Math.PI / 3 + 10 * j * Math.PI / 180))
+                        ch_Teki1_1_Val36_1_2_3_y(i, j) = ch_Teki1_1_Val36_1_2_3_y(i, j) - CInt(ch_Teki1_1_Val36_1_2_3_dy(i, j) * Math.Sin(7 * Math.PI / 3 + 10 * j * Math.PI / 180))
                     End If
                 End If
                 If ch_Teki1_1_Val36_1_2_3_x(i, j) <= -30 Or ch_Teki1_1_Val36_1_2_3_x(i, j) >= B270 + 30 Or ch_Teki1_1_Val36_1_2_3_y(i, j) <= -30 Or ch_Teki1_1_Val36_1_2_3_y(i, j) >= B480 + 30 Then
@@ -274,33 +264,29 @@ Partial Public Class Form1
     End Sub
 
     Sub MoveTeki1_1Val36_1_2_4()
-        Const Kazu0 As Integer = 36
+        Const Kazu1_MAX As Integer = 36
 
         Dim i As Integer
         Dim j As Integer
-        Dim ix As Integer
-        Dim jy As Integer
         For i = 0 To ch_Teki1_1_MAX
-            For j = 0 To Kazu0
+            For j = 0 To Kazu1_MAX
                 If ch_Teki1_1_Val36_1_2_4_active(i, j) = 1 Then
                     ' キャラを動かす
                     ' Active が 0 でない場合のみ、キャラが動く
 
                     ' キャラを動かす
                     If m_Back_No = 1 Then
-                        ix = i : jy = j
                         ' This uses the same rounding-before-multiply form as stage 1 of
                         ' MoveTeki1_1Val36_1_2_3.
-                        ch_Teki1_1_Val36_1_2_4_x(ix, jy) = ch_Teki1_1_Val36_1_2_4_x(ix, jy) - ch_Teki1_1_Val36_1_2_4_dx(i, j) * CInt(Math.Cos(2 * Math.PI / 2 + 10 * j * Math.PI / 180))
-                        ch_Teki1_1_Val36_1_2_4_y(ix, jy) = ch_Teki1_1_Val36_1_2_4_y(ix, jy) - ch_Teki1_1_Val36_1_2_4_dy(i, j) * CInt(Math.Sin(2 * Math.PI / 2 + 10 * j * Math.PI / 180))
+                        ch_Teki1_1_Val36_1_2_4_x(i, j) = ch_Teki1_1_Val36_1_2_4_x(i, j) - ch_Teki1_1_Val36_1_2_4_dx(i, j) * CInt(Math.Cos(2 * Math.PI / 2 + 10 * j * Math.PI / 180))
+                        ch_Teki1_1_Val36_1_2_4_y(i, j) = ch_Teki1_1_Val36_1_2_4_y(i, j) - ch_Teki1_1_Val36_1_2_4_dy(i, j) * CInt(Math.Sin(2 * Math.PI / 2 + 10 * j * Math.PI / 180))
                     End If
                     ' Unlike ring 3, stage 5 here shares the heading of stages 2 to 4.
                     If m_Back_No = 2 Or m_Back_No = 3 Or m_Back_No = 4 Or m_Back_No = 5 Then
-                        ix = i : jy = j
                         ' 5π/2 adds a 90° offset. With dx = dy = 16 and j = 0, x stays and y drops
                         ' by 16.
-                        ch_Teki1_1_Val36_1_2_4_x(ix, jy) = ch_Teki1_1_Val36_1_2_4_x(ix, jy) - CInt(ch_Teki1_1_Val36_1_2_4_dx(i, j) * Math.Cos(5 * Math.PI / 2 + 10 * j * Math.PI / 180))
-                        ch_Teki1_1_Val36_1_2_4_y(ix, jy) = ch_Teki1_1_Val36_1_2_4_y(ix, jy) - CInt(ch_Teki1_1_Val36_1_2_4_dy(i, j) * Math.Sin(5 * Math.PI / 2 + 10 * j * Math.PI / 180))
+                        ch_Teki1_1_Val36_1_2_4_x(i, j) = ch_Teki1_1_Val36_1_2_4_x(i, j) - CInt(ch_Teki1_1_Val36_1_2_4_dx(i, j) * Math.Cos(5 * Math.PI / 2 + 10 * j * Math.PI / 180))
+                        ch_Teki1_1_Val36_1_2_4_y(i, j) = ch_Teki1_1_Val36_1_2_4_y(i, j) - CInt(ch_Teki1_1_Val36_1_2_4_dy(i, j) * Math.Sin(5 * Math.PI / 2 + 10 * j * Math.PI / 180))
                     End If
                 End If
                 If ch_Teki1_1_Val36_1_2_4_x(i, j) <= -30 Or ch_Teki1_1_Val36_1_2_4_x(i, j) >= B270 + 30 Or ch_Teki1_1_Val36_1_2_4_y(i, j) <= -30 Or ch_Teki1_1_Val36_1_2_4_y(i, j) >= B480 + 30 Then
