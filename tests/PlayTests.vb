@@ -1,6 +1,6 @@
 ''' <summary>
-''' The start and the jobs whose code the first commit already held: steering, firing, pause,
-''' the enemies' pulse, the border styles and the stage timeline.
+''' The start and what the player steers: the ship, firing, pause, the enemies' pulse, the
+''' border styles, and the stage timeline.
 ''' </summary>
 <TestFixture>
 Public Class PlayTests
