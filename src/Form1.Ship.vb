@@ -615,20 +615,19 @@ Partial Public Class Form1
 
                 End If
 
-                ' 2 * 13 / 2 is a floating division equal to 13. cn gains 11 on each of the 13
-                ' frames where cnt is 1 to 13, ending at 143. cnt is then pinned at 14, so both
-                ' steps stop until the lock is reset.
-                If ch_Jiki1_1_Lock1_1_cnt(m_Suu) >= 0 And ch_Jiki1_1_Lock1_1_cnt(m_Suu) <= 2 * 13 / 2 Then
+                ' cn gains 11 on each of the 13 frames where cnt is 1 to 13, ending at 143. cnt is
+                ' then pinned at 14, so both steps stop until the lock is reset.
+                If ch_Jiki1_1_Lock1_1_cnt(m_Suu) >= 0 And ch_Jiki1_1_Lock1_1_cnt(m_Suu) <= 13 Then
                     ch_Jiki1_1_Lock1_1_cnt(m_Suu) = ch_Jiki1_1_Lock1_1_cnt(m_Suu) + 1
 
                 End If
 
-                If ch_Jiki1_1_Lock1_1_cnt(m_Suu) >= 1 And ch_Jiki1_1_Lock1_1_cnt(m_Suu) <= 2 * 13 / 2 Then
+                If ch_Jiki1_1_Lock1_1_cnt(m_Suu) >= 1 And ch_Jiki1_1_Lock1_1_cnt(m_Suu) <= 13 Then
                     ch_Jiki1_1_Lock1_1_cn(m_Suu) = ch_Jiki1_1_Lock1_1_cn(m_Suu) + 11
                 End If
 
-                If ch_Jiki1_1_Lock1_1_cnt(m_Suu) >= 2 * 13 / 2 Then
-                    ch_Jiki1_1_Lock1_1_cnt(m_Suu) = 2 * 13 / 2 + 1
+                If ch_Jiki1_1_Lock1_1_cnt(m_Suu) >= 13 Then
+                    ch_Jiki1_1_Lock1_1_cnt(m_Suu) = 14
 
                 End If
 
