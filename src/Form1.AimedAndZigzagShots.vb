@@ -269,8 +269,7 @@ Partial Public Class Form1
 
     End Sub
     ''' <summary>
-    ''' Moves each shot in a zig-zag. Unlike the other groups, each slot is bounds-tested on its own
-    ''' position.
+    ''' Moves each shot in a zig-zag and bounds-tests each slot on its own position.
     ''' </summary>
     Public Sub MoveTeki1_1_E_Val1_36_1_0()
         Dim i As Integer

@@ -5,8 +5,8 @@ Partial Public Class Form1
 	Inherits System.Windows.Forms.Form
 	
 	''' <summary>
-	''' Advances every 7-bullet row of each enemy, parks rows that left the play area, and flags the
-	''' ship as hit. The arrays need bounds of at least (ch_Teki1_1_MAX, 6).
+	''' Advances every 7-bullet row of each enemy, parks each bullet that leaves the play area, and
+	''' flags the ship as hit. The arrays need bounds of at least (ch_Teki1_1_MAX, 6).
 	''' </summary>
 	Public Sub MoveTeki1_1_E_Val1_6_2_1()
 		Dim i As Integer
