@@ -347,7 +347,7 @@ Partial Public Class Form1
 
         '╋E_Val1_36_1_0_1
         For n3 As Integer = 0 To ch_Teki1_1_MAX
-            ' These tables take seven slots, 0 to 6, the same size as the E_Val1_6 tables.
+            ' These tables hold 37 slots (their _MAX is 36), but only slots 0 to 6 are cleared here.
             For n4 As Integer = 0 To 6
                 ch_Teki1_1_E_Val1_36_1_0_x(n3, n4) = 0
                 ch_Teki1_1_E_Val1_36_1_0_y(n3, n4) = 0
